@@ -1,0 +1,729 @@
+Namespace 덫
+Partial Public Class MainForm
+    Inherits Form
+
+    ''' <summary>
+    ''' Refreshes checkbox columns 3 and 4 of 덎 for the row or rows selected in 댕. Passing True as
+    ''' keepSource reuses the bound rows and rewrites only the checkbox values.
+    ''' </summary>
+    Public Sub 덄(Optional keepSource As Object = False)
+        If 댣.댠 Then
+            ' The work runs only while 댣.댠 is True. It is cleared here and set back at the end,
+            ' and the handlers in this file that check it do nothing in between.
+            FirstGridLoadedIds.Clear()
+            댣.댠 = False
+            Try
+                If keepSource = False Then
+                    덎.AutoGenerateColumns = False ' no need for each column to be generated since we specify it individually
+                    덎.DataSource = 덼.덫()
+                End If
+
+                ' With no row selected, neither branch runs and the checkboxes keep their previous
+                ' values.
+                If 댕.SelectedRows.Count = 1 Then
+                    '  datagridview의 checkbox를 초기화
+                    CType(덎.Columns(3), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = False
+                    CType(덎.Columns(4), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = False
+
+                    ' A null, empty or non-numeric id throws here, and the Catch below reports it.
+                    Dim context1 As Integer = Integer.Parse(CStr(댕.SelectedRows(0).Cells(0).Value))
+                    ' For an Integer, both Nothing and False compare as 0, so this stops on an id
+                    ' of 0.
+                    If context1 = Nothing OrElse context1 = False Then Return
+
+                    Dim sdic As Dictionary(Of Integer, List(Of Integer)) = 덼.덫(context1)
+
+                    For Each row As DataGridViewRow In 덎.Rows
+                        ' A row missing from the dictionary gets both boxes checked. A listed code
+                        ' 1 unchecks column 3, and code 2 unchecks column 4. For example, an entry
+                        ' holding {1} gives column 3 False and column 4 True.
+                        If sdic.ContainsKey(row.Cells(0).Value) = True Then
+                            Dim cc As List(Of Integer) = sdic(row.Cells(0).Value)
+
+                            If cc.Contains(1) Then
+                                row.Cells(3).Value = False
+                            Else
+                                row.Cells(3).Value = True
+                            End If
+
+                            If cc.Contains(2) Then
+                                row.Cells(4).Value = False
+                            Else
+                                row.Cells(4).Value = True
+                            End If
+
+
+                        Else
+                            row.Cells(3).Value = True ' 연결이 안 되어 있으므로 체크!
+                            row.Cells(4).Value = True ' 연결이 안 되어 있으므로 체크!
+                        End If
+                    Next
+
+                ElseIf 댕.SelectedRows.Count > 1 Then
+                    'datagridview의 checkbox를 설정 : 다중선택의 경우 
+                    CType(덎.Columns(3), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = True
+                    ' ThreeState must be True for the cells to show CheckState.Indeterminate,
+                    ' which stands for values that may differ across the selected rows.
+                    CType(덎.Columns(4), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = True
+
+                    For Each row As DataGridViewRow In 덎.Rows
+                        row.Cells(3).Value = CheckState.Indeterminate
+                        row.Cells(4).Value = CheckState.Indeterminate
+                    Next
+                End If
+                '저장 버튼 비활성화
+                댸.Enabled = False
+                댣.댠 = True
+            Catch ex As Exception
+                ' Parse, lookup and binding errors all end here with the decoded prefix and the
+                ' exception text.
+                MsgBox(App.StringDecoder.뎃댴() & ex.Message, MsgBoxStyle.Exclamation)
+            End Try
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same pattern for 댙덴 and the row selected in 댙댓, but the lookup key is column 2. Column 0
+    ''' marks a link, and column 1 is set only when the linked value is -1.
+    ''' </summary>
+    Public Sub 덢(Optional keepSource As Object = False)
+        If 댣.댠 Then
+            ItemIds.Clear()
+            댣.댠 = False
+
+            Try
+                If keepSource = False Then
+                    댙덴.AutoGenerateColumns = False ' no need for each column to be generated since we specify it individually
+                    댙덴.DataSource = 덾.덫()
+                End If
+
+                If 댙댓.SelectedRows.Count = 1 Then
+                    '  datagridview의 checkbox를 초기화
+                    CType(댙덴.Columns(0), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = False
+
+                    Dim context1 As Integer = Integer.Parse(CStr(댙댓.SelectedRows(0).Cells(0).Value))
+                    If context1 = Nothing OrElse context1 = False Then Return
+
+                    ' For example, an entry 5 → -1 sets columns 0 and 1 to 1. An entry 5 → 3 sets
+                    ' column 0 to 1 and column 1 to 0.
+                    Dim sdic As Dictionary(Of Integer, Integer) = 덾.덫(context1)
+
+                    For Each row As DataGridViewRow In 댙덴.Rows
+                        If sdic.ContainsKey(row.Cells(2).Value) = True Then ' 연결된 목록에 포함
+
+                            row.Cells(0).Value = 1 ' 체크
+                            If sdic(row.Cells(2).Value) = -1 Then
+                                row.Cells(1).Value = 1
+                            Else
+                                row.Cells(1).Value = 0
+                            End If
+                        Else ' 연결된 목록에 포함되지 않음
+                            row.Cells(0).Value = 0 ' 체크해제
+                            row.Cells(1).Value = 0
+                        End If
+                    Next
+
+                ElseIf 댙댓.SelectedRows.Count > 1 Then
+                    'datagridview의 checkbox를 설정 : 다중선택의 경우 
+                    CType(댙덴.Columns(0), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = True
+
+                    For Each row As DataGridViewRow In 댙덴.Rows
+                        row.Cells(0).Value = CheckState.Indeterminate
+                        ' Column 1 stays two-state, so for a multi-selection it is reset to 0
+                        ' rather than left undetermined.
+                        row.Cells(1).Value = 0
+                    Next
+                End If
+                '저장 버튼 비활성화
+                댙덦.Enabled = False
+                댣.댠 = True
+            Catch ex As Exception
+                MsgBox(App.StringDecoder.뎃덿() & ex.Message, MsgBoxStyle.Exclamation)
+            End Try
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Same refresh as 덄, applied to 덚 with the selection in 댪 and the lookup from 델.
+    ''' </summary>
+    Public Sub 댍(Optional keepSource As Object = False)
+
+        If 댣.댠 Then
+            ExtraIds.Clear()
+            댣.댠 = False
+
+            Try
+                If keepSource = False Then
+                    덚.AutoGenerateColumns = False ' no need for each column to be generated since we specify it individually
+                    덚.DataSource = 델.덫()
+                End If
+
+                If 댪.SelectedRows.Count = 1 Then
+                    '  datagridview의 checkbox를 초기화
+                    CType(덚.Columns(3), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = False
+                    CType(덚.Columns(4), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = False
+
+                    Dim context1 As Integer = Integer.Parse(CStr(댪.SelectedRows(0).Cells(0).Value))
+                    If context1 = Nothing OrElse context1 = False Then Return
+
+                    Dim sdic As Dictionary(Of Integer, List(Of Integer)) = 델.덫(context1)
+
+                    For Each row As DataGridViewRow In 덚.Rows
+                        If sdic.ContainsKey(row.Cells(0).Value) = True Then
+                            Dim cc As List(Of Integer) = sdic(row.Cells(0).Value)
+
+                            If cc.Contains(1) Then
+                                row.Cells(3).Value = False
+                            Else
+                                row.Cells(3).Value = True
+                            End If
+
+                            If cc.Contains(2) Then
+                                row.Cells(4).Value = False
+                            Else
+                                row.Cells(4).Value = True
+                            End If
+
+
+                        Else
+                            row.Cells(3).Value = True ' 연결이 안 되어 있으므로 체크!
+                            row.Cells(4).Value = True ' 연결이 안 되어 있으므로 체크!
+                        End If
+                    Next
+
+                ElseIf 댪.SelectedRows.Count > 1 Then
+                    'datagridview의 checkbox를 설정 : 다중선택의 경우 
+                    CType(덚.Columns(3), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = True
+                    CType(덚.Columns(4), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = True
+                    For Each row As DataGridViewRow In 덚.Rows
+                        row.Cells(3).Value = CheckState.Indeterminate
+                        row.Cells(4).Value = CheckState.Indeterminate
+                    Next
+                End If
+                '저장 버튼 비활성화
+                댒.Enabled = False
+                댣.댠 = True
+            Catch ex As Exception
+                MsgBox(App.StringDecoder.뎃덪() & ex.Message, MsgBoxStyle.Exclamation)
+            End Try
+        End If
+    End Sub
+
+    Private Sub UnusedEvent1(sender As Object, e As System.EventArgs)
+
+    End Sub
+
+    Private Sub SearchBox_KeyDown(sender As Object, e As KeyEventArgs)
+        If e.KeyCode = Keys.Enter Then 댍(sender, e)
+    End Sub
+
+    Private Sub UnusedCellEvent1(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    End Sub
+
+    ''' <summary>
+    ''' Binding selects the first row by default. Deselecting it leaves the list with no selection
+    ''' until the user picks one.
+    ''' </summary>
+    Private Sub ListGrid1_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs)
+        덆.Rows(0).Selected = False
+    End Sub
+
+    Private Sub UnusedCellEvent2(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    End Sub
+    Private Sub ListGrid2_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs)
+        덦.Rows(0).Selected = False
+    End Sub
+
+
+    Private Sub ListGrid3_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs)
+        덖.Rows(0).Selected = False
+    End Sub
+
+    Private Sub ListGrid4_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs)
+        댓.Rows(0).Selected = False
+    End Sub
+
+    Private Sub ListGrid5_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs)
+        댪.Rows(0).Selected = False
+    End Sub
+
+
+    Private Sub ListGrid6_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs)
+        댕.Rows(0).Selected = False
+    End Sub
+
+
+#Region "All click on LinkLabels"
+
+    Private Sub SelectAllLink1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+        Dim sl As LinkLabel = 댳
+        Dim gd As DataGridView = 덆
+        ' The link's own text tracks which action comes next. While it equals 뎃덒(), every row gets
+        ' selected and the text switches. Otherwise every row is deselected.
+        If sl.Text = App.StringDecoder.뎃덒() Then
+            For x = 0 To gd.Rows.Count - 1
+                gd.Rows(x).Selected = True
+            Next
+            sl.Text = App.StringDecoder.뎃덝()
+        Else
+            For x = 0 To gd.Rows.Count - 1
+                gd.Rows(x).Selected = False
+            Next
+            sl.Text = App.StringDecoder.뎃덒()
+        End If
+    End Sub
+
+    Private Sub SelectAllLink2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+        Dim sl As LinkLabel = 댚
+        Dim gd As DataGridView = 댕
+        If sl.Text = App.StringDecoder.뎃덒() Then
+            For x = 0 To gd.Rows.Count - 1
+                gd.Rows(x).Selected = True
+            Next
+            sl.Text = App.StringDecoder.뎃덝()
+        Else
+            For x = 0 To gd.Rows.Count - 1
+                gd.Rows(x).Selected = False
+            Next
+            sl.Text = App.StringDecoder.뎃덒()
+        End If
+    End Sub
+
+    Private Sub SelectAllLink3_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+        Dim sl As LinkLabel = 댯
+        Dim gd As DataGridView = 댪
+        If sl.Text = App.StringDecoder.뎃덒() Then
+            For x = 0 To gd.Rows.Count - 1
+                gd.Rows(x).Selected = True
+            Next
+            sl.Text = App.StringDecoder.뎃덝()
+        Else
+            For x = 0 To gd.Rows.Count - 1
+                gd.Rows(x).Selected = False
+            Next
+            sl.Text = App.StringDecoder.뎃덒()
+        End If
+    End Sub
+
+    Private Sub SelectAllLink4_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+        Dim sl As LinkLabel = 댚
+        Dim gd As DataGridView = 덖
+        If sl.Text = App.StringDecoder.뎃덒() Then
+            For x = 0 To gd.Rows.Count - 1
+                gd.Rows(x).Selected = True
+            Next
+            sl.Text = App.StringDecoder.뎃덝()
+        Else
+            For x = 0 To gd.Rows.Count - 1
+                gd.Rows(x).Selected = False
+            Next
+            sl.Text = App.StringDecoder.뎃덒()
+        End If
+    End Sub
+
+    Private Sub SelectAllLink5_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+        Dim sl As LinkLabel = 댢
+        Dim gd As DataGridView = 댓
+        If sl.Text = App.StringDecoder.뎃덒() Then
+            For x = 0 To gd.Rows.Count - 1
+                gd.Rows(x).Selected = True
+            Next
+            sl.Text = App.StringDecoder.뎃덝()
+        Else
+            For x = 0 To gd.Rows.Count - 1
+                gd.Rows(x).Selected = False
+            Next
+            sl.Text = App.StringDecoder.뎃덒()
+        End If
+    End Sub
+
+    Private Sub SelectAllLink6_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+        Dim sl As LinkLabel = 덴
+        Dim gd As DataGridView = 덦
+        If sl.Text = App.StringDecoder.뎃덒() Then
+            For x = 0 To gd.Rows.Count - 1
+                gd.Rows(x).Selected = True
+            Next
+            sl.Text = App.StringDecoder.뎃덝()
+        Else
+            For x = 0 To gd.Rows.Count - 1
+                gd.Rows(x).Selected = False
+            Next
+            sl.Text = App.StringDecoder.뎃덒()
+        End If
+    End Sub
+
+#End Region
+
+    Private Sub ReloadOnChangeA1(sender As Object, e As System.EventArgs)
+        덫(False)
+    End Sub
+
+    Private Sub ReloadOnChangeA2(sender As Object, e As System.EventArgs)
+        덫(False)
+    End Sub
+
+    Private Sub ReloadOnChangeA3(sender As Object, e As System.EventArgs)
+        덫(False)
+    End Sub
+
+    Private Sub ReloadOnChangeA4(sender As Object, e As System.EventArgs)
+        덫(False)
+    End Sub
+
+    Private Sub ReloadOnChangeA5(sender As Object, e As System.EventArgs)
+        덫(False)
+    End Sub
+
+    Private Sub ReloadOnChangeA6(sender As Object, e As System.EventArgs)
+        덫(False)
+    End Sub
+
+    Private Sub ReloadOnChangeA7(sender As Object, e As System.EventArgs)
+        덫(False)
+    End Sub
+
+    Private Sub ReloadOnChangeA8(sender As Object, e As System.EventArgs)
+        덫(False)
+    End Sub
+
+    Private Sub ReloadOnChangeA9(sender As Object, e As System.EventArgs)
+        덫(False)
+    End Sub
+
+    Private Sub UnusedEvent2(sender As Object, e As System.EventArgs)
+    End Sub
+
+    Private Sub ReloadOnEnter_KeyDown(sender As Object, e As KeyEventArgs)
+        If e.KeyCode = Keys.Enter Then
+            덫(False)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Each write to column 0 raises CellValueChanged for 댨, so every changed row's id is recorded
+    ''' in DeviceIds and becomes part of the next save.
+    ''' </summary>
+    Private Sub CheckAllLink_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+        Dim sl As LinkLabel = 댊
+        Dim gd As DataGridView = 댨
+        If sl.Text = App.StringDecoder.뎃덒() Then
+            For x = 0 To gd.Rows.Count - 1
+                gd.Rows(x).Cells(0).Value = True
+            Next
+            sl.Text = App.StringDecoder.뎃덝()
+        Else
+            For x = 0 To gd.Rows.Count - 1
+                gd.Rows(x).Cells(0).Value = False
+            Next
+            sl.Text = App.StringDecoder.뎃덒()
+        End If
+    End Sub
+
+    Private Sub UnusedCellEvent3(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
+    End Sub
+
+    Private Sub CheckGrid_KeyDown(sender As Object, e As KeyEventArgs)
+        If e.KeyCode = Keys.Space Then
+            For Each row As DataGridViewRow In 댨.SelectedRows
+                ' CBool maps CheckState.Indeterminate (2) to True and Nothing to False. An
+                ' undetermined box therefore becomes unchecked, and an empty one becomes checked.
+                If CBool(row.Cells(0).Value) Then
+                    row.Cells(0).Value = False
+                Else
+                    row.Cells(0).Value = True
+                End If
+            Next
+        End If
+    End Sub
+
+    Private Sub ListGrid1_SelectionChanged(sender As Object, e As System.EventArgs)
+        If 댣.댠 Then
+            덫(True)
+            ' 댨 is only ever enabled here, once a row in 덆 has been selected.
+            If 덆.SelectedRows.Count > 0 Then
+                댨.Enabled = True
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Setting CurrentCell to Nothing ends any pending edit in 댨 before the reload reads its
+    ''' values.
+    ''' </summary>
+    Private Sub ResetCheckGridAndReload(sender As Object, e As System.EventArgs)
+        댨.ClearSelection()
+        댨.CurrentCell = Nothing
+        ListGrid1_SelectionChanged(sender, e)
+    End Sub
+
+    Private Sub ReloadOnChangeB1(sender As Object, e As System.EventArgs)
+        댙(False)
+    End Sub
+
+    Private Sub ReloadOnChangeB2(sender As Object, e As System.EventArgs)
+        댙(False)
+    End Sub
+
+    Private Sub ReloadOnChangeB3(sender As Object, e As System.EventArgs)
+        댙(False)
+    End Sub
+
+    Private Sub ReloadOnChangeB4(sender As Object, e As System.EventArgs)
+        댙(False)
+    End Sub
+
+    Private Sub ReloadOnChangeB5(sender As Object, e As System.EventArgs)
+        댙(False)
+    End Sub
+
+    Private Sub ReloadOnChangeB6(sender As Object, e As System.EventArgs)
+        댙(False)
+    End Sub
+
+    Private Sub ReloadOnChangeB7(sender As Object, e As System.EventArgs)
+        댙(False)
+    End Sub
+
+    Private Sub ReloadOnChangeC1(sender As Object, e As System.EventArgs)
+        덫(CObj(False))
+    End Sub
+
+    Private Sub ReloadOnChangeC2(sender As Object, e As System.EventArgs)
+        덫(CObj(False))
+    End Sub
+
+    Private Sub ReloadOnChangeC3(sender As Object, e As System.EventArgs)
+        덫(CObj(False))
+    End Sub
+
+    Private Sub ReloadOnChangeC4(sender As Object, e As System.EventArgs)
+        덫(CObj(False))
+    End Sub
+
+    Private Sub ReloadOnChangeC5(sender As Object, e As System.EventArgs)
+        덫(CObj(False))
+    End Sub
+
+    Private Sub UnusedEvent3(sender As Object, e As System.EventArgs)
+    End Sub
+
+    Private Sub ReloadOnChangeC6(sender As Object, e As System.EventArgs)
+        덫(CObj(False))
+    End Sub
+
+    Private Sub ReloadOnChangeC7(sender As Object, e As System.EventArgs)
+        덫(CObj(False))
+    End Sub
+
+    Private Sub ReloadOnChangeC8(sender As Object, e As System.EventArgs)
+        덫(CObj(False))
+    End Sub
+
+    Private Sub ListGrid4_SelectionChanged(sender As Object, e As System.EventArgs)
+        If 댣.댠 Then
+            덫(CObj(True))
+            If 댓.SelectedRows.Count > 0 Then
+                댫.Enabled = True
+            End If
+        End If
+    End Sub
+
+    Private Sub ListGrid3_SelectionChanged(sender As Object, e As System.EventArgs)
+        If 댣.댠 Then
+            댙(True)
+            If 덖.SelectedRows.Count > 0 Then
+                덭.Enabled = True
+            End If
+        End If
+    End Sub
+
+    Private Sub ListGrid2_SelectionChanged(sender As Object, e As System.EventArgs)
+        If 댣.댠 Then
+            뎃(True)
+            If 덦.SelectedRows.Count > 0 Then
+                댧.Enabled = True
+            End If
+        End If
+    End Sub
+
+    Private Sub ListGrid6_SelectionChanged(sender As Object, e As System.EventArgs)
+        If 댣.댠 Then
+            덄(True)
+            If 댕.SelectedRows.Count > 0 Then
+                덎.Enabled = True
+            End If
+        End If
+    End Sub
+
+    Private Sub ListGrid5_SelectionChanged(sender As Object, e As System.EventArgs)
+        If 댣.댠 Then
+            댍(True)
+            If 댪.SelectedRows.Count > 0 Then
+                덚.Enabled = True
+            End If
+        End If
+    End Sub
+
+    Private Sub SaveButton_Click(sender As Object, e As System.EventArgs)
+        If 댣.댥.덤() = False Then
+            MsgBox(App.StringDecoder.뎃댑(), MsgBoxStyle.Exclamation)
+            Return
+        End If
+
+        Dim ownerId As Integer
+
+        ' Saving happens only while 댣.댠 is True, so nothing is written while a refresh is in
+        ' progress.
+        If 댣.댠 Then
+            If 덆.SelectedRows.Count = 0 Then
+                MsgBox(App.StringDecoder.뎃댏(), MsgBoxStyle.Exclamation)
+                Return
+            End If
+
+            Me.Cursor = Cursors.WaitCursor
+            Me.UseWaitCursor = True
+
+            ' Owner id 1 gets a message for each selected row that has it, and the next loop skips
+            ' it.
+            For Each row As DataGridViewRow In 덆.SelectedRows
+                If CInt(row.Cells(0).Value) = 1 Then
+                    MsgBox(App.StringDecoder.뎃덉(), MsgBoxStyle.Exclamation)
+                End If
+            Next
+
+            ' Every selected owner receives the same device states, so a multi-selection applies
+            ' one change set to all of them.
+            For Each row As DataGridViewRow In 덆.SelectedRows
+                ownerId = CInt(row.Cells(0).Value)
+                If ownerId <> 1 Then
+                    For Each deviceRow As DataGridViewRow In 댨.Rows
+                        Dim deviceId As Integer = CInt(deviceRow.Cells(1).Value)
+                        ' CInt(True) is -1 and CInt(False) is 0, and CBool turns any nonzero value
+                        ' back into True. A value of 2 equals CheckState.Indeterminate.
+                        Dim state As Integer = CInt(deviceRow.Cells(0).Value)
+                        ' Not binds looser than =, so this reads as (state <> 2) And the id being
+                        ' in DeviceIds. Undetermined rows and rows never changed leave the stored
+                        ' associations as they are.
+                        If Not state = 2 And DeviceIds.Contains(deviceId) Then
+                            덜.덫(ownerId, deviceId, CBool(state))
+                        End If
+                    Next
+                End If
+            Next
+
+            Me.UseWaitCursor = False
+            Me.Cursor = Cursors.Default
+            댶.Enabled = False
+        End If
+    End Sub
+
+    Private Sub CheckGrid_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
+        Try
+            If 댣.댠 Then
+                ' Every changed row's id is collected, even when the value is later toggled back,
+                ' so save writes it anyway.
+                Dim id As Integer = CInt(댨.Rows(e.RowIndex).Cells(1).Value)
+                댶.Enabled = True
+                If Not DeviceIds.Contains(id) Then
+                    DeviceIds.Add(id)
+                End If
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub CheckGrid_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs)
+        ' Ending the edit on mouse-up commits the checkbox click at once. CellValueChanged then
+        ' fires without waiting for the cell to lose focus.
+        If e.ColumnIndex = 0 And e.RowIndex > -1 Then
+            댨.EndEdit()
+        End If
+    End Sub
+
+    Private Sub UnusedCellEvent4(sender As Object, e As DataGridViewCellEventArgs)
+    End Sub
+
+    Private Sub GroupGrid_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
+        Try
+            If 댣.댠 Then
+                Dim id As Integer = CInt(덭.Rows(e.RowIndex).Cells(1).Value)
+                댠.Enabled = True
+                If Not GroupIds.Contains(id) Then
+                    GroupIds.Add(id)
+                End If
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub GroupGrid_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs)
+        If e.ColumnIndex = 0 And e.RowIndex > -1 Then
+            덭.EndEdit()
+        End If
+    End Sub
+
+    Private Sub UnusedCellEvent5(sender As Object, e As DataGridViewCellEventArgs)
+    End Sub
+
+    Private Sub ModelGrid_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs)
+        If e.ColumnIndex = 0 And e.RowIndex > -1 Then
+            댫.EndEdit()
+        End If
+    End Sub
+
+    Private Sub ItemGrid_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs)
+        ' Both checkbox columns of 댙덴 commit on click, since column 1 drives the exclusive
+        ' clearing below.
+        If (e.ColumnIndex = 0 Or e.ColumnIndex = 1) And e.RowIndex > -1 Then
+            댙덴.EndEdit()
+        End If
+    End Sub
+
+    Private Sub ItemGrid_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
+        Dim id As Integer
+        Try
+            If 댣.댠 Then
+                ' Column 1 allows only one checked row: checking one clears it on all others. Each
+                ' cleared row comes back through CellValueChanged with False, so the loop does not
+                ' repeat, but that row's id is also added to ItemIds.
+                If e.ColumnIndex = 1 AndAlso CBool(댙덴.Rows(e.RowIndex).Cells(1).Value) Then
+                    For Each row As DataGridViewRow In 댙덴.Rows
+                        If row.Index <> e.RowIndex Then
+                            row.Cells(1).Value = False
+                        End If
+                    Next
+                End If
+                id = CInt(댙덴.Rows(e.RowIndex).Cells(2).Value)
+                댙덦.Enabled = True
+                If Not ItemIds.Contains(id) Then
+                    ItemIds.Add(id)
+                End If
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub ModelGrid_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
+        Try
+            If 댣.댠 Then
+                Dim id As Integer = CInt(댫.Rows(e.RowIndex).Cells(1).Value)
+                댺.Enabled = True
+                If Not ModelIds.Contains(id) Then
+                    ModelIds.Add(id)
+                End If
+            End If
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub LinkGrid2_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs)
+        If e.ColumnIndex = 0 And e.RowIndex > -1 Then
+            댧.EndEdit()
+        End If
+    End Sub
+
+End Class
+End Namespace

@@ -1,0 +1,616 @@
+Imports App
+
+Namespace 덫
+    Partial Public Class MainForm
+        Inherits Form
+
+    #Region "CheckedCellchanged"
+
+        Private Sub CheckedGridBudynekZm(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+            Try
+                If Account.Manager = True Then
+                    ' Any failure is swallowed by the empty Catch, and nothing is added. This
+                    ' includes RowIndex -1 from the header and a value that can't convert to
+                    ' Integer. The ID is added on any value change of the row, tick or untick.
+                    Dim IDZmiana As Integer = dgBudynki.Rows(e.RowIndex).Cells(1).Value
+                    btnUsunBudynek.Enabled = True
+
+                    ' Keeps each ID at most once, so applying never writes the same pair twice.
+                    If ServiceIds.Contains(IDZmiana) = False Then
+                        ServiceIds.Add(IDZmiana)
+                    End If
+                End If
+
+            Catch
+
+            End Try
+
+
+        End Sub
+
+
+        Private Sub CheckedGridBudynekZm2(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+
+        End Sub
+
+        Private Sub DataGridNazwaOddzialu_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+            ' A checkbox value is committed only when its cell leaves edit mode. Ending the edit
+            ' here for columns 3 and 4 makes the new value visible to the readers of Cells(3) and
+            ' Cells(4) straight away.
+            If (e.ColumnIndex = 3 Or e.ColumnIndex = 4) And e.RowIndex > -1 Then
+
+                dgNazwyOddzialy.EndEdit()
+            End If
+        End Sub
+
+        '########################################################################################################################### Zmiana Nazwy Oddziału
+        Private Sub CheckedGridZmianaNazwyOddzialu(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+            Try
+                If Account.Manager = True Then
+                    Dim IDZmiana As Integer = dgNazwyOddzialy.Rows(e.RowIndex).Cells(0).Value
+                    btnUsunZmiane.Enabled = True
+
+                    If FirstGridLoadedIds.Contains(IDZmiana) = False Then
+                        FirstGridLoadedIds.Add(IDZmiana)
+                    End If
+                End If
+
+            Catch
+
+            End Try
+
+
+        End Sub
+
+        Private Sub CheckedGridZmianaNazwyOddzialu2(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+
+        End Sub
+
+        Private Sub DataGridModuly_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
+            If (e.ColumnIndex = 3 Or e.ColumnIndex = 4) And e.RowIndex > -1 Then
+
+                dgModuly.EndEdit()
+            End If
+        End Sub
+
+        Private Sub CheckedZmianyModuly(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+            Try
+                If Account.Manager = True Then
+                    Dim IDZmiana As Integer = dgModuly.Rows(e.RowIndex).Cells(0).Value
+                    btnUsunModul.Enabled = True
+
+                    If ExtraIds.Contains(IDZmiana) = False Then
+                        ExtraIds.Add(IDZmiana)
+                    End If
+                End If
+
+            Catch
+
+            End Try
+
+
+        End Sub
+
+        Private Sub ZaznaczanieSpace(sender As Object, e As KeyEventArgs)
+            Dim row As DataGridViewRow
+            If e.KeyCode = Keys.Space Then
+                For Each row In dgGrupy.SelectedRows
+                    ' A cell holding Nothing converts to False, so an empty checkbox becomes True
+                    ' on the first Space.
+                    If row.Cells(0).Value Then
+                        row.Cells(0).Value = False
+                    Else
+                        row.Cells(0).Value = True
+                    End If
+
+                Next
+            End If
+        End Sub
+
+        Private Sub ZaznaczanieSpace2(sender As Object, e As KeyEventArgs)
+            Dim row As DataGridViewRow
+            If e.KeyCode = Keys.Space Then
+                For Each row In dgModele.SelectedRows
+                    If row.Cells(0).Value Then
+
+                        row.Cells(0).Value = False
+
+
+                    Else
+                        row.Cells(0).Value = True
+
+
+                    End If
+
+                Next
+            End If
+        End Sub
+
+        Private Sub ZaznaczanieSpace3(sender As Object, e As KeyEventArgs)
+            Dim row As DataGridViewRow
+            If e.KeyCode = Keys.Space Then
+                For Each row In dgBudynki.SelectedRows
+                    If row.Cells(0).Value Then
+
+
+                        row.Cells(0).Value = False
+
+                    Else
+
+
+                        row.Cells(0).Value = True
+
+                    End If
+
+                Next
+            End If
+        End Sub
+
+        Private Sub ZaznaczanieSpace4(sender As Object, e As KeyEventArgs)
+            Dim row As DataGridViewRow
+            If e.KeyCode = Keys.Space Then
+
+                For Each row In dgNazwyOddzialy.SelectedRows
+
+                    ' This grid keeps its toggle in column 3, the same column the apply methods
+                    ' read as MN.
+                    If row.Cells(3).Value Then
+
+                        row.Cells(3).Value = False
+
+
+                    Else
+                        row.Cells(3).Value = True
+
+
+                    End If
+
+                Next
+            End If
+        End Sub
+
+        Private Sub ZaznaczanieSpace5(sender As Object, e As KeyEventArgs)
+            Dim row As DataGridViewRow
+            If e.KeyCode = Keys.Space Then
+
+                For Each row In dgModuly.SelectedRows
+
+                    If row.Cells(3).Value Then
+
+                        row.Cells(3).Value = False
+
+
+                    Else
+                        row.Cells(3).Value = True
+
+
+                    End If
+
+                Next
+            End If
+        End Sub
+
+        Private Sub btnDokonajZmianBudynki(sender As Object, e As EventArgs)
+            ' Both checks must pass. If IsManager() is true but Account.Manager is False, the
+            ' method returns with no message.
+            If Account.Current.IsManager() = False Then
+                MsgBox(StringDecoder.T000128, MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
+            If Account.Manager = True Then
+
+                If dgZmianyBudynki.SelectedRows.Count = 0 Then
+                    MsgBox(StringDecoder.T000127, MsgBoxStyle.Exclamation)
+                    Exit Sub
+                End If
+                Cursor = Cursors.WaitCursor
+                UseWaitCursor = True
+                For Each row As DataGridViewRow In dgZmianyBudynki.SelectedRows
+                    If CInt(row.Cells(0).Value) = 1 Then
+                        MsgBox(StringDecoder.T000111, MsgBoxStyle.Exclamation)
+                    End If
+                Next
+                For Each row As DataGridViewRow In dgZmianyBudynki.SelectedRows
+                    Dim IDZmian As Integer = row.Cells(0).Value
+
+                    ' A selected row with ID 1 is only warned about in the loop above and then
+                    ' skipped here. Every other selected row is still written, so one Click can
+                    ' produce a partial apply.
+                    If IDZmian <> 1 Then
+                        For Each rowmm As DataGridViewRow In dgModuly.Rows
+                            Dim ID As Integer = rowmm.Cells(0).Value
+                            ' VB turns the checkbox's Boolean into an Integer here, so a ticked
+                            ' cell is stored as -1 and an unticked or empty cell as 0. For
+                            ' example, MN ticked and MT unticked passes (-1, 0) to Zapisz.
+                            Dim NazwaZmianMN As Integer = rowmm.Cells(3).Value
+                            Dim NazwaZmianMT As Integer = rowmm.Cells(4).Value
+                            ' Each selected target row gets one Zapisz per grid row whose ID is in
+                            ' ExtraIds. For example, 3 target rows and 2 listed IDs make 6 calls.
+                            ' IDs in the list with no matching grid row are never written.
+                            If ExtraIds.Contains(ID) Then
+
+                                ZmianyModulow.Zapisz(IDZmian, ID, NazwaZmianMN, NazwaZmianMT)
+
+                            End If
+
+                        Next
+
+                    End If
+
+
+                Next
+
+                UseWaitCursor = False
+                Cursor = Cursors.Default
+                ' Only the button is disabled. ExtraIds keeps its IDs for the next apply.
+                btnUsunModul.Enabled = False
+            End If
+
+        End Sub
+
+        Private Sub btnDokonajZmianNazwyOddzialu(sender As Object, e As EventArgs)
+            If Account.Current.IsManager() = False Then
+                MsgBox(StringDecoder.T000128, MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
+            If Account.Manager = True Then
+                If dgZmianyNazwyOddzialu.SelectedRows.Count = 0 Then
+                    MsgBox(StringDecoder.T000127, MsgBoxStyle.Exclamation)
+                    Exit Sub
+                End If
+                Cursor = Cursors.WaitCursor
+                UseWaitCursor = True
+                For Each row As DataGridViewRow In dgZmianyNazwyOddzialu.SelectedRows
+                    If CInt(row.Cells(0).Value) = 1 Then
+                        MsgBox(StringDecoder.T000111, MsgBoxStyle.Exclamation)
+                    End If
+                Next
+                For Each row As DataGridViewRow In dgZmianyNazwyOddzialu.SelectedRows
+                    Dim IDZmian As Integer = row.Cells(0).Value
+
+                    If IDZmian <> 1 Then
+                        For Each rowZ As DataGridViewRow In dgNazwyOddzialy.Rows
+                            Dim ID As Integer = rowZ.Cells(0).Value
+                            Dim NazwaZmianMN As Integer = rowZ.Cells(3).Value
+                            Dim NazwaZmianMT As Integer = rowZ.Cells(4).Value
+                            If FirstGridLoadedIds.Contains(ID) Then
+
+                                ZmianyNazwOddzialow.Zapisz(IDZmian, ID, NazwaZmianMN, NazwaZmianMT)
+
+                            End If
+
+                        Next
+
+                    End If
+
+                Next
+
+                UseWaitCursor = False
+                Cursor = Cursors.Default
+                btnUsunZmiane.Enabled = False
+            End If
+
+        End Sub
+
+        Private Sub btnDokonajZmianModulu(sender As Object, e As EventArgs)
+            If Account.Current.IsManager() = False Then
+                MsgBox(StringDecoder.T000128, MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
+            If Account.Manager = True Then
+                If dgZmianyModulu.SelectedRows.Count = 0 Then
+                    MsgBox(StringDecoder.T000127, MsgBoxStyle.Exclamation)
+                    Exit Sub
+                End If
+                Cursor = Cursors.WaitCursor
+                UseWaitCursor = True
+                For Each row As DataGridViewRow In dgZmianyModulu.SelectedRows
+                    If CInt(row.Cells(0).Value) = 1 Then
+                        MsgBox(StringDecoder.T000111, MsgBoxStyle.Exclamation)
+                    End If
+                Next
+                For Each row As DataGridViewRow In dgZmianyModulu.SelectedRows
+                    Dim IDZmian As Integer = row.Cells(0).Value
+
+                    If IDZmian <> 1 Then
+                        For Each ModS As DataGridViewRow In dgGrupy.Rows
+                            Dim ID As Integer = ModS.Cells(1).Value
+                            ' Here column 0 is the checkbox and column 1 the ID, the reverse of
+                            ' dgNazwyOddzialy and dgModuly. ModNazwa is therefore -1 or 0.
+                            Dim ModNazwa As Integer = ModS.Cells(0).Value
+                            If GroupIds.Contains(ID) Then
+                                ZmianyGrup.Zapisz(IDZmian, ID, ModNazwa)
+
+                            End If
+
+                        Next
+
+                    End If
+
+
+                Next
+
+                UseWaitCursor = False
+                Cursor = Cursors.Default
+                btnUsunGrupy.Enabled = False
+            End If
+
+        End Sub
+
+        Private Sub btnDokonajZmianStanowiska(sender As Object, e As EventArgs)
+            If Account.Current.IsManager() = False Then
+                MsgBox(StringDecoder.T000128, MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
+            If Account.Manager = True Then
+                If dgStanowiska.SelectedRows.Count = 0 Then
+                    MsgBox(StringDecoder.T000127, MsgBoxStyle.Exclamation)
+                    Exit Sub
+                End If
+                Cursor = Cursors.WaitCursor
+                UseWaitCursor = True
+                For Each row As DataGridViewRow In dgStanowiska.SelectedRows
+                    If CInt(row.Cells(0).Value) = 1 Then
+                        MsgBox(StringDecoder.T000111, MsgBoxStyle.Exclamation)
+                    End If
+                Next
+                For Each row As DataGridViewRow In dgStanowiska.SelectedRows
+                    Dim IDZmian As Integer = row.Cells(0).Value
+
+                    If IDZmian <> 1 Then
+                        For Each StS As DataGridViewRow In dgModele.Rows
+                            Dim ID As Integer = StS.Cells(1).Value
+                            Dim NazwaS As Integer = StS.Cells(0).Value
+                            If ModelIds.Contains(ID) Then
+
+                                ZmianyModeli.Zapisz(IDZmian, ID, NazwaS)
+
+                            End If
+
+                        Next
+
+                    End If
+
+
+                Next
+
+                UseWaitCursor = False
+                Cursor = Cursors.Default
+                btnUsunStanowisko.Enabled = False
+            End If
+
+        End Sub
+
+
+        Private Sub btnDokonajZmianGrupyObjektow(sender As Object, e As EventArgs)
+            If Account.Current.IsManager() = False Then
+                MsgBox(StringDecoder.T000128, MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
+            If Account.Manager = True Then
+                If dgGrupyObjektow.SelectedRows.Count = 0 Then
+                    MsgBox(StringDecoder.T000127, MsgBoxStyle.Exclamation)
+                    Exit Sub
+                End If
+                Cursor = Cursors.WaitCursor
+                UseWaitCursor = True
+                For Each row As DataGridViewRow In dgGrupyObjektow.SelectedRows
+                    If CInt(row.Cells(0).Value) = 1 Then
+                        MsgBox(StringDecoder.T000111, MsgBoxStyle.Exclamation)
+                    End If
+                Next
+                For Each row As DataGridViewRow In dgGrupyObjektow.SelectedRows
+                    Dim IDZmian As Integer = row.Cells(0).Value
+
+                    If IDZmian <> 1 Then
+                        For Each GOS As DataGridViewRow In dgBudynki.Rows
+                            Dim ID As Integer = GOS.Cells(1).Value
+                            Dim NazwaGOS As Integer = GOS.Cells(0).Value
+                            If ServiceIds.Contains(ID) Then
+
+                                ZmianyBudynkow.Zapisz(IDZmian, ID, NazwaGOS)
+
+                            End If
+
+                        Next
+
+                    End If
+
+
+                Next
+
+                UseWaitCursor = False
+                Cursor = Cursors.Default
+                btnUsunBudynek.Enabled = False
+            End If
+
+        End Sub
+
+        Private Sub btnUsunBudynek_Click(sender As Object, e As EventArgs)
+            dgBudynki.ClearSelection()
+            ' Clearing CurrentCell as well as the selection ends any pending cell edit before the
+            ' called handler runs.
+            dgBudynki.CurrentCell = Nothing
+            ' The handler receives Nothing for both sender and e.
+            btnUsunBudynekZmiany(Nothing, Nothing)
+        End Sub
+
+        Private Sub btnUsunZmiane_Click(sender As Object, e As EventArgs)
+            dgNazwyOddzialy.ClearSelection()
+            dgNazwyOddzialy.CurrentCell = Nothing
+            btnUsunZmianaNazwyOddzialu(sender, e)
+        End Sub
+
+        Private Sub btnUsunModul_Click(sender As Object, e As EventArgs)
+            dgModuly.ClearSelection()
+            dgModuly.CurrentCell = Nothing
+            btnUsunModulyZmiany(sender, e)
+        End Sub
+
+        Private Sub btnUsunStanowisko_Click(sender As Object, e As EventArgs)
+            dgModele.ClearSelection()
+            dgModele.CurrentCell = Nothing
+            btnUsunStanowiskoZmiany(sender, e)
+        End Sub
+
+        Private Sub btnUsunGrupy_Click(sender As Object, e As EventArgs)
+            dgGrupy.ClearSelection()
+            dgGrupy.CurrentCell = Nothing
+            btnUsunGrupyZmiany(sender, e)
+        End Sub
+
+        Private Sub btnUsunOpiekunow_Click(sender As Object, e As EventArgs)
+            dgOpiekuni.ClearSelection()
+            dgOpiekuni.CurrentCell = Nothing
+            btnUsunOpiekunZmiany(Nothing, Nothing)
+        End Sub
+
+        Private Sub btnUsunZmianyModulu(sender As Object, e As EventArgs)
+            Dim table As DataTable = CType(Dane.PobierzStatusy(), DataTable)
+            For Each row As DataRow In table.Rows
+                ' Only the first row with a matching key is marked Deleted, and then the loop
+                ' stops, so duplicates past the first stay. The table comes fresh from
+                ' PobierzStatusy, and this method makes no call to persist the deletion.
+                If CInt(row(StringDecoder.T000194)) = CInt(dglStatus.SelectedItem(StringDecoder.T000194)) Then
+                    row.Delete()
+                    Exit For
+                End If
+            Next
+            ' This is set before DataSource so the grid keeps its designer columns instead of
+            ' generating one per table column. Deleted rows are hidden by the bound view.
+            dgListaModulow.AutoGenerateColumns = False
+            dgListaModulow.DataSource = New BindingSource(table, Nothing)
+        End Sub
+
+        Private Sub btnLogujZmiany(sender As Object, e As EventArgs)
+            If Account.Current.IsManager() = False Then
+                MsgBox(StringDecoder.T000128, MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
+            If Account.Manager = True Then
+                Dim checks As New List(Of String)
+                Dim ciahcs As New List(Of Integer)
+                ' The status is read before any validation, so a status must be selected even when
+                ' the run will later stop at an empty-list check.
+                Dim State As Integer = dglStatus.SelectedItem(StringDecoder.T000194)
+
+                For Each mm As DataGridViewRow In dgCustomChanges.Rows
+                    Dim cell = TryCast(mm.Cells(0), DataGridViewCheckBoxCell)
+                    ' An unset checkbox cell holds Nothing, so the IsNot test must come first.
+                    ' With AndAlso, the comparison is skipped for such rows.
+                    If cell.Value IsNot Nothing AndAlso cell.Value = True Then
+                        checks.Add(mm.Cells(1).Value.ToString)
+                    End If
+
+                Next
+
+                For Each mm As DataGridViewRow In dgListaModulow.Rows
+                    Dim cell = TryCast(mm.Cells(0), DataGridViewCheckBoxCell)
+                    If cell.Value IsNot Nothing AndAlso cell.Value = True Then
+                        ciahcs.Add(mm.Cells(1).Value)
+                    End If
+
+                Next
+
+                If checks.Count = 0 Then
+                    MsgBox(StringDecoder.T000090, MsgBoxStyle.Exclamation)
+                    Exit Sub
+                End If
+                If ciahcs.Count = 0 Then
+                    MsgBox(StringDecoder.T000093, MsgBoxStyle.Exclamation)
+                    Exit Sub
+                End If
+                ' Unlike the apply methods, which skip ID 1 and continue, this aborts the whole
+                ' run before any step executes.
+                If ciahcs.Contains(1) Then
+                    MsgBox(StringDecoder.T000103, MsgBoxStyle.Exclamation)
+                    Exit Sub
+                End If
+                Cursor = Cursors.WaitCursor
+                UseWaitCursor = True
+                ' Assigning Text discards the previous run's log. The later lines are appended.
+                ' Times use the current culture's short time pattern.
+                txtLogiZmian.Text = DateTime.Now.ToShortTimeString & StringDecoder.T000106
+                ' Steps always run in the fixed order Krok1 to Krok7, whatever order the rows are
+                ' ticked in. Each step gets the same State and ID list. A step that returns False
+                ' is logged, and the later steps still run.
+                If checks.Contains(StringDecoder.T000191) Then
+
+                    txtLogiZmian.AppendText(StringDecoder.T000107 & DateTime.Now.ToShortTimeString & StringDecoder.T000195)
+                    If ZmianyStatusu.Krok1(State, ciahcs) Then
+                        txtLogiZmian.AppendText(StringDecoder.T000144)
+                    Else
+                        txtLogiZmian.AppendText(StringDecoder.T000102)
+                    End If
+                End If
+
+                If checks.Contains(StringDecoder.T000192) Then
+                    txtLogiZmian.AppendText(StringDecoder.T000107 & DateTime.Now.ToShortTimeString & StringDecoder.T000196)
+                    If ZmianyStatusu.Krok2(State, ciahcs) Then
+                        txtLogiZmian.AppendText(StringDecoder.T000144)
+                    Else
+                        txtLogiZmian.AppendText(StringDecoder.T000102)
+                    End If
+                End If
+                If checks.Contains(StringDecoder.T000193) Then
+                    txtLogiZmian.AppendText(StringDecoder.T000107 & DateTime.Now.ToShortTimeString & StringDecoder.T000197)
+                    If ZmianyStatusu.Krok3(State, ciahcs) Then
+                        txtLogiZmian.AppendText(StringDecoder.T000144)
+                    Else
+                        txtLogiZmian.AppendText(StringDecoder.T000102)
+                    End If
+                End If
+
+                If checks.Contains(StringDecoder.T000201) Then
+                    txtLogiZmian.AppendText(StringDecoder.T000107 & DateTime.Now.ToShortTimeString & StringDecoder.T000198)
+                    If ZmianyStatusu.Krok4(State, ciahcs) Then
+                        txtLogiZmian.AppendText(StringDecoder.T000144)
+                    Else
+                        txtLogiZmian.AppendText(StringDecoder.T000102)
+                    End If
+                End If
+                If checks.Contains(StringDecoder.T000202) Then
+                    txtLogiZmian.AppendText(StringDecoder.T000107 & DateTime.Now.ToShortTimeString & StringDecoder.T000199)
+                    If ZmianyStatusu.Krok5(State, ciahcs) Then
+                        txtLogiZmian.AppendText(StringDecoder.T000144)
+                    Else
+                        txtLogiZmian.AppendText(StringDecoder.T000102)
+                    End If
+                End If
+
+                If checks.Contains(StringDecoder.T000203) Then
+                    txtLogiZmian.AppendText(StringDecoder.T000107 & DateTime.Now.ToShortTimeString & StringDecoder.T000200)
+                    If ZmianyStatusu.Krok6(State, ciahcs) Then
+                        txtLogiZmian.AppendText(StringDecoder.T000144)
+                    Else
+                        txtLogiZmian.AppendText(StringDecoder.T000102)
+                    End If
+                End If
+
+                If checks.Contains(StringDecoder.T000204) Then
+                    txtLogiZmian.AppendText(StringDecoder.T000107 & DateTime.Now.ToShortTimeString & StringDecoder.T000205)
+                    If ZmianyStatusu.Krok7(State, ciahcs) Then
+                        txtLogiZmian.AppendText(StringDecoder.T000144)
+                    Else
+                        txtLogiZmian.AppendText(StringDecoder.T000102)
+                    End If
+                End If
+
+
+                ' This closing line is written even when every step failed or none of the ticked
+                ' steps matched.
+                txtLogiZmian.AppendText(StringDecoder.T000112 & DateTime.Now.ToShortTimeString & StringDecoder.T000110)
+
+
+                UseWaitCursor = False
+                Cursor = Cursors.Default
+            End If
+
+        End Sub
+
+
+
+    #End Region
+
+    End Class
+End Namespace

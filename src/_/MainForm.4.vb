@@ -1,0 +1,213 @@
+Namespace 덫
+Partial Public Class MainForm
+    Inherits Form
+
+    Private Sub FirstListGrid_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        If e.KeyCode = Keys.Space Then
+            For Each row As DataGridViewRow In FirstListGrid.SelectedRows
+                ' An empty cell converts to False, so the first press checks it. Each selected row
+                ' flips on its own, so a mixed selection stays mixed.
+                If row.Cells(0).Value Then row.Cells(0).Value = False Else row.Cells(0).Value = True
+            Next
+        End If
+    End Sub
+
+    Private Sub SecondListGrid_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+        If e.KeyCode = Keys.Space Then
+            For Each row As DataGridViewRow In SecondListGrid.SelectedRows
+                ' Same toggle as the first grid. An empty cell converts to False and becomes
+                ' checked.
+                If row.Cells(0).Value Then row.Cells(0).Value = False Else row.Cells(0).Value = True
+            Next
+        End If
+    End Sub
+
+    Private Sub SaveConnectionButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        If ServerComboBox.Text.Length = 0 Or DatabaseComboBox.Text.Length = 0 Or ConnectionTextBox.Text.Length = 0 Then
+            MsgBox(App.StringDecoder.MissingConnectionData())
+        Else
+            AppState.Connection.ConnectionString = ConnectionTextBox.Text
+            If AppState.Connection.Test() Then
+                AppState.Connection.SaveSettings()
+                AppState.Connection.ApplySettings()
+                MsgBox(App.StringDecoder.ConnectionSaved(), MsgBoxStyle.Information)
+                ' The settings are saved only after a successful test. Application.Exit returns
+                ' after closing the forms, so a fresh instance is started next and reads the new
+                ' settings on startup.
+                Application.Exit()
+                Process.Start(Application.ExecutablePath)
+            Else
+                MsgBox(App.StringDecoder.ConnectionFailed(), MsgBoxStyle.Critical)
+            End If
+        End If
+    End Sub
+
+    Private Sub ResetButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' With YesNo buttons the only other answer is Yes, so this branch runs only on Yes.
+        If MessageBox.Show(App.StringDecoder.ResetQuestion(), App.StringDecoder.ResetTitle(), MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.No Then
+            If AppState.Connection.ResetSettings() Then
+                MsgBox(App.StringDecoder.ResetDone(), MsgBoxStyle.Information)
+                ' The same exit-then-restart order as after saving a connection.
+                Application.Exit()
+                Process.Start(Application.ExecutablePath)
+            Else
+                MsgBox(App.StringDecoder.ResetFailed(), MsgBoxStyle.Exclamation)
+            End If
+        End If
+    End Sub
+
+    Private Sub HelpLink_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Process.Start(App.StringDecoder.HelpUrl())
+    End Sub
+
+    Private Sub WebsiteLink_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Process.Start(App.StringDecoder.WebsiteUrl())
+    End Sub
+
+    Private Sub Worker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+        ' This runs on the worker thread. It reaches no controls and passes its outcome back
+        ' through e.Result.
+        AppState.Connection.RunCheck()
+        e.Result = AppState.Connection.CheckResult
+    End Sub
+
+    Private Sub StartButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        StartButton.Enabled = False
+        Worker.RunWorkerAsync()
+    End Sub
+
+    Private Sub Worker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        ' The completed event is raised on the thread that started the worker, so showing a form
+        ' here is allowed.
+        If e.Result = True Then
+            Dim form As New ReportForm
+            form.ShowDialog()
+        End If
+    End Sub
+
+    Private Sub SelectAllUsersLink_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Dim link As LinkLabel = SelectAllUsersLink
+        Dim grid As DataGridView = UsersGrid
+        ' The link's own text records whether the next click selects or deselects.
+        If link.Text = App.StringDecoder.SelectAllText() Then
+            For i As Integer = 0 To grid.Rows.Count - 1
+                grid.Rows(i).Selected = True
+            Next
+            link.Text = App.StringDecoder.DeselectAllText()
+        Else
+            For i As Integer = 0 To grid.Rows.Count - 1
+                grid.Rows(i).Selected = False
+            Next
+            link.Text = App.StringDecoder.SelectAllText()
+        End If
+    End Sub
+
+    Private Sub UsersGrid_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        If AppState.IsAdmin Then
+            LoadRights(True)
+            ' RightsGrid is enabled only once at least one user row is selected.
+            If UsersGrid.SelectedRows.Count > 0 Then RightsGrid.Enabled = True
+        End If
+    End Sub
+
+    Private Sub SaveRightsButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        If AppState.Connection.IsAvailable() = False Then
+            MsgBox(App.StringDecoder.DatabaseUnavailable(), MsgBoxStyle.Exclamation)
+        Else
+            If AppState.IsAdmin Then
+                If UsersGrid.SelectedRows.Count = 0 Then
+                    MsgBox(App.StringDecoder.NoUserSelected(), MsgBoxStyle.Exclamation)
+                    Exit Sub
+                End If
+                ' The wait cursor stays on for the whole loop, because every save runs on the UI
+                ' thread.
+                Me.Cursor = Cursors.WaitCursor
+                Me.UseWaitCursor = True
+                ' Every selected user receives the same set of rights, read from the current state
+                ' of RightsGrid.
+                For Each userRow As DataGridViewRow In UsersGrid.SelectedRows
+                    Dim userId As Integer = userRow.Cells(0).Value
+                    ' The user with id 1 is always skipped and never gets rights written.
+                    If userId <> 1 Then
+                        ' The single-argument save runs once per user, before that user's
+                        ' per-right saves.
+                        PermissionStore.Save(userId)
+                        For Each rightRow As DataGridViewRow In RightsGrid.Rows
+                            ' The RightsGrid columns are 0 = right id, 1 = granted flag, 2 = item
+                            ' id.
+                            Dim itemId As Integer = rightRow.Cells(2).Value
+                            Dim rightId As Integer = rightRow.Cells(0).Value
+                            Dim granted As Integer = rightRow.Cells(1).Value
+                            ' Any nonzero flag counts as granted. For example, 1 or -1 both save
+                            ' as True.
+                            PermissionStore.Save(userId, itemId, rightId, granted <> 0)
+                        Next
+                    End If
+                Next
+                Me.UseWaitCursor = False
+                Me.Cursor = Cursors.Default
+                SaveRightsButton.Enabled = False
+            End If
+        End If
+    End Sub
+
+    Private Sub UsersGrid_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    End Sub
+
+    Private Sub RightsGrid_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    End Sub
+
+    Private Sub BackupButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim form As New BackupForm
+        form.ShowDialog()
+        ' The list is reloaded after the dialog closes, so a backup made there shows up.
+        LoadBackups(False)
+    End Sub
+
+    Private Sub BackupsTab_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+        LoadBackups(False)
+    End Sub
+
+    Private Sub RefreshBackupsButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        LoadBackups(False)
+    End Sub
+
+    Private Sub GroupsTab_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+        LoadGroups(False)
+    End Sub
+
+    Private Sub LogTab_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+        LoadLog(False)
+    End Sub
+
+    Private Sub UsersGrid_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs)
+        ' Binding selects the first row by default. Clearing it leaves no user selected until one
+        ' is clicked.
+        UsersGrid.Rows(0).Selected = False
+    End Sub
+
+    Private Sub ServerComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        _loginSucceeded = True
+    End Sub
+
+    Private Sub DatabaseComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        _loginSucceeded = True
+    End Sub
+
+    Private Sub ConnectionTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+        _loginSucceeded = True
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso _components IsNot Nothing Then
+                _components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+End Class
+End Namespace
