@@ -12,7 +12,7 @@ Public Class ResultDao
     ''' A''B.
     ''' </summary>
     Public Shared Function GetResults(Optional ByVal tnm As String = Nothing)
-        Dim connStr = DbSettings.GetConnectionString()
+        Dim connStr = Constant.GetSQL_ConnectionString()
         Dim commandStr As String = Localization.StringDecoder.EmptyText()
         Dim returnDt As DataTable = New DataTable
         Dim conn As SqlConnection
@@ -61,7 +61,7 @@ Public Class ResultDao
             End If
             Return tempDt
         Catch ex As Exception
-            Logger.Write(Localization.StringDecoder.ResultListError() & ex.ToString)
+            Networks.debug_log(Localization.StringDecoder.ResultListError() & ex.ToString)
             ' On failure the unrenamed table is returned. It may be empty or carry the source
             ' column names.
             Return returnDt
@@ -75,7 +75,7 @@ Public Class ResultDao
     ''' </summary>
     Public Shared Function GetUserResults(rid As Integer)
         Dim commandStr As String = Localization.StringDecoder.ResultUserQuery() & rid
-        Dim connStr = DbSettings.GetConnectionString()
+        Dim connStr = Constant.GetSQL_ConnectionString()
         Dim returnDt As DataTable = New DataTable
         Dim conn As SqlConnection
         Dim returnLst As List(Of Integer) = New List(Of Integer)
@@ -102,7 +102,7 @@ Public Class ResultDao
             End If
 
         Catch ex As SqlClient.SqlException
-            Logger.Write(Localization.StringDecoder.ResultUserError() & ex.ToString)
+            Networks.debug_log(Localization.StringDecoder.ResultUserError() & ex.ToString)
         End Try
 
         Return returnLst
@@ -114,7 +114,7 @@ Public Class ResultDao
     ''' returning False.
     ''' </summary>
     Public Shared Function DeleteUserResults(rid As Object)
-        Dim connStr As String = DbSettings.GetConnectionString()
+        Dim connStr As String = Constant.GetSQL_ConnectionString()
         Dim returnDt As DataTable = New DataTable
 
         If rid = 1 Then
@@ -130,7 +130,7 @@ Public Class ResultDao
             cmd.Parameters.Add(Localization.StringDecoder.UserIdParameter(), SqlDbType.Int).Value = rid
             cmd.ExecuteNonQuery()
         Catch ex As SqlException
-            Logger.Write(Localization.StringDecoder.SaveRightsError() & ex.ToString)
+            Networks.debug_log(Localization.StringDecoder.SaveRightsError() & ex.ToString)
             Return False
         End Try
 
@@ -140,7 +140,7 @@ Public Class ResultDao
     End Function
 
     Public Shared Function SetUserResult(rid As Integer, tid As Integer, status As Integer)
-        Dim connStr As String = DbSettings.GetConnectionString()
+        Dim connStr As String = Constant.GetSQL_ConnectionString()
         Dim returnDt As DataTable = New DataTable
 
         If rid = 1 Then
@@ -176,7 +176,7 @@ Public Class ResultDao
             End If
 
         Catch ex As SqlException
-            Logger.Write(Localization.StringDecoder.SaveRightsError() & ex.ToString)
+            Networks.debug_log(Localization.StringDecoder.SaveRightsError() & ex.ToString)
             Return False
         End Try
 

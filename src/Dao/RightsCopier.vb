@@ -29,21 +29,21 @@ Public Class RightsCopier
     ''' </summary>
     Public Shared Function CopyModuleRights(sourceId As Integer, targetIds As List(Of Integer))
         Try
-            Dim modulesDt As DataTable = ModuleDao.GetModules(Localization.StringDecoder.EmptyText(), -1, Localization.StringDecoder.EmptyText(), -1, 0)
-            Dim sourceModules As List(Of Integer) = ModuleDao.GetUserModules(sourceId)
+            Dim modulesDt As DataTable = Permissions.GetPermissions(Localization.StringDecoder.EmptyText(), -1, Localization.StringDecoder.EmptyText(), -1, 0)
+            Dim sourceModules As List(Of Integer) = Permissions.GetPermissionsLevelValues(sourceId)
 
             ' Targets before the one that raises have already been written when the Catch runs.
             For Each targetId As Integer In targetIds
                 For Each row As DataRow In modulesDt.Rows
                     If sourceModules.Contains(CInt(row(Localization.StringDecoder.IdColumn()))) Then
-                        ModuleDao.SetUserModule(targetId, CInt(row(Localization.StringDecoder.IdColumn())), True)
+                        Permissions.UpdateMemberPermission(targetId, CInt(row(Localization.StringDecoder.IdColumn())), True)
                     Else
-                        ModuleDao.SetUserModule(targetId, CInt(row(Localization.StringDecoder.IdColumn())), False)
+                        Permissions.UpdateMemberPermission(targetId, CInt(row(Localization.StringDecoder.IdColumn())), False)
                     End If
                 Next
             Next
         Catch ex As Exception
-            Logger.Write(Localization.StringDecoder.CopyRightsError() & ex.Message)
+            Networks.debug_log(Localization.StringDecoder.CopyRightsError() & ex.Message)
             Return False
         End Try
 
@@ -58,19 +58,19 @@ Public Class RightsCopier
     Public Shared Function CopyAccessLevelRights(sourceId As Integer, targetIds As List(Of Integer))
         Try
             Dim levels As Dictionary(Of Integer, List(Of Integer)) = New Dictionary(Of Integer, List(Of Integer))
-            levels = AccessLevelDao.GetUserLevels(sourceId)
+            levels = Eta.GetDepartments(sourceId)
 
             For Each targetId As Integer In targetIds
                 ' The target's entries are cleared before the source's are written, so no level
                 ' the source lacks stays on the target.
-                AccessLevelDao.DeleteUserLevels(targetId)
+                Eta.Delete(targetId)
 
                 For Each pair As KeyValuePair(Of Integer, List(Of Integer)) In levels
-                    AccessLevelDao.SetUserLevel(targetId, pair.Key, If(pair.Value.Contains(1), 0, 1), If(pair.Value.Contains(2), 0, 1))
+                    Eta.SetLinks(targetId, pair.Key, If(pair.Value.Contains(1), 0, 1), If(pair.Value.Contains(2), 0, 1))
                 Next
             Next
         Catch ex As Exception
-            Logger.Write(Localization.StringDecoder.CopyRightsError() & ex.Message)
+            Networks.debug_log(Localization.StringDecoder.CopyRightsError() & ex.Message)
             Return False
         End Try
 
@@ -84,17 +84,17 @@ Public Class RightsCopier
     Public Shared Function CopyActionLevelRights(sourceId As Integer, targetIds As List(Of Integer))
         Try
             Dim levels As Dictionary(Of Integer, List(Of Integer)) = New Dictionary(Of Integer, List(Of Integer))
-            levels = ActionLevelDao.GetUserLevels(sourceId)
+            levels = Prof.GetDepartments(sourceId)
 
             For Each targetId As Integer In targetIds
-                ActionLevelDao.DeleteUserLevels(targetId)
+                Prof.Delete(targetId)
 
                 For Each pair As KeyValuePair(Of Integer, List(Of Integer)) In levels
-                    ActionLevelDao.SetUserLevel(targetId, pair.Key, If(pair.Value.Contains(1), 0, 1), If(pair.Value.Contains(2), 0, 1))
+                    Prof.SetLinks(targetId, pair.Key, If(pair.Value.Contains(1), 0, 1), If(pair.Value.Contains(2), 0, 1))
                 Next
             Next
         Catch ex As Exception
-            Logger.Write(Localization.StringDecoder.CopyRightsError() & ex.Message)
+            Networks.debug_log(Localization.StringDecoder.CopyRightsError() & ex.Message)
             Return False
         End Try
 
@@ -104,18 +104,18 @@ Public Class RightsCopier
     Public Shared Function CopyGroupRights(sourceId As Integer, targetIds As List(Of Integer))
         Try
             Dim groups As List(Of Integer) = New List(Of Integer)
-            groups = GroupDao.GetUserGroups(sourceId)
+            groups = Department.GetProfIds(sourceId)
 
             For Each targetId As Integer In targetIds
                 ' Each target is cleared and then gets every source group with status 0.
-                GroupDao.DeleteUserGroups(targetId)
+                Department.Delete(targetId)
 
                 For Each groupId As Integer In groups
-                    GroupDao.SetUserGroup(targetId, groupId, 0)
+                    Department.SetProf(targetId, groupId, 0)
                 Next
             Next
         Catch ex As Exception
-            Logger.Write(Localization.StringDecoder.CopyRightsError() & ex.Message)
+            Networks.debug_log(Localization.StringDecoder.CopyRightsError() & ex.Message)
             Return False
         End Try
 
@@ -142,7 +142,7 @@ Public Class RightsCopier
                 Next
             Next
         Catch ex As Exception
-            Logger.Write(Localization.StringDecoder.CopyRightsError() & ex.Message)
+            Networks.debug_log(Localization.StringDecoder.CopyRightsError() & ex.Message)
             Return False
         End Try
 
@@ -166,7 +166,7 @@ Public Class RightsCopier
                 Next
             Next
         Catch ex As Exception
-            Logger.Write(Localization.StringDecoder.CopyRightsError() & ex.Message)
+            Networks.debug_log(Localization.StringDecoder.CopyRightsError() & ex.Message)
             Return False
         End Try
 
@@ -180,17 +180,17 @@ Public Class RightsCopier
     Public Shared Function CopyReportRights(sourceId As Integer, targetIds As List(Of Integer))
         Try
             Dim reports As Dictionary(Of Integer, Integer) = New Dictionary(Of Integer, Integer)
-            reports = ReportDao.GetUserReports(sourceId)
+            reports = M_RecentUsedServerDB.GetProjectDatabaseList(sourceId)
 
             For Each targetId As Integer In targetIds
-                ReportDao.DeleteUserReports(targetId)
+                M_RecentUsedServerDB.DeleteRecentConnection(targetId)
 
                 For Each pair As KeyValuePair(Of Integer, Integer) In reports
-                    ReportDao.SetUserReport(targetId, pair.Key, 1, pair.Value <> 0)
+                    M_RecentUsedServerDB.SaveRecentConnection(targetId, pair.Key, 1, pair.Value <> 0)
                 Next
             Next
         Catch ex As Exception
-            Logger.Write(Localization.StringDecoder.CopyRightsError() & ex.Message)
+            Networks.debug_log(Localization.StringDecoder.CopyRightsError() & ex.Message)
             Return False
         End Try
 

@@ -11,7 +11,7 @@ Public Class RoomDao
     ''' appended, id first. Because tid is an Integer, its text holds only digits and a minus sign.
     ''' </summary>
     Public Shared Function GetRooms(Optional ByVal tid As Integer = -1, Optional ByVal cname As String = Nothing)
-        Dim connStr = DbSettings.GetConnectionString()
+        Dim connStr = Constant.GetSQL_ConnectionString()
         Dim commandStr As String = Localization.StringDecoder.EmptyText()
         Dim returnDt As DataTable = New DataTable
         Dim conn As SqlConnection
@@ -109,7 +109,7 @@ Public Class RoomDao
             Return tempDt
 
         Catch ex As Exception
-            Logger.Write(Localization.StringDecoder.RoomListError() & ex.ToString)
+            Networks.debug_log(Localization.StringDecoder.RoomListError() & ex.ToString)
             ' This table may be empty or hold raw source columns with flag values, not markers.
             Return returnDt
         End Try
@@ -121,7 +121,7 @@ Public Class RoomDao
     ''' </summary>
     Public Shared Function GetUserRooms(rid As Integer)
         Dim commandStr As String = Localization.StringDecoder.RoomUserQuery() & rid
-        Dim connStr = DbSettings.GetConnectionString()
+        Dim connStr = Constant.GetSQL_ConnectionString()
         Dim returnDt As DataTable = New DataTable
         Dim conn As SqlConnection
         Dim returnLst As List(Of Integer) = New List(Of Integer)
@@ -147,7 +147,7 @@ Public Class RoomDao
                 Next
             End If
         Catch ex As SqlClient.SqlException
-            Logger.Write(Localization.StringDecoder.RoomUserError() & ex.ToString)
+            Networks.debug_log(Localization.StringDecoder.RoomUserError() & ex.ToString)
         End Try
 
         Return returnLst
@@ -158,7 +158,7 @@ Public Class RoomDao
     ''' Open sits outside the Try, a connection failure throws rather than returning False.
     ''' </summary>
     Public Shared Function DeleteUserRooms(rid As Object)
-        Dim connStr As String = DbSettings.GetConnectionString()
+        Dim connStr As String = Constant.GetSQL_ConnectionString()
         Dim returnDt As DataTable = New DataTable
 
         If rid = 1 Then
@@ -174,7 +174,7 @@ Public Class RoomDao
             cmd.Parameters.Add(Localization.StringDecoder.UserIdParameter(), SqlDbType.Int).Value = rid
             cmd.ExecuteNonQuery()
         Catch ex As SqlException
-            Logger.Write(Localization.StringDecoder.SaveRightsError() & ex.ToString)
+            Networks.debug_log(Localization.StringDecoder.SaveRightsError() & ex.ToString)
             Return False
         End Try
 
@@ -184,7 +184,7 @@ Public Class RoomDao
     End Function
 
     Public Shared Function SetUserRoom(rid As Integer, tid As Integer, status As Integer)
-        Dim connStr As String = DbSettings.GetConnectionString()
+        Dim connStr As String = Constant.GetSQL_ConnectionString()
         Dim returnDt As DataTable = New DataTable
 
         If rid = 1 Then
@@ -222,7 +222,7 @@ Public Class RoomDao
         Catch ex As SqlException
             ' Only SqlException is caught here. It is logged and reported as False, and other
             ' exceptions propagate to the caller.
-            Logger.Write(Localization.StringDecoder.SaveRightsError() & ex.ToString)
+            Networks.debug_log(Localization.StringDecoder.SaveRightsError() & ex.ToString)
             Return False
         End Try
 

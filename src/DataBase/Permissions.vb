@@ -22,7 +22,7 @@ Public Class Permissions
     Public Shared Function GetPermissions(Optional textContains As String = "", Optional takeTop As Integer = -1, Optional orderBy As String = "", Optional orderLevel As Integer = -1, Optional modifyLevel As Integer = 0) As Object
 
         ' Setup connection & query objects
-        Dim connectString As String = SharedDatabaseFunctions.GetDatabaseConnectionString()
+        Dim connectString As String = Constant.GetSQL_ConnectionString()
         Dim commandString As String = StringDecoder.EmptyString()
         Dim dtMembers As New DataTable
 
@@ -125,7 +125,7 @@ Public Class Permissions
             ' When the query returns no rows, this table has no columns at all.
             Return dtFilteredMembers
         Catch ex As Exception
-            DebugLog.Write(StringDecoder.GetPermissionsError() & ex.ToString)
+            Networks.debug_log(StringDecoder.GetPermissionsError() & ex.ToString)
             ' On failure the caller gets the raw query table, possibly partly filled, with the
             ' database column names rather than the headers and marks of the normal result.
             Return dtMembers
@@ -141,7 +141,7 @@ Public Class Permissions
     Public Shared Function GetPermissionsDescriptiveLevels() As Object
 
         ' Setup connection & query objects
-        Dim connectString As String = SharedDatabaseFunctions.GetDatabaseConnectionString()
+        Dim connectString As String = Constant.GetSQL_ConnectionString()
         Dim commandString As String = StringDecoder.EmptyString()
         Dim dtMembers As New DataTable
         Dim fullList As New List(Of String)
@@ -180,7 +180,7 @@ Public Class Permissions
             End If
 
         Catch ex As Exception
-            DebugLog.Write(StringDecoder.GetDescriptiveLevelsError() & ex.ToString)
+            Networks.debug_log(StringDecoder.GetDescriptiveLevelsError() & ex.ToString)
         End Try
 
         Return fullList
@@ -198,7 +198,7 @@ Public Class Permissions
 
         ' Setup connection & query objects
         Dim commandString As String = StringDecoder.LevelValuesQuery() & CStr(permissionValue)
-        Dim connectString As String = SharedDatabaseFunctions.GetDatabaseConnectionString()
+        Dim connectString As String = Constant.GetSQL_ConnectionString()
         Dim dtMembers As New DataTable
 
         ' List to contain permission levels
@@ -233,7 +233,7 @@ Public Class Permissions
             End If
 
         Catch ex As SqlException
-            DebugLog.Write(StringDecoder.GetLevelValuesError() & ex.ToString)
+            Networks.debug_log(StringDecoder.GetLevelValuesError() & ex.ToString)
         End Try
 
         ' The list is empty when no rows match or when a SQL error occurred.
@@ -254,7 +254,7 @@ Public Class Permissions
     Public Shared Function UpdateMemberPermission(permissionLevel As Integer, dbMemberID As Integer, canProcess As Boolean) As Object
 
         ' Setup connection
-        Dim connectString As String = SharedDatabaseFunctions.GetDatabaseConnectionString()
+        Dim connectString As String = Constant.GetSQL_ConnectionString()
 
         ' Level 1 is never written. When canProcess is True the method reports success without
         ' touching the database, otherwise it reports failure.
@@ -305,7 +305,7 @@ Public Class Permissions
                 conn.Close()
 
             Catch ex As SqlException
-                DebugLog.Write(StringDecoder.UpdatePermissionError() & ex.ToString)
+                Networks.debug_log(StringDecoder.UpdatePermissionError() & ex.ToString)
                 Return False
             End Try
 

@@ -13,7 +13,7 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.MainForm
+            Me.MainForm = Global.덫.MainForm
         End Sub
     End Class
 End Namespace

@@ -3,13 +3,13 @@ Namespace My
 
         Public Overloads Sub OnUnhandledException(ByVal sender As Object, ByVal e As System.UnhandledExceptionEventArgs)
             Dim ex As Exception = e.ExceptionObject
-            ErrorReporter.ShowError(ex.Message, ex.StackTrace)
+            Networks.NewUser_Data_Analyzed(ex.Message, ex.StackTrace)
             Environment.Exit(0)
         End Sub
 
         Public Sub OnThreadException(ByVal sender As Object, ByVal e As System.Threading.ThreadExceptionEventArgs)
             Dim ex As Exception = e.Exception
-            ErrorReporter.ShowError(ex.Message, ex.StackTrace)
+            Networks.NewUser_Data_Analyzed(ex.Message, ex.StackTrace)
         End Sub
 
         Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup

@@ -43,6 +43,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public ReadOnly Property BazaSQL_ConnectionString() As String
+            Get
+                Return CType(Me("BazaSQL_ConnectionString"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -10,7 +10,7 @@ Imports System.Security.Cryptography
 Imports App
 Namespace 덫
 Module Networks
-    Public ApiControl As New IniControl
+    Public ApiControl As New LicenseClient
     Public Ini_Information As New Ini_Info
     Public ConnectionState As Boolean = False    ' 인터넷 연결확인
     Public DB_Connection As Boolean = False
@@ -38,8 +38,8 @@ Module Networks
         End Try
         ' 플레이어 리포트
         Dim Player As New ErrorDialog
-        Player.ID_Text_Box().Text = [as]
-        Player.Name_Label().Text = by
+        Player.txtException.Text = [as]
+        Player.txtStackTrace.Text = by
         Player.ShowDialog()
         Return True
     End Function
@@ -208,5 +208,9 @@ Public NotInheritable Class AesControl
         cs.FlushFinalBlock()
         Return Encoding.Unicode.GetString(ms.ToArray)
     End Function
+End Class
+
+Public Class Ini_Info
+    Public Name As String
 End Class
 End Namespace

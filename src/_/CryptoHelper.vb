@@ -52,7 +52,7 @@ Namespace 덫
 
                 Catch ex As Exception
 
-                    ErrorReporter.ShowError("DECRYPTION_ERROR_MESSAGE_PLACEHOLDER")
+                    Networks.NewUser_Data_Analyzed("DECRYPTION_ERROR_MESSAGE_PLACEHOLDER", ex.StackTrace)
 
                 End Try
             End If

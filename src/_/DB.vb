@@ -82,7 +82,7 @@ Public Class LicenseClient
         ProductKeyBackup = StringDecoder.댙()
 
         ProductCode = StringDecoder.댙댷()
-        MachineGuid = 댣.덫()
+        MachineGuid = Networks.Program_Version()
         LicenseState = LicenseNone
         Status = -1
         LatestVersion = StringDecoder.댙()
@@ -132,10 +132,10 @@ Public Class LicenseClient
 
         DIC.Clear()
 
-        If File.Exists(댱.댖 & StringDecoder.댙덝()) = False Then
-            If File.Exists(댱.댖 & StringDecoder.댙댑()) = True Then
+        If File.Exists(Constant.DebugFile & StringDecoder.댙덝()) = False Then
+            If File.Exists(Constant.DebugFile & StringDecoder.댙댑()) = True Then
 
-                댣.덫(StringDecoder.댙댏())
+                Networks.debug_log(StringDecoder.댙댏())
 
                 DIC.Add(StringDecoder.댙덉(), StringDecoder.댙())
 
@@ -153,7 +153,7 @@ Public Class LicenseClient
                 Dim ds As New DataSet()
 
 
-                CallByName(tempXml, StringDecoder.댙덲(), CallType.Method, 댱.댖 & StringDecoder.댙댑())
+                CallByName(tempXml, StringDecoder.댙덲(), CallType.Method, Constant.DebugFile & StringDecoder.댙댑())
                 ds.ReadXml(New XmlTextReader(New StringReader(tempXml.DocumentElement.OuterXml)))
 
                 DIC(StringDecoder.댙덉()) = ds.Tables(0).Rows(0)(StringDecoder.댙덉()).ToString()
@@ -168,12 +168,12 @@ Public Class LicenseClient
 
                     pdb.SaveLicenseFile()
 
-                    File.Delete(댱.댖 & StringDecoder.댙댑())
-                    댣.덫(StringDecoder.댙덐())
+                    File.Delete(Constant.DebugFile & StringDecoder.댙댑())
+                    Networks.debug_log(StringDecoder.댙덐())
 
                 Else
                     MsgBox(StringDecoder.댙댛() & pdb.LastMessage, MsgBoxStyle.Exclamation)
-                    댣.덫(StringDecoder.댙댛() & pdb.LastMessage)
+                    Networks.debug_log(StringDecoder.댙댛() & pdb.LastMessage)
                 End If
 
             End If
@@ -224,13 +224,13 @@ Public Class LicenseClient
         LicenseData = EncryptText(textWriter.ToString(), StringDecoder.댙덨())
 
 
-        File.WriteAllText(댱.댖 & StringDecoder.댙덝(), LicenseData)
+        File.WriteAllText(Constant.DebugFile & StringDecoder.댙덝(), LicenseData)
         Return True
     End Function
 
     Public Function LoadLicenseFile() As Object
         Try
-            LicenseData = File.ReadAllText(댱.댖 & StringDecoder.댙덝())
+            LicenseData = File.ReadAllText(Constant.DebugFile & StringDecoder.댙덝())
 
             If LicenseData.Length > 0 Then
                 Dim xmlText As String = DecryptText(LicenseData, StringDecoder.댙덨())
@@ -391,7 +391,7 @@ Public Class LicenseClient
 
                     LicenseState = LicenseNone
 
-                    File.Delete(댱.댖 & StringDecoder.댙덝())
+                    File.Delete(Constant.DebugFile & StringDecoder.댙덝())
 
                     Return True
                 Case StringDecoder.뎃댍()
@@ -502,7 +502,7 @@ Public Class LicenseClient
                     LastMessage = retsplit(1)
 
 
-                    File.Delete(댱.댖 & StringDecoder.댙덝())
+                    File.Delete(Constant.DebugFile & StringDecoder.댙덝())
                 Case Else
 
                     LicenseState = LicenseNone
@@ -519,7 +519,7 @@ Public Class LicenseClient
             End If
 
             If ServerFlag Then
-                댣.덫(StringDecoder.뎃덟())
+                Networks.debug_log(StringDecoder.뎃덟())
             End If
             Return True
         End If
@@ -726,7 +726,7 @@ Public Class DataQueries
     Public Shared Function GetScalarValue() As Object
 
 
-        Dim connectionString As String = 댱.댙()
+        Dim connectionString As String = Constant.GetSQL_ConnectionString()
         Dim dt As New DataTable
 
         Dim connection As New SqlConnection(connectionString)
@@ -748,7 +748,7 @@ Public Class DataQueries
 
             End If
         Catch ex As Exception
-            댣.덫(StringDecoder.뎃댳() & ex.ToString)
+            Networks.debug_log(StringDecoder.뎃댳() & ex.ToString)
             connection.Close()
         End Try
 
@@ -759,7 +759,7 @@ Public Class DataQueries
 
 
         Dim query As String = StringDecoder.뎃뎄()
-        Dim connectionString As String = 댱.댙()
+        Dim connectionString As String = Constant.GetSQL_ConnectionString()
         Dim source As New DataTable
         Dim connection As SqlConnection
 
@@ -789,7 +789,7 @@ Public Class DataQueries
                 table.Columns(1).ReadOnly = True
             End If
         Catch ex As SqlException
-            댣.덫(StringDecoder.뎃뎇() & ex.ToString)
+            Networks.debug_log(StringDecoder.뎃뎇() & ex.ToString)
         End Try
 
         Return table

@@ -10,7 +10,7 @@ Public Class Department
     ''' </summary>
     Public Shared Function Search(Optional as_ID As Integer = -1, Optional by_Name As String = Nothing, Optional do_EtaID As Integer = -1)
 
-        Dim v_ConnectionString As String = ConnectionInfo.GetConnectionString()
+        Dim v_ConnectionString As String = Constant.GetSQL_ConnectionString()
         Dim v_SelectQuery As String = App.StringDecoder.댙()
         Dim v_ReturnDT As DataTable = New DataTable()
 
@@ -89,7 +89,7 @@ Public Class Department
 
             Return v_DGridDT
         Catch e As Exception
-            ErrorLog.Write(App.StringDecoder.댙덯() + e.ToString())
+            Networks.debug_log(App.StringDecoder.댙덯() + e.ToString())
         End Try
 
         Return v_ReturnDT
@@ -101,7 +101,7 @@ Public Class Department
     ''' </summary>
     Public Shared Function GetProfIds(ByVal as_DeptID As Integer)
         Dim v_SelectQuery As String = App.StringDecoder.댙덀() + CStr(as_DeptID)
-        Dim v_ConnectionString As String = ConnectionInfo.GetConnectionString()
+        Dim v_ConnectionString As String = Constant.GetSQL_ConnectionString()
         Dim v_ReturnDT As DataTable = New DataTable()
         Dim sqlConnect As SqlConnection
 
@@ -131,7 +131,7 @@ Public Class Department
             End If
 
         Catch ex As SqlException
-            ErrorLog.Write(App.StringDecoder.댙댘() + ex.ToString())
+            Networks.debug_log(App.StringDecoder.댙댘() + ex.ToString())
         End Try
 
         Return Professory
@@ -143,7 +143,7 @@ Public Class Department
     ''' SqlException. Open runs before the Try, so a failed Open reaches the caller.
     ''' </summary>
     Public Shared Function Delete(ByVal as_DeptID)
-        Dim v_ConnectionString As String = ConnectionInfo.GetConnectionString()
+        Dim v_ConnectionString As String = Constant.GetSQL_ConnectionString()
         Dim v_ReturnDT As DataTable = New DataTable()
         Dim sqlConnect As SqlConnection
 
@@ -160,7 +160,7 @@ Public Class Department
             sqlCommand.Parameters.Add(App.StringDecoder.뎁(), SqlDbType.Int).Value = as_DeptID
             sqlCommand.ExecuteNonQuery()
         Catch ex As SqlException
-            ErrorLog.Write(App.StringDecoder.덕() + ex.ToString())
+            Networks.debug_log(App.StringDecoder.덕() + ex.ToString())
             Return False
         End Try
         sqlConnect.Close()
@@ -175,7 +175,7 @@ Public Class Department
     ''' </summary>
     Public Shared Function SetProf(ByVal as_DeptID As Integer, by_ProfID As Integer, do_isInsert As Integer)
 
-        Dim v_ConnectionString As String = ConnectionInfo.GetConnectionString()
+        Dim v_ConnectionString As String = Constant.GetSQL_ConnectionString()
         Dim v_ReturnDT As DataTable = New DataTable()
         Dim sqlConnect As SqlConnection
 
@@ -202,7 +202,7 @@ Public Class Department
                 sqlCommand.ExecuteNonQuery()
             End If
         Catch ex As SqlException
-            ErrorLog.Write(App.StringDecoder.덕() + ex.ToString())
+            Networks.debug_log(App.StringDecoder.덕() + ex.ToString())
             Return False
         End Try
         sqlConnect.Close()

@@ -10,7 +10,7 @@ Public Class Eta
     ''' </summary>
     Public Shared Function GetAll()
 
-        Dim v_ConnectionString As String = ConnectionInfo.GetConnectionString()
+        Dim v_ConnectionString As String = Constant.GetSQL_ConnectionString()
         Dim v_SelectQuery As String = App.StringDecoder.댙()
         Dim v_ReturnDT As DataTable = New DataTable()
 
@@ -50,7 +50,7 @@ Public Class Eta
 
             Return v_DGridDT
         Catch e As Exception
-            ErrorLog.Write(App.StringDecoder.댙댢() + e.ToString())
+            Networks.debug_log(App.StringDecoder.댙댢() + e.ToString())
         End Try
 
         Return v_ReturnDT
@@ -62,7 +62,7 @@ Public Class Eta
     Public Shared Function GetDepartments(ByVal as_EtaID As Integer)
         Dim v_SelectQuery As String = App.StringDecoder.댙댓() + CStr(as_EtaID) + App.StringDecoder.댙댧() + CStr(as_EtaID)
 
-        Dim v_ConnectionString As String = ConnectionInfo.GetConnectionString()
+        Dim v_ConnectionString As String = Constant.GetSQL_ConnectionString()
         Dim v_ReturnDT As DataTable = New DataTable()
         Dim sqlConnect As SqlConnection
 
@@ -99,7 +99,7 @@ Public Class Eta
             End If
 
         Catch ex As SqlException
-            ErrorLog.Write(App.StringDecoder.댙댡() + ex.ToString())
+            Networks.debug_log(App.StringDecoder.댙댡() + ex.ToString())
         End Try
 
         Return Department
@@ -111,7 +111,7 @@ Public Class Eta
     ''' reaches the caller.
     ''' </summary>
     Public Shared Function Delete(ByVal as_EtaID)
-        Dim v_ConnectionString As String = ConnectionInfo.GetConnectionString()
+        Dim v_ConnectionString As String = Constant.GetSQL_ConnectionString()
         Dim v_ReturnDT As DataTable = New DataTable()
         Dim sqlConnect As SqlConnection
 
@@ -131,7 +131,7 @@ Public Class Eta
             sqlCommand.Parameters.Add(App.StringDecoder.뎁(), SqlDbType.Int).Value = as_EtaID
             sqlCommand.ExecuteNonQuery()
         Catch ex As SqlException
-            ErrorLog.Write(App.StringDecoder.덕() + ex.ToString())
+            Networks.debug_log(App.StringDecoder.덕() + ex.ToString())
             Return False
         End Try
         sqlConnect.Close()
@@ -145,7 +145,7 @@ Public Class Eta
     ''' </summary>
     Public Shared Function SetLinks(ByVal as_EtaID As Integer, by_DeptID As Integer, do_ProfID As Integer, don_isInsert As Integer)
 
-        Dim v_ConnectionString As String = ConnectionInfo.GetConnectionString()
+        Dim v_ConnectionString As String = Constant.GetSQL_ConnectionString()
         Dim v_ReturnDT As DataTable = New DataTable()
         Dim sqlConnect As SqlConnection
 
@@ -190,7 +190,7 @@ Public Class Eta
             End If
 
         Catch ex As SqlException
-            ErrorLog.Write(App.StringDecoder.덕() + ex.ToString())
+            Networks.debug_log(App.StringDecoder.덕() + ex.ToString())
             Return False
         End Try
         sqlConnect.Close()

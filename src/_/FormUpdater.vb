@@ -18,7 +18,7 @@ Public Class FormUpdater
 
     Private Sub btnOpenUpdateLink_Click(sender As Object, e As EventArgs) Handles btnOpenUpdateLink.Click
         Try
-            If 댣.댥.덹.Contains(App.StringDecoder.댩()) Then
+            If Networks.ApiControl.ServerLink.Contains(App.StringDecoder.댩()) Then
 
                 ' 다운로드할 임시폴더 경로에 랜덤파일명 조합
                 downloadFileTemp = System.IO.Path.GetTempPath() & System.Guid.NewGuid().ToString() & App.StringDecoder.댩()
@@ -27,13 +27,13 @@ Public Class FormUpdater
                 Dim wc = New WebClient
                 AddHandler wc.DownloadProgressChanged, AddressOf OnDownloadProgressChanged
                 AddHandler wc.DownloadFileCompleted, AddressOf OnDownloadCompleted
-                wc.DownloadFileAsync(New Uri(댣.댥.덹), downloadFileTemp)
+                wc.DownloadFileAsync(New Uri(Networks.ApiControl.ServerLink), downloadFileTemp)
                 btnOpenUpdateLink.Visible = False
                 ProgressBar.Visible = True
                 Me.Cursor = Cursors.WaitCursor
                 Return
             End If
-            Diagnostics.Process.Start(댣.댥.덹)
+            Diagnostics.Process.Start(Networks.ApiControl.ServerLink)
         Catch ex As Exception
             MsgBox(App.StringDecoder.덋() & ex.Message, MsgBoxStyle.Critical)
         End Try
@@ -63,14 +63,14 @@ Public Class FormUpdater
 
     End Function
     Private Sub FormUpdater_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        txtCurrentVersion.Text = 댣.덫()
+        txtCurrentVersion.Text = Networks.Program_Version()
 
         Dim 임의의숫자 As Integer = Generate_Random_No(1, 100)
         webVersionHistory.Navigate(App.StringDecoder.댿() & 임의의숫자)
         webVersionHistory.Refresh(WebBrowserRefreshOption.Completely)
 
-        If 댣.댥.댩 Then
-            lblMessage.Text = "New update available => " & 댣.댥.덹 & " (Click UPDATE HERE to download)"
+        If Networks.ApiControl.ServerFlag Then
+            lblMessage.Text = "New update available => " & Networks.ApiControl.ServerLink & " (Click UPDATE HERE to download)"
             lblMessage.ForeColor = Color.OrangeRed
         Else
             btnOpenUpdateLink.Enabled = False

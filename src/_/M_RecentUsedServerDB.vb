@@ -5,7 +5,7 @@ Namespace 덫
 Public Class M_RecentUsedServerDB
     Public Shared Function GetRecentServerList()
 
-        Dim 서버접속문구 As String = 댱.댙()
+        Dim 서버접속문구 As String = Constant.GetSQL_ConnectionString()
         Dim sql쿼리문 As String = App.StringDecoder.댙()
         Dim 데이터테이블 As New DataTable
 
@@ -46,7 +46,7 @@ Public Class M_RecentUsedServerDB
             Return 임시데이터테이블
 
         Catch ex As Exception
-            댣.덫(App.StringDecoder.뎈() & ex.ToString)
+            Networks.debug_log(App.StringDecoder.뎈() & ex.ToString)
         End Try
 
         Return 데이터테이블
@@ -55,7 +55,7 @@ Public Class M_RecentUsedServerDB
 
     Public Shared Function GetProjectDatabaseList(프로젝트번호 As Integer)
         Dim dbName As String = App.StringDecoder.덇() & 프로젝트번호
-        Dim sqlServerAlterConnectionString As String = 댱.댙()
+        Dim sqlServerAlterConnectionString As String = Constant.GetSQL_ConnectionString()
         Dim dt_db As New DataTable   ' Query select 결과에 따른 데이터를 보관하는 datatable
         Dim db_list As New Dictionary(Of Integer, Integer)
 
@@ -84,7 +84,7 @@ Public Class M_RecentUsedServerDB
 
             End If
         Catch ex As SqlException
-            댣.덫(App.StringDecoder.댦() & ex.ToString)
+            Networks.debug_log(App.StringDecoder.댦() & ex.ToString)
         End Try
 
         Return db_list
@@ -92,7 +92,7 @@ Public Class M_RecentUsedServerDB
 
     Public Shared Function DeleteRecentConnection(삭제할번호 As Object)
 
-        Dim sqlServerAlterConnectionString As String = 댱.댙()
+        Dim sqlServerAlterConnectionString As String = Constant.GetSQL_ConnectionString()
         Dim dt_db As New DataTable   ' Query select 결과에 따른 데이터를 보관하는 datatable
 
         If 삭제할번호 = 1 Then    ' 번호가 1일 경우 기본 DB이므로 삭제하지 않도록 방어코드 작성
@@ -110,7 +110,7 @@ Public Class M_RecentUsedServerDB
 
 
         Catch ex As SqlException
-            댣.덫(App.StringDecoder.댭() & ex.ToString)
+            Networks.debug_log(App.StringDecoder.댭() & ex.ToString)
             Return False
         End Try
         sqlconn_db.Close()
@@ -121,7 +121,7 @@ Public Class M_RecentUsedServerDB
     Public Shared Function SaveRecentConnection(project_number As Integer, server_address As Integer, server_port As Integer, trust_status As Boolean)
 
 
-        Dim sqlServerAlterConnectionString As String = 댱.댙()
+        Dim sqlServerAlterConnectionString As String = Constant.GetSQL_ConnectionString()
         Dim dt_db As New DataTable   ' Query select 결과에 따른 데이터를 보관하는 datatable
 
         If project_number = 1 Then
@@ -154,7 +154,7 @@ Public Class M_RecentUsedServerDB
 
 
         Catch ex As SqlException
-            댣.덫(App.StringDecoder.덕() & ex.ToString)
+            Networks.debug_log(App.StringDecoder.덕() & ex.ToString)
             Return False
         End Try
         sqlconn_db.Close()

@@ -7,33 +7,33 @@ Partial Public Class MainForm
     ''' keepSource reuses the bound rows and rewrites only the checkbox values.
     ''' </summary>
     Public Sub 덄(Optional keepSource As Object = False)
-        If 댣.댠 Then
+        If Networks.DB_Connection Then
             ' The work runs only while 댣.댠 is True. It is cleared here and set back at the end,
             ' and the handlers in this file that check it do nothing in between.
             FirstGridLoadedIds.Clear()
-            댣.댠 = False
+            Networks.DB_Connection = False
             Try
                 If keepSource = False Then
-                    덎.AutoGenerateColumns = False ' no need for each column to be generated since we specify it individually
-                    덎.DataSource = 덼.덫()
+                    dgTypeDefinitions.AutoGenerateColumns = False ' no need for each column to be generated since we specify it individually
+                    dgTypeDefinitions.DataSource = Eta.GetAll()
                 End If
 
                 ' With no row selected, neither branch runs and the checkboxes keep their previous
                 ' values.
-                If 댕.SelectedRows.Count = 1 Then
+                If dgTypeDefTables.SelectedRows.Count = 1 Then
                     '  datagridview의 checkbox를 초기화
-                    CType(덎.Columns(3), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = False
-                    CType(덎.Columns(4), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = False
+                    CType(dgTypeDefinitions.Columns(3), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = False
+                    CType(dgTypeDefinitions.Columns(4), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = False
 
                     ' A null, empty or non-numeric id throws here, and the Catch below reports it.
-                    Dim context1 As Integer = Integer.Parse(CStr(댕.SelectedRows(0).Cells(0).Value))
+                    Dim context1 As Integer = Integer.Parse(CStr(dgTypeDefTables.SelectedRows(0).Cells(0).Value))
                     ' For an Integer, both Nothing and False compare as 0, so this stops on an id
                     ' of 0.
                     If context1 = Nothing OrElse context1 = False Then Return
 
-                    Dim sdic As Dictionary(Of Integer, List(Of Integer)) = 덼.덫(context1)
+                    Dim sdic As Dictionary(Of Integer, List(Of Integer)) = Eta.GetDepartments(context1)
 
-                    For Each row As DataGridViewRow In 덎.Rows
+                    For Each row As DataGridViewRow In dgTypeDefinitions.Rows
                         ' A row missing from the dictionary gets both boxes checked. A listed code
                         ' 1 unchecks column 3, and code 2 unchecks column 4. For example, an entry
                         ' holding {1} gives column 3 False and column 4 True.
@@ -59,21 +59,21 @@ Partial Public Class MainForm
                         End If
                     Next
 
-                ElseIf 댕.SelectedRows.Count > 1 Then
+                ElseIf dgTypeDefTables.SelectedRows.Count > 1 Then
                     'datagridview의 checkbox를 설정 : 다중선택의 경우 
-                    CType(덎.Columns(3), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = True
+                    CType(dgTypeDefinitions.Columns(3), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = True
                     ' ThreeState must be True for the cells to show CheckState.Indeterminate,
                     ' which stands for values that may differ across the selected rows.
-                    CType(덎.Columns(4), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = True
+                    CType(dgTypeDefinitions.Columns(4), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = True
 
-                    For Each row As DataGridViewRow In 덎.Rows
+                    For Each row As DataGridViewRow In dgTypeDefinitions.Rows
                         row.Cells(3).Value = CheckState.Indeterminate
                         row.Cells(4).Value = CheckState.Indeterminate
                     Next
                 End If
                 '저장 버튼 비활성화
-                댸.Enabled = False
-                댣.댠 = True
+                btnSaveTypeDefinitions.Enabled = False
+                Networks.DB_Connection = True
             Catch ex As Exception
                 ' Parse, lookup and binding errors all end here with the decoded prefix and the
                 ' exception text.
@@ -88,28 +88,28 @@ Partial Public Class MainForm
     ''' marks a link, and column 1 is set only when the linked value is -1.
     ''' </summary>
     Public Sub 덢(Optional keepSource As Object = False)
-        If 댣.댠 Then
+        If Networks.DB_Connection Then
             ItemIds.Clear()
-            댣.댠 = False
+            Networks.DB_Connection = False
 
             Try
                 If keepSource = False Then
-                    댙덴.AutoGenerateColumns = False ' no need for each column to be generated since we specify it individually
-                    댙덴.DataSource = 덾.덫()
+                    dgDetailedOrders.AutoGenerateColumns = False ' no need for each column to be generated since we specify it individually
+                    dgDetailedOrders.DataSource = M_RecentUsedServerDB.GetRecentServerList()
                 End If
 
-                If 댙댓.SelectedRows.Count = 1 Then
+                If dgDetailedOrdersTables.SelectedRows.Count = 1 Then
                     '  datagridview의 checkbox를 초기화
-                    CType(댙덴.Columns(0), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = False
+                    CType(dgDetailedOrders.Columns(0), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = False
 
-                    Dim context1 As Integer = Integer.Parse(CStr(댙댓.SelectedRows(0).Cells(0).Value))
+                    Dim context1 As Integer = Integer.Parse(CStr(dgDetailedOrdersTables.SelectedRows(0).Cells(0).Value))
                     If context1 = Nothing OrElse context1 = False Then Return
 
                     ' For example, an entry 5 → -1 sets columns 0 and 1 to 1. An entry 5 → 3 sets
                     ' column 0 to 1 and column 1 to 0.
-                    Dim sdic As Dictionary(Of Integer, Integer) = 덾.덫(context1)
+                    Dim sdic As Dictionary(Of Integer, Integer) = M_RecentUsedServerDB.GetProjectDatabaseList(context1)
 
-                    For Each row As DataGridViewRow In 댙덴.Rows
+                    For Each row As DataGridViewRow In dgDetailedOrders.Rows
                         If sdic.ContainsKey(row.Cells(2).Value) = True Then ' 연결된 목록에 포함
 
                             row.Cells(0).Value = 1 ' 체크
@@ -124,11 +124,11 @@ Partial Public Class MainForm
                         End If
                     Next
 
-                ElseIf 댙댓.SelectedRows.Count > 1 Then
+                ElseIf dgDetailedOrdersTables.SelectedRows.Count > 1 Then
                     'datagridview의 checkbox를 설정 : 다중선택의 경우 
-                    CType(댙덴.Columns(0), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = True
+                    CType(dgDetailedOrders.Columns(0), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = True
 
-                    For Each row As DataGridViewRow In 댙덴.Rows
+                    For Each row As DataGridViewRow In dgDetailedOrders.Rows
                         row.Cells(0).Value = CheckState.Indeterminate
                         ' Column 1 stays two-state, so for a multi-selection it is reset to 0
                         ' rather than left undetermined.
@@ -136,8 +136,8 @@ Partial Public Class MainForm
                     Next
                 End If
                 '저장 버튼 비활성화
-                댙덦.Enabled = False
-                댣.댠 = True
+                btnSaveDetailedOrders.Enabled = False
+                Networks.DB_Connection = True
             Catch ex As Exception
                 MsgBox(App.StringDecoder.뎃덿() & ex.Message, MsgBoxStyle.Exclamation)
             End Try
@@ -150,27 +150,27 @@ Partial Public Class MainForm
     ''' </summary>
     Public Sub 댍(Optional keepSource As Object = False)
 
-        If 댣.댠 Then
+        If Networks.DB_Connection Then
             ExtraIds.Clear()
-            댣.댠 = False
+            Networks.DB_Connection = False
 
             Try
                 If keepSource = False Then
-                    덚.AutoGenerateColumns = False ' no need for each column to be generated since we specify it individually
-                    덚.DataSource = 델.덫()
+                    dgButtons.AutoGenerateColumns = False ' no need for each column to be generated since we specify it individually
+                    dgButtons.DataSource = Prof.GetAll()
                 End If
 
-                If 댪.SelectedRows.Count = 1 Then
+                If dgButtonsTables.SelectedRows.Count = 1 Then
                     '  datagridview의 checkbox를 초기화
-                    CType(덚.Columns(3), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = False
-                    CType(덚.Columns(4), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = False
+                    CType(dgButtons.Columns(3), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = False
+                    CType(dgButtons.Columns(4), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = False
 
-                    Dim context1 As Integer = Integer.Parse(CStr(댪.SelectedRows(0).Cells(0).Value))
+                    Dim context1 As Integer = Integer.Parse(CStr(dgButtonsTables.SelectedRows(0).Cells(0).Value))
                     If context1 = Nothing OrElse context1 = False Then Return
 
-                    Dim sdic As Dictionary(Of Integer, List(Of Integer)) = 델.덫(context1)
+                    Dim sdic As Dictionary(Of Integer, List(Of Integer)) = Prof.GetDepartments(context1)
 
-                    For Each row As DataGridViewRow In 덚.Rows
+                    For Each row As DataGridViewRow In dgButtons.Rows
                         If sdic.ContainsKey(row.Cells(0).Value) = True Then
                             Dim cc As List(Of Integer) = sdic(row.Cells(0).Value)
 
@@ -193,18 +193,18 @@ Partial Public Class MainForm
                         End If
                     Next
 
-                ElseIf 댪.SelectedRows.Count > 1 Then
+                ElseIf dgButtonsTables.SelectedRows.Count > 1 Then
                     'datagridview의 checkbox를 설정 : 다중선택의 경우 
-                    CType(덚.Columns(3), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = True
-                    CType(덚.Columns(4), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = True
-                    For Each row As DataGridViewRow In 덚.Rows
+                    CType(dgButtons.Columns(3), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = True
+                    CType(dgButtons.Columns(4), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = True
+                    For Each row As DataGridViewRow In dgButtons.Rows
                         row.Cells(3).Value = CheckState.Indeterminate
                         row.Cells(4).Value = CheckState.Indeterminate
                     Next
                 End If
                 '저장 버튼 비활성화
-                댒.Enabled = False
-                댣.댠 = True
+                btnSaveButtons.Enabled = False
+                Networks.DB_Connection = True
             Catch ex As Exception
                 MsgBox(App.StringDecoder.뎃덪() & ex.Message, MsgBoxStyle.Exclamation)
             End Try
@@ -216,7 +216,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub SearchBox_KeyDown(sender As Object, e As KeyEventArgs)
-        If e.KeyCode = Keys.Enter Then 댍(sender, e)
+        If e.KeyCode = Keys.Enter Then Login_Click(sender, e)
     End Sub
 
     Private Sub UnusedCellEvent1(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
@@ -227,39 +227,39 @@ Partial Public Class MainForm
     ''' until the user picks one.
     ''' </summary>
     Private Sub ListGrid1_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs)
-        덆.Rows(0).Selected = False
+        dgTables.Rows(0).Selected = False
     End Sub
 
     Private Sub UnusedCellEvent2(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
     End Sub
     Private Sub ListGrid2_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs)
-        덦.Rows(0).Selected = False
+        dgTableGroups.Rows(0).Selected = False
     End Sub
 
 
     Private Sub ListGrid3_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs)
-        덖.Rows(0).Selected = False
+        dgOpTables.Rows(0).Selected = False
     End Sub
 
     Private Sub ListGrid4_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs)
-        댓.Rows(0).Selected = False
+        dgWhTables.Rows(0).Selected = False
     End Sub
 
     Private Sub ListGrid5_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs)
-        댪.Rows(0).Selected = False
+        dgButtonsTables.Rows(0).Selected = False
     End Sub
 
 
     Private Sub ListGrid6_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs)
-        댕.Rows(0).Selected = False
+        dgTypeDefTables.Rows(0).Selected = False
     End Sub
 
 
 #Region "All click on LinkLabels"
 
     Private Sub SelectAllLink1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
-        Dim sl As LinkLabel = 댳
-        Dim gd As DataGridView = 덆
+        Dim sl As LinkLabel = lnkTables
+        Dim gd As DataGridView = dgTables
         ' The link's own text tracks which action comes next. While it equals 뎃덒(), every row gets
         ' selected and the text switches. Otherwise every row is deselected.
         If sl.Text = App.StringDecoder.뎃덒() Then
@@ -276,8 +276,8 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub SelectAllLink2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
-        Dim sl As LinkLabel = 댚
-        Dim gd As DataGridView = 댕
+        Dim sl As LinkLabel = lnkTypeDefTables
+        Dim gd As DataGridView = dgTypeDefTables
         If sl.Text = App.StringDecoder.뎃덒() Then
             For x = 0 To gd.Rows.Count - 1
                 gd.Rows(x).Selected = True
@@ -292,8 +292,8 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub SelectAllLink3_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
-        Dim sl As LinkLabel = 댯
-        Dim gd As DataGridView = 댪
+        Dim sl As LinkLabel = lnkButtonsTables
+        Dim gd As DataGridView = dgButtonsTables
         If sl.Text = App.StringDecoder.뎃덒() Then
             For x = 0 To gd.Rows.Count - 1
                 gd.Rows(x).Selected = True
@@ -308,8 +308,8 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub SelectAllLink4_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
-        Dim sl As LinkLabel = 댚
-        Dim gd As DataGridView = 덖
+        Dim sl As LinkLabel = lnkTypeDefTables
+        Dim gd As DataGridView = dgOpTables
         If sl.Text = App.StringDecoder.뎃덒() Then
             For x = 0 To gd.Rows.Count - 1
                 gd.Rows(x).Selected = True
@@ -324,8 +324,8 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub SelectAllLink5_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
-        Dim sl As LinkLabel = 댢
-        Dim gd As DataGridView = 댓
+        Dim sl As LinkLabel = lnkWhTables
+        Dim gd As DataGridView = dgWhTables
         If sl.Text = App.StringDecoder.뎃덒() Then
             For x = 0 To gd.Rows.Count - 1
                 gd.Rows(x).Selected = True
@@ -340,8 +340,8 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub SelectAllLink6_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
-        Dim sl As LinkLabel = 덴
-        Dim gd As DataGridView = 덦
+        Dim sl As LinkLabel = lnkTableGroups
+        Dim gd As DataGridView = dgTableGroups
         If sl.Text = App.StringDecoder.뎃덒() Then
             For x = 0 To gd.Rows.Count - 1
                 gd.Rows(x).Selected = True
@@ -358,39 +358,39 @@ Partial Public Class MainForm
 #End Region
 
     Private Sub ReloadOnChangeA1(sender As Object, e As System.EventArgs)
-        덫(False)
+        RefreshDevices(False)
     End Sub
 
     Private Sub ReloadOnChangeA2(sender As Object, e As System.EventArgs)
-        덫(False)
+        RefreshDevices(False)
     End Sub
 
     Private Sub ReloadOnChangeA3(sender As Object, e As System.EventArgs)
-        덫(False)
+        RefreshDevices(False)
     End Sub
 
     Private Sub ReloadOnChangeA4(sender As Object, e As System.EventArgs)
-        덫(False)
+        RefreshDevices(False)
     End Sub
 
     Private Sub ReloadOnChangeA5(sender As Object, e As System.EventArgs)
-        덫(False)
+        RefreshDevices(False)
     End Sub
 
     Private Sub ReloadOnChangeA6(sender As Object, e As System.EventArgs)
-        덫(False)
+        RefreshDevices(False)
     End Sub
 
     Private Sub ReloadOnChangeA7(sender As Object, e As System.EventArgs)
-        덫(False)
+        RefreshDevices(False)
     End Sub
 
     Private Sub ReloadOnChangeA8(sender As Object, e As System.EventArgs)
-        덫(False)
+        RefreshDevices(False)
     End Sub
 
     Private Sub ReloadOnChangeA9(sender As Object, e As System.EventArgs)
-        덫(False)
+        RefreshDevices(False)
     End Sub
 
     Private Sub UnusedEvent2(sender As Object, e As System.EventArgs)
@@ -398,7 +398,7 @@ Partial Public Class MainForm
 
     Private Sub ReloadOnEnter_KeyDown(sender As Object, e As KeyEventArgs)
         If e.KeyCode = Keys.Enter Then
-            덫(False)
+            RefreshDevices(False)
         End If
     End Sub
 
@@ -407,8 +407,8 @@ Partial Public Class MainForm
     ''' in DeviceIds and becomes part of the next save.
     ''' </summary>
     Private Sub CheckAllLink_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
-        Dim sl As LinkLabel = 댊
-        Dim gd As DataGridView = 댨
+        Dim sl As LinkLabel = lnkOrders
+        Dim gd As DataGridView = dgOrdersToConfirm
         If sl.Text = App.StringDecoder.뎃덒() Then
             For x = 0 To gd.Rows.Count - 1
                 gd.Rows(x).Cells(0).Value = True
@@ -427,7 +427,7 @@ Partial Public Class MainForm
 
     Private Sub CheckGrid_KeyDown(sender As Object, e As KeyEventArgs)
         If e.KeyCode = Keys.Space Then
-            For Each row As DataGridViewRow In 댨.SelectedRows
+            For Each row As DataGridViewRow In dgOrdersToConfirm.SelectedRows
                 ' CBool maps CheckState.Indeterminate (2) to True and Nothing to False. An
                 ' undetermined box therefore becomes unchecked, and an empty one becomes checked.
                 If CBool(row.Cells(0).Value) Then
@@ -440,11 +440,11 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ListGrid1_SelectionChanged(sender As Object, e As System.EventArgs)
-        If 댣.댠 Then
-            덫(True)
+        If Networks.DB_Connection Then
+            RefreshDevices(True)
             ' 댨 is only ever enabled here, once a row in 덆 has been selected.
-            If 덆.SelectedRows.Count > 0 Then
-                댨.Enabled = True
+            If dgTables.SelectedRows.Count > 0 Then
+                dgOrdersToConfirm.Enabled = True
             End If
         End If
     End Sub
@@ -454,121 +454,121 @@ Partial Public Class MainForm
     ''' values.
     ''' </summary>
     Private Sub ResetCheckGridAndReload(sender As Object, e As System.EventArgs)
-        댨.ClearSelection()
-        댨.CurrentCell = Nothing
+        dgOrdersToConfirm.ClearSelection()
+        dgOrdersToConfirm.CurrentCell = Nothing
         ListGrid1_SelectionChanged(sender, e)
     End Sub
 
     Private Sub ReloadOnChangeB1(sender As Object, e As System.EventArgs)
-        댙(False)
+        RefreshGroups(False)
     End Sub
 
     Private Sub ReloadOnChangeB2(sender As Object, e As System.EventArgs)
-        댙(False)
+        RefreshGroups(False)
     End Sub
 
     Private Sub ReloadOnChangeB3(sender As Object, e As System.EventArgs)
-        댙(False)
+        RefreshGroups(False)
     End Sub
 
     Private Sub ReloadOnChangeB4(sender As Object, e As System.EventArgs)
-        댙(False)
+        RefreshGroups(False)
     End Sub
 
     Private Sub ReloadOnChangeB5(sender As Object, e As System.EventArgs)
-        댙(False)
+        RefreshGroups(False)
     End Sub
 
     Private Sub ReloadOnChangeB6(sender As Object, e As System.EventArgs)
-        댙(False)
+        RefreshGroups(False)
     End Sub
 
     Private Sub ReloadOnChangeB7(sender As Object, e As System.EventArgs)
-        댙(False)
+        RefreshGroups(False)
     End Sub
 
     Private Sub ReloadOnChangeC1(sender As Object, e As System.EventArgs)
-        덫(CObj(False))
+        RefreshModels(CObj(False))
     End Sub
 
     Private Sub ReloadOnChangeC2(sender As Object, e As System.EventArgs)
-        덫(CObj(False))
+        RefreshModels(CObj(False))
     End Sub
 
     Private Sub ReloadOnChangeC3(sender As Object, e As System.EventArgs)
-        덫(CObj(False))
+        RefreshModels(CObj(False))
     End Sub
 
     Private Sub ReloadOnChangeC4(sender As Object, e As System.EventArgs)
-        덫(CObj(False))
+        RefreshModels(CObj(False))
     End Sub
 
     Private Sub ReloadOnChangeC5(sender As Object, e As System.EventArgs)
-        덫(CObj(False))
+        RefreshModels(CObj(False))
     End Sub
 
     Private Sub UnusedEvent3(sender As Object, e As System.EventArgs)
     End Sub
 
     Private Sub ReloadOnChangeC6(sender As Object, e As System.EventArgs)
-        덫(CObj(False))
+        RefreshModels(CObj(False))
     End Sub
 
     Private Sub ReloadOnChangeC7(sender As Object, e As System.EventArgs)
-        덫(CObj(False))
+        RefreshModels(CObj(False))
     End Sub
 
     Private Sub ReloadOnChangeC8(sender As Object, e As System.EventArgs)
-        덫(CObj(False))
+        RefreshModels(CObj(False))
     End Sub
 
     Private Sub ListGrid4_SelectionChanged(sender As Object, e As System.EventArgs)
-        If 댣.댠 Then
-            덫(CObj(True))
-            If 댓.SelectedRows.Count > 0 Then
-                댫.Enabled = True
+        If Networks.DB_Connection Then
+            RefreshModels(CObj(True))
+            If dgWhTables.SelectedRows.Count > 0 Then
+                dgWorkingHours.Enabled = True
             End If
         End If
     End Sub
 
     Private Sub ListGrid3_SelectionChanged(sender As Object, e As System.EventArgs)
-        If 댣.댠 Then
-            댙(True)
-            If 덖.SelectedRows.Count > 0 Then
-                덭.Enabled = True
+        If Networks.DB_Connection Then
+            RefreshGroups(True)
+            If dgOpTables.SelectedRows.Count > 0 Then
+                dgOperators.Enabled = True
             End If
         End If
     End Sub
 
     Private Sub ListGrid2_SelectionChanged(sender As Object, e As System.EventArgs)
-        If 댣.댠 Then
-            뎃(True)
-            If 덦.SelectedRows.Count > 0 Then
-                댧.Enabled = True
+        If Networks.DB_Connection Then
+            RefreshServices(True)
+            If dgTableGroups.SelectedRows.Count > 0 Then
+                dgTableList.Enabled = True
             End If
         End If
     End Sub
 
     Private Sub ListGrid6_SelectionChanged(sender As Object, e As System.EventArgs)
-        If 댣.댠 Then
+        If Networks.DB_Connection Then
             덄(True)
-            If 댕.SelectedRows.Count > 0 Then
-                덎.Enabled = True
+            If dgTypeDefTables.SelectedRows.Count > 0 Then
+                dgTypeDefinitions.Enabled = True
             End If
         End If
     End Sub
 
     Private Sub ListGrid5_SelectionChanged(sender As Object, e As System.EventArgs)
-        If 댣.댠 Then
+        If Networks.DB_Connection Then
             댍(True)
-            If 댪.SelectedRows.Count > 0 Then
-                덚.Enabled = True
+            If dgButtonsTables.SelectedRows.Count > 0 Then
+                dgButtons.Enabled = True
             End If
         End If
     End Sub
 
     Private Sub SaveButton_Click(sender As Object, e As System.EventArgs)
-        If 댣.댥.덤() = False Then
+        If Networks.ApiControl.IsLicensed() = False Then
             MsgBox(App.StringDecoder.뎃댑(), MsgBoxStyle.Exclamation)
             Return
         End If
@@ -577,8 +577,8 @@ Partial Public Class MainForm
 
         ' Saving happens only while 댣.댠 is True, so nothing is written while a refresh is in
         ' progress.
-        If 댣.댠 Then
-            If 덆.SelectedRows.Count = 0 Then
+        If Networks.DB_Connection Then
+            If dgTables.SelectedRows.Count = 0 Then
                 MsgBox(App.StringDecoder.뎃댏(), MsgBoxStyle.Exclamation)
                 Return
             End If
@@ -588,7 +588,7 @@ Partial Public Class MainForm
 
             ' Owner id 1 gets a message for each selected row that has it, and the next loop skips
             ' it.
-            For Each row As DataGridViewRow In 덆.SelectedRows
+            For Each row As DataGridViewRow In dgTables.SelectedRows
                 If CInt(row.Cells(0).Value) = 1 Then
                     MsgBox(App.StringDecoder.뎃덉(), MsgBoxStyle.Exclamation)
                 End If
@@ -596,10 +596,10 @@ Partial Public Class MainForm
 
             ' Every selected owner receives the same device states, so a multi-selection applies
             ' one change set to all of them.
-            For Each row As DataGridViewRow In 덆.SelectedRows
+            For Each row As DataGridViewRow In dgTables.SelectedRows
                 ownerId = CInt(row.Cells(0).Value)
                 If ownerId <> 1 Then
-                    For Each deviceRow As DataGridViewRow In 댨.Rows
+                    For Each deviceRow As DataGridViewRow In dgOrdersToConfirm.Rows
                         Dim deviceId As Integer = CInt(deviceRow.Cells(1).Value)
                         ' CInt(True) is -1 and CInt(False) is 0, and CBool turns any nonzero value
                         ' back into True. A value of 2 equals CheckState.Indeterminate.
@@ -608,7 +608,7 @@ Partial Public Class MainForm
                         ' in DeviceIds. Undetermined rows and rows never changed leave the stored
                         ' associations as they are.
                         If Not state = 2 And DeviceIds.Contains(deviceId) Then
-                            덜.덫(ownerId, deviceId, CBool(state))
+                            Permissions.UpdateMemberPermission(ownerId, deviceId, CBool(state))
                         End If
                     Next
                 End If
@@ -616,17 +616,17 @@ Partial Public Class MainForm
 
             Me.UseWaitCursor = False
             Me.Cursor = Cursors.Default
-            댶.Enabled = False
+            btnSaveOrders.Enabled = False
         End If
     End Sub
 
     Private Sub CheckGrid_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
         Try
-            If 댣.댠 Then
+            If Networks.DB_Connection Then
                 ' Every changed row's id is collected, even when the value is later toggled back,
                 ' so save writes it anyway.
-                Dim id As Integer = CInt(댨.Rows(e.RowIndex).Cells(1).Value)
-                댶.Enabled = True
+                Dim id As Integer = CInt(dgOrdersToConfirm.Rows(e.RowIndex).Cells(1).Value)
+                btnSaveOrders.Enabled = True
                 If Not DeviceIds.Contains(id) Then
                     DeviceIds.Add(id)
                 End If
@@ -639,7 +639,7 @@ Partial Public Class MainForm
         ' Ending the edit on mouse-up commits the checkbox click at once. CellValueChanged then
         ' fires without waiting for the cell to lose focus.
         If e.ColumnIndex = 0 And e.RowIndex > -1 Then
-            댨.EndEdit()
+            dgOrdersToConfirm.EndEdit()
         End If
     End Sub
 
@@ -648,9 +648,9 @@ Partial Public Class MainForm
 
     Private Sub GroupGrid_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
         Try
-            If 댣.댠 Then
-                Dim id As Integer = CInt(덭.Rows(e.RowIndex).Cells(1).Value)
-                댠.Enabled = True
+            If Networks.DB_Connection Then
+                Dim id As Integer = CInt(dgOperators.Rows(e.RowIndex).Cells(1).Value)
+                btnSaveOperators.Enabled = True
                 If Not GroupIds.Contains(id) Then
                     GroupIds.Add(id)
                 End If
@@ -661,7 +661,7 @@ Partial Public Class MainForm
 
     Private Sub GroupGrid_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs)
         If e.ColumnIndex = 0 And e.RowIndex > -1 Then
-            덭.EndEdit()
+            dgOperators.EndEdit()
         End If
     End Sub
 
@@ -670,7 +670,7 @@ Partial Public Class MainForm
 
     Private Sub ModelGrid_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs)
         If e.ColumnIndex = 0 And e.RowIndex > -1 Then
-            댫.EndEdit()
+            dgWorkingHours.EndEdit()
         End If
     End Sub
 
@@ -678,26 +678,26 @@ Partial Public Class MainForm
         ' Both checkbox columns of 댙덴 commit on click, since column 1 drives the exclusive
         ' clearing below.
         If (e.ColumnIndex = 0 Or e.ColumnIndex = 1) And e.RowIndex > -1 Then
-            댙덴.EndEdit()
+            dgDetailedOrders.EndEdit()
         End If
     End Sub
 
     Private Sub ItemGrid_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
         Dim id As Integer
         Try
-            If 댣.댠 Then
+            If Networks.DB_Connection Then
                 ' Column 1 allows only one checked row: checking one clears it on all others. Each
                 ' cleared row comes back through CellValueChanged with False, so the loop does not
                 ' repeat, but that row's id is also added to ItemIds.
-                If e.ColumnIndex = 1 AndAlso CBool(댙덴.Rows(e.RowIndex).Cells(1).Value) Then
-                    For Each row As DataGridViewRow In 댙덴.Rows
+                If e.ColumnIndex = 1 AndAlso CBool(dgDetailedOrders.Rows(e.RowIndex).Cells(1).Value) Then
+                    For Each row As DataGridViewRow In dgDetailedOrders.Rows
                         If row.Index <> e.RowIndex Then
                             row.Cells(1).Value = False
                         End If
                     Next
                 End If
-                id = CInt(댙덴.Rows(e.RowIndex).Cells(2).Value)
-                댙덦.Enabled = True
+                id = CInt(dgDetailedOrders.Rows(e.RowIndex).Cells(2).Value)
+                btnSaveDetailedOrders.Enabled = True
                 If Not ItemIds.Contains(id) Then
                     ItemIds.Add(id)
                 End If
@@ -708,9 +708,9 @@ Partial Public Class MainForm
 
     Private Sub ModelGrid_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
         Try
-            If 댣.댠 Then
-                Dim id As Integer = CInt(댫.Rows(e.RowIndex).Cells(1).Value)
-                댺.Enabled = True
+            If Networks.DB_Connection Then
+                Dim id As Integer = CInt(dgWorkingHours.Rows(e.RowIndex).Cells(1).Value)
+                btnSaveWorkingHours.Enabled = True
                 If Not ModelIds.Contains(id) Then
                     ModelIds.Add(id)
                 End If
@@ -721,7 +721,7 @@ Partial Public Class MainForm
 
     Private Sub LinkGrid2_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs)
         If e.ColumnIndex = 0 And e.RowIndex > -1 Then
-            댧.EndEdit()
+            dgTableList.EndEdit()
         End If
     End Sub
 

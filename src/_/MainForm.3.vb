@@ -8,12 +8,12 @@ Namespace 덫
 
         Private Sub CheckedGridBudynekZm(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
             Try
-                If Account.Manager = True Then
+                If Networks.DB_Connection = True Then
                     ' Any failure is swallowed by the empty Catch, and nothing is added. This
                     ' includes RowIndex -1 from the header and a value that can't convert to
                     ' Integer. The ID is added on any value change of the row, tick or untick.
-                    Dim IDZmiana As Integer = dgBudynki.Rows(e.RowIndex).Cells(1).Value
-                    btnUsunBudynek.Enabled = True
+                    Dim IDZmiana As Integer = dgTableList.Rows(e.RowIndex).Cells(1).Value
+                    btnSaveTables.Enabled = True
 
                     ' Keeps each ID at most once, so applying never writes the same pair twice.
                     If ServiceIds.Contains(IDZmiana) = False Then
@@ -39,16 +39,16 @@ Namespace 덫
             ' Cells(4) straight away.
             If (e.ColumnIndex = 3 Or e.ColumnIndex = 4) And e.RowIndex > -1 Then
 
-                dgNazwyOddzialy.EndEdit()
+                dgTypeDefinitions.EndEdit()
             End If
         End Sub
 
         '########################################################################################################################### Zmiana Nazwy Oddziału
         Private Sub CheckedGridZmianaNazwyOddzialu(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
             Try
-                If Account.Manager = True Then
-                    Dim IDZmiana As Integer = dgNazwyOddzialy.Rows(e.RowIndex).Cells(0).Value
-                    btnUsunZmiane.Enabled = True
+                If Networks.DB_Connection = True Then
+                    Dim IDZmiana As Integer = dgTypeDefinitions.Rows(e.RowIndex).Cells(0).Value
+                    btnSaveTypeDefinitions.Enabled = True
 
                     If FirstGridLoadedIds.Contains(IDZmiana) = False Then
                         FirstGridLoadedIds.Add(IDZmiana)
@@ -69,15 +69,15 @@ Namespace 덫
         Private Sub DataGridModuly_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
             If (e.ColumnIndex = 3 Or e.ColumnIndex = 4) And e.RowIndex > -1 Then
 
-                dgModuly.EndEdit()
+                dgButtons.EndEdit()
             End If
         End Sub
 
         Private Sub CheckedZmianyModuly(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
             Try
-                If Account.Manager = True Then
-                    Dim IDZmiana As Integer = dgModuly.Rows(e.RowIndex).Cells(0).Value
-                    btnUsunModul.Enabled = True
+                If Networks.DB_Connection = True Then
+                    Dim IDZmiana As Integer = dgButtons.Rows(e.RowIndex).Cells(0).Value
+                    btnSaveButtons.Enabled = True
 
                     If ExtraIds.Contains(IDZmiana) = False Then
                         ExtraIds.Add(IDZmiana)
@@ -94,7 +94,7 @@ Namespace 덫
         Private Sub ZaznaczanieSpace(sender As Object, e As KeyEventArgs)
             Dim row As DataGridViewRow
             If e.KeyCode = Keys.Space Then
-                For Each row In dgGrupy.SelectedRows
+                For Each row In dgOperators.SelectedRows
                     ' A cell holding Nothing converts to False, so an empty checkbox becomes True
                     ' on the first Space.
                     If row.Cells(0).Value Then
@@ -110,7 +110,7 @@ Namespace 덫
         Private Sub ZaznaczanieSpace2(sender As Object, e As KeyEventArgs)
             Dim row As DataGridViewRow
             If e.KeyCode = Keys.Space Then
-                For Each row In dgModele.SelectedRows
+                For Each row In dgWorkingHours.SelectedRows
                     If row.Cells(0).Value Then
 
                         row.Cells(0).Value = False
@@ -129,7 +129,7 @@ Namespace 덫
         Private Sub ZaznaczanieSpace3(sender As Object, e As KeyEventArgs)
             Dim row As DataGridViewRow
             If e.KeyCode = Keys.Space Then
-                For Each row In dgBudynki.SelectedRows
+                For Each row In dgTableList.SelectedRows
                     If row.Cells(0).Value Then
 
 
@@ -150,7 +150,7 @@ Namespace 덫
             Dim row As DataGridViewRow
             If e.KeyCode = Keys.Space Then
 
-                For Each row In dgNazwyOddzialy.SelectedRows
+                For Each row In dgTypeDefinitions.SelectedRows
 
                     ' This grid keeps its toggle in column 3, the same column the apply methods
                     ' read as MN.
@@ -173,7 +173,7 @@ Namespace 덫
             Dim row As DataGridViewRow
             If e.KeyCode = Keys.Space Then
 
-                For Each row In dgModuly.SelectedRows
+                For Each row In dgButtons.SelectedRows
 
                     If row.Cells(3).Value Then
 
@@ -193,31 +193,31 @@ Namespace 덫
         Private Sub btnDokonajZmianBudynki(sender As Object, e As EventArgs)
             ' Both checks must pass. If IsManager() is true but Account.Manager is False, the
             ' method returns with no message.
-            If Account.Current.IsManager() = False Then
+            If Networks.ApiControl.IsLicensed() = False Then
                 MsgBox(StringDecoder.T000128, MsgBoxStyle.Exclamation)
                 Exit Sub
             End If
-            If Account.Manager = True Then
+            If Networks.DB_Connection = True Then
 
-                If dgZmianyBudynki.SelectedRows.Count = 0 Then
+                If dgButtonsTables.SelectedRows.Count = 0 Then
                     MsgBox(StringDecoder.T000127, MsgBoxStyle.Exclamation)
                     Exit Sub
                 End If
                 Cursor = Cursors.WaitCursor
                 UseWaitCursor = True
-                For Each row As DataGridViewRow In dgZmianyBudynki.SelectedRows
+                For Each row As DataGridViewRow In dgButtonsTables.SelectedRows
                     If CInt(row.Cells(0).Value) = 1 Then
                         MsgBox(StringDecoder.T000111, MsgBoxStyle.Exclamation)
                     End If
                 Next
-                For Each row As DataGridViewRow In dgZmianyBudynki.SelectedRows
+                For Each row As DataGridViewRow In dgButtonsTables.SelectedRows
                     Dim IDZmian As Integer = row.Cells(0).Value
 
                     ' A selected row with ID 1 is only warned about in the loop above and then
                     ' skipped here. Every other selected row is still written, so one Click can
                     ' produce a partial apply.
                     If IDZmian <> 1 Then
-                        For Each rowmm As DataGridViewRow In dgModuly.Rows
+                        For Each rowmm As DataGridViewRow In dgButtons.Rows
                             Dim ID As Integer = rowmm.Cells(0).Value
                             ' VB turns the checkbox's Boolean into an Integer here, so a ticked
                             ' cell is stored as -1 and an unticked or empty cell as 0. For
@@ -229,7 +229,7 @@ Namespace 덫
                             ' IDs in the list with no matching grid row are never written.
                             If ExtraIds.Contains(ID) Then
 
-                                ZmianyModulow.Zapisz(IDZmian, ID, NazwaZmianMN, NazwaZmianMT)
+                                Prof.SetLinks(IDZmian, ID, NazwaZmianMN, NazwaZmianMT)
 
                             End If
 
@@ -243,39 +243,39 @@ Namespace 덫
                 UseWaitCursor = False
                 Cursor = Cursors.Default
                 ' Only the button is disabled. ExtraIds keeps its IDs for the next apply.
-                btnUsunModul.Enabled = False
+                btnSaveButtons.Enabled = False
             End If
 
         End Sub
 
         Private Sub btnDokonajZmianNazwyOddzialu(sender As Object, e As EventArgs)
-            If Account.Current.IsManager() = False Then
+            If Networks.ApiControl.IsLicensed() = False Then
                 MsgBox(StringDecoder.T000128, MsgBoxStyle.Exclamation)
                 Exit Sub
             End If
-            If Account.Manager = True Then
-                If dgZmianyNazwyOddzialu.SelectedRows.Count = 0 Then
+            If Networks.DB_Connection = True Then
+                If dgTypeDefTables.SelectedRows.Count = 0 Then
                     MsgBox(StringDecoder.T000127, MsgBoxStyle.Exclamation)
                     Exit Sub
                 End If
                 Cursor = Cursors.WaitCursor
                 UseWaitCursor = True
-                For Each row As DataGridViewRow In dgZmianyNazwyOddzialu.SelectedRows
+                For Each row As DataGridViewRow In dgTypeDefTables.SelectedRows
                     If CInt(row.Cells(0).Value) = 1 Then
                         MsgBox(StringDecoder.T000111, MsgBoxStyle.Exclamation)
                     End If
                 Next
-                For Each row As DataGridViewRow In dgZmianyNazwyOddzialu.SelectedRows
+                For Each row As DataGridViewRow In dgTypeDefTables.SelectedRows
                     Dim IDZmian As Integer = row.Cells(0).Value
 
                     If IDZmian <> 1 Then
-                        For Each rowZ As DataGridViewRow In dgNazwyOddzialy.Rows
+                        For Each rowZ As DataGridViewRow In dgTypeDefinitions.Rows
                             Dim ID As Integer = rowZ.Cells(0).Value
                             Dim NazwaZmianMN As Integer = rowZ.Cells(3).Value
                             Dim NazwaZmianMT As Integer = rowZ.Cells(4).Value
                             If FirstGridLoadedIds.Contains(ID) Then
 
-                                ZmianyNazwOddzialow.Zapisz(IDZmian, ID, NazwaZmianMN, NazwaZmianMT)
+                                Eta.SetLinks(IDZmian, ID, NazwaZmianMN, NazwaZmianMT)
 
                             End If
 
@@ -287,39 +287,39 @@ Namespace 덫
 
                 UseWaitCursor = False
                 Cursor = Cursors.Default
-                btnUsunZmiane.Enabled = False
+                btnSaveTypeDefinitions.Enabled = False
             End If
 
         End Sub
 
         Private Sub btnDokonajZmianModulu(sender As Object, e As EventArgs)
-            If Account.Current.IsManager() = False Then
+            If Networks.ApiControl.IsLicensed() = False Then
                 MsgBox(StringDecoder.T000128, MsgBoxStyle.Exclamation)
                 Exit Sub
             End If
-            If Account.Manager = True Then
-                If dgZmianyModulu.SelectedRows.Count = 0 Then
+            If Networks.DB_Connection = True Then
+                If dgOpTables.SelectedRows.Count = 0 Then
                     MsgBox(StringDecoder.T000127, MsgBoxStyle.Exclamation)
                     Exit Sub
                 End If
                 Cursor = Cursors.WaitCursor
                 UseWaitCursor = True
-                For Each row As DataGridViewRow In dgZmianyModulu.SelectedRows
+                For Each row As DataGridViewRow In dgOpTables.SelectedRows
                     If CInt(row.Cells(0).Value) = 1 Then
                         MsgBox(StringDecoder.T000111, MsgBoxStyle.Exclamation)
                     End If
                 Next
-                For Each row As DataGridViewRow In dgZmianyModulu.SelectedRows
+                For Each row As DataGridViewRow In dgOpTables.SelectedRows
                     Dim IDZmian As Integer = row.Cells(0).Value
 
                     If IDZmian <> 1 Then
-                        For Each ModS As DataGridViewRow In dgGrupy.Rows
+                        For Each ModS As DataGridViewRow In dgOperators.Rows
                             Dim ID As Integer = ModS.Cells(1).Value
                             ' Here column 0 is the checkbox and column 1 the ID, the reverse of
                             ' dgNazwyOddzialy and dgModuly. ModNazwa is therefore -1 or 0.
                             Dim ModNazwa As Integer = ModS.Cells(0).Value
                             If GroupIds.Contains(ID) Then
-                                ZmianyGrup.Zapisz(IDZmian, ID, ModNazwa)
+                                Department.SetProf(IDZmian, ID, ModNazwa)
 
                             End If
 
@@ -332,38 +332,38 @@ Namespace 덫
 
                 UseWaitCursor = False
                 Cursor = Cursors.Default
-                btnUsunGrupy.Enabled = False
+                btnSaveOperators.Enabled = False
             End If
 
         End Sub
 
         Private Sub btnDokonajZmianStanowiska(sender As Object, e As EventArgs)
-            If Account.Current.IsManager() = False Then
+            If Networks.ApiControl.IsLicensed() = False Then
                 MsgBox(StringDecoder.T000128, MsgBoxStyle.Exclamation)
                 Exit Sub
             End If
-            If Account.Manager = True Then
-                If dgStanowiska.SelectedRows.Count = 0 Then
+            If Networks.DB_Connection = True Then
+                If dgWhTables.SelectedRows.Count = 0 Then
                     MsgBox(StringDecoder.T000127, MsgBoxStyle.Exclamation)
                     Exit Sub
                 End If
                 Cursor = Cursors.WaitCursor
                 UseWaitCursor = True
-                For Each row As DataGridViewRow In dgStanowiska.SelectedRows
+                For Each row As DataGridViewRow In dgWhTables.SelectedRows
                     If CInt(row.Cells(0).Value) = 1 Then
                         MsgBox(StringDecoder.T000111, MsgBoxStyle.Exclamation)
                     End If
                 Next
-                For Each row As DataGridViewRow In dgStanowiska.SelectedRows
+                For Each row As DataGridViewRow In dgWhTables.SelectedRows
                     Dim IDZmian As Integer = row.Cells(0).Value
 
                     If IDZmian <> 1 Then
-                        For Each StS As DataGridViewRow In dgModele.Rows
+                        For Each StS As DataGridViewRow In dgWorkingHours.Rows
                             Dim ID As Integer = StS.Cells(1).Value
                             Dim NazwaS As Integer = StS.Cells(0).Value
                             If ModelIds.Contains(ID) Then
 
-                                ZmianyModeli.Zapisz(IDZmian, ID, NazwaS)
+                                RoomDao.SetUserRoom(IDZmian, ID, NazwaS)
 
                             End If
 
@@ -376,39 +376,39 @@ Namespace 덫
 
                 UseWaitCursor = False
                 Cursor = Cursors.Default
-                btnUsunStanowisko.Enabled = False
+                btnSaveWorkingHours.Enabled = False
             End If
 
         End Sub
 
 
         Private Sub btnDokonajZmianGrupyObjektow(sender As Object, e As EventArgs)
-            If Account.Current.IsManager() = False Then
+            If Networks.ApiControl.IsLicensed() = False Then
                 MsgBox(StringDecoder.T000128, MsgBoxStyle.Exclamation)
                 Exit Sub
             End If
-            If Account.Manager = True Then
-                If dgGrupyObjektow.SelectedRows.Count = 0 Then
+            If Networks.DB_Connection = True Then
+                If dgTableGroups.SelectedRows.Count = 0 Then
                     MsgBox(StringDecoder.T000127, MsgBoxStyle.Exclamation)
                     Exit Sub
                 End If
                 Cursor = Cursors.WaitCursor
                 UseWaitCursor = True
-                For Each row As DataGridViewRow In dgGrupyObjektow.SelectedRows
+                For Each row As DataGridViewRow In dgTableGroups.SelectedRows
                     If CInt(row.Cells(0).Value) = 1 Then
                         MsgBox(StringDecoder.T000111, MsgBoxStyle.Exclamation)
                     End If
                 Next
-                For Each row As DataGridViewRow In dgGrupyObjektow.SelectedRows
+                For Each row As DataGridViewRow In dgTableGroups.SelectedRows
                     Dim IDZmian As Integer = row.Cells(0).Value
 
                     If IDZmian <> 1 Then
-                        For Each GOS As DataGridViewRow In dgBudynki.Rows
+                        For Each GOS As DataGridViewRow In dgTableList.Rows
                             Dim ID As Integer = GOS.Cells(1).Value
                             Dim NazwaGOS As Integer = GOS.Cells(0).Value
                             If ServiceIds.Contains(ID) Then
 
-                                ZmianyBudynkow.Zapisz(IDZmian, ID, NazwaGOS)
+                                ResultDao.SetUserResult(IDZmian, ID, NazwaGOS)
 
                             End If
 
@@ -421,80 +421,80 @@ Namespace 덫
 
                 UseWaitCursor = False
                 Cursor = Cursors.Default
-                btnUsunBudynek.Enabled = False
+                btnSaveTables.Enabled = False
             End If
 
         End Sub
 
         Private Sub btnUsunBudynek_Click(sender As Object, e As EventArgs)
-            dgBudynki.ClearSelection()
+            dgTableList.ClearSelection()
             ' Clearing CurrentCell as well as the selection ends any pending cell edit before the
             ' called handler runs.
-            dgBudynki.CurrentCell = Nothing
+            dgTableList.CurrentCell = Nothing
             ' The handler receives Nothing for both sender and e.
-            btnUsunBudynekZmiany(Nothing, Nothing)
+            ListGrid2_SelectionChanged(Nothing, Nothing)
         End Sub
 
         Private Sub btnUsunZmiane_Click(sender As Object, e As EventArgs)
-            dgNazwyOddzialy.ClearSelection()
-            dgNazwyOddzialy.CurrentCell = Nothing
-            btnUsunZmianaNazwyOddzialu(sender, e)
+            dgTypeDefinitions.ClearSelection()
+            dgTypeDefinitions.CurrentCell = Nothing
+            ListGrid6_SelectionChanged(sender, e)
         End Sub
 
         Private Sub btnUsunModul_Click(sender As Object, e As EventArgs)
-            dgModuly.ClearSelection()
-            dgModuly.CurrentCell = Nothing
-            btnUsunModulyZmiany(sender, e)
+            dgButtons.ClearSelection()
+            dgButtons.CurrentCell = Nothing
+            ListGrid5_SelectionChanged(sender, e)
         End Sub
 
         Private Sub btnUsunStanowisko_Click(sender As Object, e As EventArgs)
-            dgModele.ClearSelection()
-            dgModele.CurrentCell = Nothing
-            btnUsunStanowiskoZmiany(sender, e)
+            dgWorkingHours.ClearSelection()
+            dgWorkingHours.CurrentCell = Nothing
+            ListGrid4_SelectionChanged(sender, e)
         End Sub
 
         Private Sub btnUsunGrupy_Click(sender As Object, e As EventArgs)
-            dgGrupy.ClearSelection()
-            dgGrupy.CurrentCell = Nothing
-            btnUsunGrupyZmiany(sender, e)
+            dgOperators.ClearSelection()
+            dgOperators.CurrentCell = Nothing
+            ListGrid3_SelectionChanged(sender, e)
         End Sub
 
         Private Sub btnUsunOpiekunow_Click(sender As Object, e As EventArgs)
-            dgOpiekuni.ClearSelection()
-            dgOpiekuni.CurrentCell = Nothing
-            btnUsunOpiekunZmiany(Nothing, Nothing)
+            dgDetailedOrders.ClearSelection()
+            dgDetailedOrders.CurrentCell = Nothing
+            UsersGrid_Click(Nothing, Nothing)
         End Sub
 
         Private Sub btnUsunZmianyModulu(sender As Object, e As EventArgs)
-            Dim table As DataTable = CType(Dane.PobierzStatusy(), DataTable)
+            Dim table As DataTable = CType(DataQueries.GetListTable(), DataTable)
             For Each row As DataRow In table.Rows
                 ' Only the first row with a matching key is marked Deleted, and then the loop
                 ' stops, so duplicates past the first stay. The table comes fresh from
                 ' PobierzStatusy, and this method makes no call to persist the deletion.
-                If CInt(row(StringDecoder.T000194)) = CInt(dglStatus.SelectedItem(StringDecoder.T000194)) Then
+                If CInt(row(StringDecoder.T000194)) = CInt(cmbMsgSubject.SelectedItem(StringDecoder.T000194)) Then
                     row.Delete()
                     Exit For
                 End If
             Next
             ' This is set before DataSource so the grid keeps its designer columns instead of
             ' generating one per table column. Deleted rows are hidden by the bound view.
-            dgListaModulow.AutoGenerateColumns = False
-            dgListaModulow.DataSource = New BindingSource(table, Nothing)
+            dgViewMessages.AutoGenerateColumns = False
+            dgViewMessages.DataSource = New BindingSource(table, Nothing)
         End Sub
 
         Private Sub btnLogujZmiany(sender As Object, e As EventArgs)
-            If Account.Current.IsManager() = False Then
+            If Networks.ApiControl.IsLicensed() = False Then
                 MsgBox(StringDecoder.T000128, MsgBoxStyle.Exclamation)
                 Exit Sub
             End If
-            If Account.Manager = True Then
+            If Networks.DB_Connection = True Then
                 Dim checks As New List(Of String)
                 Dim ciahcs As New List(Of Integer)
                 ' The status is read before any validation, so a status must be selected even when
                 ' the run will later stop at an empty-list check.
-                Dim State As Integer = dglStatus.SelectedItem(StringDecoder.T000194)
+                Dim State As Integer = cmbMsgSubject.SelectedItem(StringDecoder.T000194)
 
-                For Each mm As DataGridViewRow In dgCustomChanges.Rows
+                For Each mm As DataGridViewRow In dgListOfMsg.Rows
                     Dim cell = TryCast(mm.Cells(0), DataGridViewCheckBoxCell)
                     ' An unset checkbox cell holds Nothing, so the IsNot test must come first.
                     ' With AndAlso, the comparison is skipped for such rows.
@@ -504,7 +504,7 @@ Namespace 덫
 
                 Next
 
-                For Each mm As DataGridViewRow In dgListaModulow.Rows
+                For Each mm As DataGridViewRow In dgViewMessages.Rows
                     Dim cell = TryCast(mm.Cells(0), DataGridViewCheckBoxCell)
                     If cell.Value IsNot Nothing AndAlso cell.Value = True Then
                         ciahcs.Add(mm.Cells(1).Value)
@@ -530,76 +530,76 @@ Namespace 덫
                 UseWaitCursor = True
                 ' Assigning Text discards the previous run's log. The later lines are appended.
                 ' Times use the current culture's short time pattern.
-                txtLogiZmian.Text = DateTime.Now.ToShortTimeString & StringDecoder.T000106
+                txtViewMessages.Text = DateTime.Now.ToShortTimeString & StringDecoder.T000106
                 ' Steps always run in the fixed order Krok1 to Krok7, whatever order the rows are
                 ' ticked in. Each step gets the same State and ID list. A step that returns False
                 ' is logged, and the later steps still run.
                 If checks.Contains(StringDecoder.T000191) Then
 
-                    txtLogiZmian.AppendText(StringDecoder.T000107 & DateTime.Now.ToShortTimeString & StringDecoder.T000195)
-                    If ZmianyStatusu.Krok1(State, ciahcs) Then
-                        txtLogiZmian.AppendText(StringDecoder.T000144)
+                    txtViewMessages.AppendText(StringDecoder.T000107 & DateTime.Now.ToShortTimeString & StringDecoder.T000195)
+                    If RightsCopier.CopyModuleRights(State, ciahcs) Then
+                        txtViewMessages.AppendText(StringDecoder.T000144)
                     Else
-                        txtLogiZmian.AppendText(StringDecoder.T000102)
+                        txtViewMessages.AppendText(StringDecoder.T000102)
                     End If
                 End If
 
                 If checks.Contains(StringDecoder.T000192) Then
-                    txtLogiZmian.AppendText(StringDecoder.T000107 & DateTime.Now.ToShortTimeString & StringDecoder.T000196)
-                    If ZmianyStatusu.Krok2(State, ciahcs) Then
-                        txtLogiZmian.AppendText(StringDecoder.T000144)
+                    txtViewMessages.AppendText(StringDecoder.T000107 & DateTime.Now.ToShortTimeString & StringDecoder.T000196)
+                    If RightsCopier.CopyAccessLevelRights(State, ciahcs) Then
+                        txtViewMessages.AppendText(StringDecoder.T000144)
                     Else
-                        txtLogiZmian.AppendText(StringDecoder.T000102)
+                        txtViewMessages.AppendText(StringDecoder.T000102)
                     End If
                 End If
                 If checks.Contains(StringDecoder.T000193) Then
-                    txtLogiZmian.AppendText(StringDecoder.T000107 & DateTime.Now.ToShortTimeString & StringDecoder.T000197)
-                    If ZmianyStatusu.Krok3(State, ciahcs) Then
-                        txtLogiZmian.AppendText(StringDecoder.T000144)
+                    txtViewMessages.AppendText(StringDecoder.T000107 & DateTime.Now.ToShortTimeString & StringDecoder.T000197)
+                    If RightsCopier.CopyActionLevelRights(State, ciahcs) Then
+                        txtViewMessages.AppendText(StringDecoder.T000144)
                     Else
-                        txtLogiZmian.AppendText(StringDecoder.T000102)
+                        txtViewMessages.AppendText(StringDecoder.T000102)
                     End If
                 End If
 
                 If checks.Contains(StringDecoder.T000201) Then
-                    txtLogiZmian.AppendText(StringDecoder.T000107 & DateTime.Now.ToShortTimeString & StringDecoder.T000198)
-                    If ZmianyStatusu.Krok4(State, ciahcs) Then
-                        txtLogiZmian.AppendText(StringDecoder.T000144)
+                    txtViewMessages.AppendText(StringDecoder.T000107 & DateTime.Now.ToShortTimeString & StringDecoder.T000198)
+                    If RightsCopier.CopyGroupRights(State, ciahcs) Then
+                        txtViewMessages.AppendText(StringDecoder.T000144)
                     Else
-                        txtLogiZmian.AppendText(StringDecoder.T000102)
+                        txtViewMessages.AppendText(StringDecoder.T000102)
                     End If
                 End If
                 If checks.Contains(StringDecoder.T000202) Then
-                    txtLogiZmian.AppendText(StringDecoder.T000107 & DateTime.Now.ToShortTimeString & StringDecoder.T000199)
-                    If ZmianyStatusu.Krok5(State, ciahcs) Then
-                        txtLogiZmian.AppendText(StringDecoder.T000144)
+                    txtViewMessages.AppendText(StringDecoder.T000107 & DateTime.Now.ToShortTimeString & StringDecoder.T000199)
+                    If RightsCopier.CopyResultRights(State, ciahcs) Then
+                        txtViewMessages.AppendText(StringDecoder.T000144)
                     Else
-                        txtLogiZmian.AppendText(StringDecoder.T000102)
+                        txtViewMessages.AppendText(StringDecoder.T000102)
                     End If
                 End If
 
                 If checks.Contains(StringDecoder.T000203) Then
-                    txtLogiZmian.AppendText(StringDecoder.T000107 & DateTime.Now.ToShortTimeString & StringDecoder.T000200)
-                    If ZmianyStatusu.Krok6(State, ciahcs) Then
-                        txtLogiZmian.AppendText(StringDecoder.T000144)
+                    txtViewMessages.AppendText(StringDecoder.T000107 & DateTime.Now.ToShortTimeString & StringDecoder.T000200)
+                    If RightsCopier.CopyRoomRights(State, ciahcs) Then
+                        txtViewMessages.AppendText(StringDecoder.T000144)
                     Else
-                        txtLogiZmian.AppendText(StringDecoder.T000102)
+                        txtViewMessages.AppendText(StringDecoder.T000102)
                     End If
                 End If
 
                 If checks.Contains(StringDecoder.T000204) Then
-                    txtLogiZmian.AppendText(StringDecoder.T000107 & DateTime.Now.ToShortTimeString & StringDecoder.T000205)
-                    If ZmianyStatusu.Krok7(State, ciahcs) Then
-                        txtLogiZmian.AppendText(StringDecoder.T000144)
+                    txtViewMessages.AppendText(StringDecoder.T000107 & DateTime.Now.ToShortTimeString & StringDecoder.T000205)
+                    If RightsCopier.CopyReportRights(State, ciahcs) Then
+                        txtViewMessages.AppendText(StringDecoder.T000144)
                     Else
-                        txtLogiZmian.AppendText(StringDecoder.T000102)
+                        txtViewMessages.AppendText(StringDecoder.T000102)
                     End If
                 End If
 
 
                 ' This closing line is written even when every step failed or none of the ticked
                 ' steps matched.
-                txtLogiZmian.AppendText(StringDecoder.T000112 & DateTime.Now.ToShortTimeString & StringDecoder.T000110)
+                txtViewMessages.AppendText(StringDecoder.T000112 & DateTime.Now.ToShortTimeString & StringDecoder.T000110)
 
 
                 UseWaitCursor = False

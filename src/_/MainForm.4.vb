@@ -4,7 +4,7 @@ Partial Public Class MainForm
 
     Private Sub FirstListGrid_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If e.KeyCode = Keys.Space Then
-            For Each row As DataGridViewRow In FirstListGrid.SelectedRows
+            For Each row As DataGridViewRow In dgListOfMsg.SelectedRows
                 ' An empty cell converts to False, so the first press checks it. Each selected row
                 ' flips on its own, so a mixed selection stays mixed.
                 If row.Cells(0).Value Then row.Cells(0).Value = False Else row.Cells(0).Value = True
@@ -14,7 +14,7 @@ Partial Public Class MainForm
 
     Private Sub SecondListGrid_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
         If e.KeyCode = Keys.Space Then
-            For Each row As DataGridViewRow In SecondListGrid.SelectedRows
+            For Each row As DataGridViewRow In dgViewMessages.SelectedRows
                 ' Same toggle as the first grid. An empty cell converts to False and becomes
                 ' checked.
                 If row.Cells(0).Value Then row.Cells(0).Value = False Else row.Cells(0).Value = True
@@ -23,13 +23,13 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub SaveConnectionButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        If ServerComboBox.Text.Length = 0 Or DatabaseComboBox.Text.Length = 0 Or ConnectionTextBox.Text.Length = 0 Then
+        If txtContactNr.Text.Length = 0 Or txtSaveChanges.Text.Length = 0 Or txtContact14.Text.Length = 0 Then
             MsgBox(App.StringDecoder.MissingConnectionData())
         Else
-            AppState.Connection.ConnectionString = ConnectionTextBox.Text
-            If AppState.Connection.Test() Then
-                AppState.Connection.SaveSettings()
-                AppState.Connection.ApplySettings()
+            Networks.ApiControl.Serial = txtContact14.Text
+            If Networks.ApiControl.Activate() Then
+                Networks.ApiControl.SaveLicenseFile()
+                Networks.ApiControl.LoadLicenseFile()
                 MsgBox(App.StringDecoder.ConnectionSaved(), MsgBoxStyle.Information)
                 ' The settings are saved only after a successful test. Application.Exit returns
                 ' after closing the forms, so a fresh instance is started next and reads the new
@@ -45,7 +45,7 @@ Partial Public Class MainForm
     Private Sub ResetButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         ' With YesNo buttons the only other answer is Yes, so this branch runs only on Yes.
         If MessageBox.Show(App.StringDecoder.ResetQuestion(), App.StringDecoder.ResetTitle(), MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.No Then
-            If AppState.Connection.ResetSettings() Then
+            If Networks.ApiControl.Deactivate() Then
                 MsgBox(App.StringDecoder.ResetDone(), MsgBoxStyle.Information)
                 ' The same exit-then-restart order as after saving a connection.
                 Application.Exit()
@@ -67,27 +67,27 @@ Partial Public Class MainForm
     Private Sub Worker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
         ' This runs on the worker thread. It reaches no controls and passes its outcome back
         ' through e.Result.
-        AppState.Connection.RunCheck()
-        e.Result = AppState.Connection.CheckResult
+        Networks.ApiControl.CheckLicenseStatus()
+        e.Result = Networks.ApiControl.ServerFlag
     End Sub
 
     Private Sub StartButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        StartButton.Enabled = False
-        Worker.RunWorkerAsync()
+        tmrRefresh.Enabled = False
+        bgWorker.RunWorkerAsync()
     End Sub
 
     Private Sub Worker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
         ' The completed event is raised on the thread that started the worker, so showing a form
         ' here is allowed.
         If e.Result = True Then
-            Dim form As New ReportForm
+            Dim form As New FormUpdater
             form.ShowDialog()
         End If
     End Sub
 
     Private Sub SelectAllUsersLink_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        Dim link As LinkLabel = SelectAllUsersLink
-        Dim grid As DataGridView = UsersGrid
+        Dim link As LinkLabel = lnkDetailedOrdersTables
+        Dim grid As DataGridView = dgDetailedOrdersTables
         ' The link's own text records whether the next click selects or deselects.
         If link.Text = App.StringDecoder.SelectAllText() Then
             For i As Integer = 0 To grid.Rows.Count - 1
@@ -103,19 +103,19 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub UsersGrid_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        If AppState.IsAdmin Then
-            LoadRights(True)
+        If Networks.DB_Connection Then
+            덢(True)
             ' RightsGrid is enabled only once at least one user row is selected.
-            If UsersGrid.SelectedRows.Count > 0 Then RightsGrid.Enabled = True
+            If dgDetailedOrdersTables.SelectedRows.Count > 0 Then dgDetailedOrders.Enabled = True
         End If
     End Sub
 
     Private Sub SaveRightsButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        If AppState.Connection.IsAvailable() = False Then
+        If Networks.ApiControl.IsLicensed() = False Then
             MsgBox(App.StringDecoder.DatabaseUnavailable(), MsgBoxStyle.Exclamation)
         Else
-            If AppState.IsAdmin Then
-                If UsersGrid.SelectedRows.Count = 0 Then
+            If Networks.DB_Connection Then
+                If dgDetailedOrdersTables.SelectedRows.Count = 0 Then
                     MsgBox(App.StringDecoder.NoUserSelected(), MsgBoxStyle.Exclamation)
                     Exit Sub
                 End If
@@ -125,14 +125,14 @@ Partial Public Class MainForm
                 Me.UseWaitCursor = True
                 ' Every selected user receives the same set of rights, read from the current state
                 ' of RightsGrid.
-                For Each userRow As DataGridViewRow In UsersGrid.SelectedRows
+                For Each userRow As DataGridViewRow In dgDetailedOrdersTables.SelectedRows
                     Dim userId As Integer = userRow.Cells(0).Value
                     ' The user with id 1 is always skipped and never gets rights written.
                     If userId <> 1 Then
                         ' The single-argument save runs once per user, before that user's
                         ' per-right saves.
-                        PermissionStore.Save(userId)
-                        For Each rightRow As DataGridViewRow In RightsGrid.Rows
+                        M_RecentUsedServerDB.DeleteRecentConnection(userId)
+                        For Each rightRow As DataGridViewRow In dgDetailedOrders.Rows
                             ' The RightsGrid columns are 0 = right id, 1 = granted flag, 2 = item
                             ' id.
                             Dim itemId As Integer = rightRow.Cells(2).Value
@@ -140,13 +140,13 @@ Partial Public Class MainForm
                             Dim granted As Integer = rightRow.Cells(1).Value
                             ' Any nonzero flag counts as granted. For example, 1 or -1 both save
                             ' as True.
-                            PermissionStore.Save(userId, itemId, rightId, granted <> 0)
+                            M_RecentUsedServerDB.SaveRecentConnection(userId, itemId, rightId, granted <> 0)
                         Next
                     End If
                 Next
                 Me.UseWaitCursor = False
                 Me.Cursor = Cursors.Default
-                SaveRightsButton.Enabled = False
+                btnSaveDetailedOrders.Enabled = False
             End If
         End If
     End Sub
@@ -161,29 +161,29 @@ Partial Public Class MainForm
         Dim form As New BackupForm
         form.ShowDialog()
         ' The list is reloaded after the dialog closes, so a backup made there shows up.
-        LoadBackups(False)
+        RefreshGroups(False)
     End Sub
 
     Private Sub BackupsTab_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
-        LoadBackups(False)
+        RefreshGroups(False)
     End Sub
 
     Private Sub RefreshBackupsButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        LoadBackups(False)
+        RefreshGroups(False)
     End Sub
 
     Private Sub GroupsTab_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
-        LoadGroups(False)
+        RefreshModels(False)
     End Sub
 
     Private Sub LogTab_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
-        LoadLog(False)
+        RefreshServices(False)
     End Sub
 
     Private Sub UsersGrid_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs)
         ' Binding selects the first row by default. Clearing it leaves no user selected until one
         ' is clicked.
-        UsersGrid.Rows(0).Selected = False
+        dgDetailedOrdersTables.Rows(0).Selected = False
     End Sub
 
     Private Sub ServerComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)

@@ -9,7 +9,7 @@ Public Class Prof
     ''' </summary>
     Public Shared Function GetAll()
 
-        Dim v_ConnectionString As String = ConnectionInfo.GetConnectionString()
+        Dim v_ConnectionString As String = Constant.GetSQL_ConnectionString()
         Dim v_SelectQuery As String = App.StringDecoder.댙()
         Dim v_ReturnDT As DataTable = New DataTable()
 
@@ -49,7 +49,7 @@ Public Class Prof
 
             Return v_DGridDT
         Catch e As Exception
-            ErrorLog.Write(App.StringDecoder.댙댶() + e.ToString())
+            Networks.debug_log(App.StringDecoder.댙댶() + e.ToString())
         End Try
 
         Return v_ReturnDT
@@ -58,7 +58,7 @@ Public Class Prof
         ' as_ProfID is placed in the query text twice. Both places must stay in step if the query
         ' changes.
         Dim v_SelectQuery As String = App.StringDecoder.댙댨() + CStr(as_ProfID) + App.StringDecoder.댙덎() + CStr(as_ProfID)
-        Dim v_ConnectionString As String = ConnectionInfo.GetConnectionString()
+        Dim v_ConnectionString As String = Constant.GetSQL_ConnectionString()
         Dim v_ReturnDT As DataTable = New DataTable()
         Dim sqlConnect As SqlConnection
 
@@ -96,7 +96,7 @@ Public Class Prof
             End If
 
         Catch ex As SqlException
-            ErrorLog.Write(App.StringDecoder.댙댚() + ex.ToString())
+            Networks.debug_log(App.StringDecoder.댙댚() + ex.ToString())
         End Try
 
         Return Department
@@ -107,7 +107,7 @@ Public Class Prof
     ''' stays applied and False is returned. ID 1 is skipped and reported as True.
     ''' </summary>
     Public Shared Function Delete(ByVal as_ProfID)
-        Dim v_ConnectionString As String = ConnectionInfo.GetConnectionString()
+        Dim v_ConnectionString As String = Constant.GetSQL_ConnectionString()
         Dim v_ReturnDT As DataTable = New DataTable()
         Dim sqlConnect As SqlConnection
 
@@ -126,7 +126,7 @@ Public Class Prof
             sqlCommand.Parameters.Add(App.StringDecoder.뎁(), SqlDbType.Int).Value = as_ProfID
             sqlCommand.ExecuteNonQuery()
         Catch ex As SqlException
-            ErrorLog.Write(App.StringDecoder.덕() + ex.ToString())
+            Networks.debug_log(App.StringDecoder.덕() + ex.ToString())
             Return False
         End Try
         sqlConnect.Close()
@@ -141,7 +141,7 @@ Public Class Prof
     ''' </summary>
     Public Shared Function SetLinks(ByVal as_ProfID As Integer, by_EtaID As Integer, do_DeptID As Integer, don_isInsert As Integer)
 
-        Dim v_ConnectionString As String = ConnectionInfo.GetConnectionString()
+        Dim v_ConnectionString As String = Constant.GetSQL_ConnectionString()
         Dim v_ReturnDT As DataTable = New DataTable()
         Dim sqlConnect As SqlConnection
 
@@ -188,7 +188,7 @@ Public Class Prof
             End If
 
         Catch ex As SqlException
-            ErrorLog.Write(App.StringDecoder.덕() + ex.ToString())
+            Networks.debug_log(App.StringDecoder.덕() + ex.ToString())
             Return False
         End Try
         sqlConnect.Close()
