@@ -215,7 +215,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub SearchBox_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub SearchBox_KeyDown(sender As Object, e As KeyEventArgs) Handles txtRepPass.KeyDown
         If e.KeyCode = Keys.Enter Then Login_Click(sender, e)
     End Sub
 
@@ -226,38 +226,38 @@ Partial Public Class MainForm
     ''' Binding selects the first row by default. Deselecting it leaves the list with no selection
     ''' until the user picks one.
     ''' </summary>
-    Private Sub ListGrid1_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs)
+    Private Sub ListGrid1_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgTables.DataBindingComplete
         dgTables.Rows(0).Selected = False
     End Sub
 
     Private Sub UnusedCellEvent2(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
     End Sub
-    Private Sub ListGrid2_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs)
+    Private Sub ListGrid2_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgTableGroups.DataBindingComplete
         dgTableGroups.Rows(0).Selected = False
     End Sub
 
 
-    Private Sub ListGrid3_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs)
+    Private Sub ListGrid3_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgOpTables.DataBindingComplete
         dgOpTables.Rows(0).Selected = False
     End Sub
 
-    Private Sub ListGrid4_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs)
+    Private Sub ListGrid4_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgWhTables.DataBindingComplete
         dgWhTables.Rows(0).Selected = False
     End Sub
 
-    Private Sub ListGrid5_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs)
+    Private Sub ListGrid5_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgButtonsTables.DataBindingComplete
         dgButtonsTables.Rows(0).Selected = False
     End Sub
 
 
-    Private Sub ListGrid6_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs)
+    Private Sub ListGrid6_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgTypeDefTables.DataBindingComplete
         dgTypeDefTables.Rows(0).Selected = False
     End Sub
 
 
 #Region "All click on LinkLabels"
 
-    Private Sub SelectAllLink1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub SelectAllLink1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkTables.LinkClicked
         Dim sl As LinkLabel = lnkTables
         Dim gd As DataGridView = dgTables
         ' The link's own text tracks which action comes next. While it equals 뎃덒(), every row gets
@@ -275,7 +275,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SelectAllLink2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub SelectAllLink2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkTypeDefTables.LinkClicked
         Dim sl As LinkLabel = lnkTypeDefTables
         Dim gd As DataGridView = dgTypeDefTables
         If sl.Text = App.StringDecoder.뎃덒() Then
@@ -291,7 +291,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SelectAllLink3_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub SelectAllLink3_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkButtonsTables.LinkClicked
         Dim sl As LinkLabel = lnkButtonsTables
         Dim gd As DataGridView = dgButtonsTables
         If sl.Text = App.StringDecoder.뎃덒() Then
@@ -307,8 +307,8 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SelectAllLink4_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
-        Dim sl As LinkLabel = lnkTypeDefTables
+    Private Sub SelectAllLink4_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkOpTables.LinkClicked
+        Dim sl As LinkLabel = lnkOpTables
         Dim gd As DataGridView = dgOpTables
         If sl.Text = App.StringDecoder.뎃덒() Then
             For x = 0 To gd.Rows.Count - 1
@@ -323,7 +323,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SelectAllLink5_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub SelectAllLink5_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkWhTables.LinkClicked
         Dim sl As LinkLabel = lnkWhTables
         Dim gd As DataGridView = dgWhTables
         If sl.Text = App.StringDecoder.뎃덒() Then
@@ -339,7 +339,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SelectAllLink6_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub SelectAllLink6_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkTableGroups.LinkClicked
         Dim sl As LinkLabel = lnkTableGroups
         Dim gd As DataGridView = dgTableGroups
         If sl.Text = App.StringDecoder.뎃덒() Then
@@ -357,46 +357,46 @@ Partial Public Class MainForm
 
 #End Region
 
-    Private Sub ReloadOnChangeA1(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeA1(sender As Object, e As System.EventArgs) Handles cmbReconfirmAuto.SelectedIndexChanged
         RefreshDevices(False)
     End Sub
 
-    Private Sub ReloadOnChangeA2(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeA2(sender As Object, e As System.EventArgs) Handles cmbAutoMode.SelectedIndexChanged
         RefreshDevices(False)
     End Sub
 
-    Private Sub ReloadOnChangeA3(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeA3(sender As Object, e As System.EventArgs) Handles chbAutoQD.CheckedChanged
         RefreshDevices(False)
     End Sub
 
-    Private Sub ReloadOnChangeA4(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeA4(sender As Object, e As System.EventArgs) Handles chbAutoQMi.CheckedChanged
         RefreshDevices(False)
     End Sub
 
-    Private Sub ReloadOnChangeA5(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeA5(sender As Object, e As System.EventArgs) Handles chbAutoQManu.CheckedChanged
         RefreshDevices(False)
     End Sub
 
-    Private Sub ReloadOnChangeA6(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeA6(sender As Object, e As System.EventArgs) Handles chbAutoQComp.CheckedChanged
         RefreshDevices(False)
     End Sub
 
-    Private Sub ReloadOnChangeA7(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeA7(sender As Object, e As System.EventArgs) Handles chbAutoQOther.CheckedChanged
         RefreshDevices(False)
     End Sub
 
-    Private Sub ReloadOnChangeA8(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeA8(sender As Object, e As System.EventArgs) Handles chbPrintOut.CheckedChanged
         RefreshDevices(False)
     End Sub
 
-    Private Sub ReloadOnChangeA9(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeA9(sender As Object, e As System.EventArgs) Handles chbActive.CheckedChanged
         RefreshDevices(False)
     End Sub
 
     Private Sub UnusedEvent2(sender As Object, e As System.EventArgs)
     End Sub
 
-    Private Sub ReloadOnEnter_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub ReloadOnEnter_KeyDown(sender As Object, e As KeyEventArgs) Handles txtAutoCity.KeyDown
         If e.KeyCode = Keys.Enter Then
             RefreshDevices(False)
         End If
@@ -406,7 +406,7 @@ Partial Public Class MainForm
     ''' Each write to column 0 raises CellValueChanged for 댨, so every changed row's id is recorded
     ''' in DeviceIds and becomes part of the next save.
     ''' </summary>
-    Private Sub CheckAllLink_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub CheckAllLink_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkOrders.LinkClicked
         Dim sl As LinkLabel = lnkOrders
         Dim gd As DataGridView = dgOrdersToConfirm
         If sl.Text = App.StringDecoder.뎃덒() Then
@@ -425,7 +425,7 @@ Partial Public Class MainForm
     Private Sub UnusedCellEvent3(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
     End Sub
 
-    Private Sub CheckGrid_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub CheckGrid_KeyDown(sender As Object, e As KeyEventArgs) Handles dgOrdersToConfirm.KeyDown
         If e.KeyCode = Keys.Space Then
             For Each row As DataGridViewRow In dgOrdersToConfirm.SelectedRows
                 ' CBool maps CheckState.Indeterminate (2) to True and Nothing to False. An
@@ -439,7 +439,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ListGrid1_SelectionChanged(sender As Object, e As System.EventArgs)
+    Private Sub ListGrid1_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgTables.SelectionChanged
         If Networks.DB_Connection Then
             RefreshDevices(True)
             ' 댨 is only ever enabled here, once a row in 덆 has been selected.
@@ -449,80 +449,70 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    ''' <summary>
-    ''' Setting CurrentCell to Nothing ends any pending edit in 댨 before the reload reads its
-    ''' values.
-    ''' </summary>
-    Private Sub ResetCheckGridAndReload(sender As Object, e As System.EventArgs)
-        dgOrdersToConfirm.ClearSelection()
-        dgOrdersToConfirm.CurrentCell = Nothing
-        ListGrid1_SelectionChanged(sender, e)
-    End Sub
-
-    Private Sub ReloadOnChangeB1(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeB1(sender As Object, e As System.EventArgs) Handles chbOpRight.CheckedChanged
         RefreshGroups(False)
     End Sub
 
-    Private Sub ReloadOnChangeB2(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeB2(sender As Object, e As System.EventArgs) Handles chbOpSupport.CheckedChanged
         RefreshGroups(False)
     End Sub
 
-    Private Sub ReloadOnChangeB3(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeB3(sender As Object, e As System.EventArgs) Handles chbOpTables.CheckedChanged
         RefreshGroups(False)
     End Sub
 
-    Private Sub ReloadOnChangeB4(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeB4(sender As Object, e As System.EventArgs) Handles chbOpKelner.CheckedChanged
         RefreshGroups(False)
     End Sub
 
-    Private Sub ReloadOnChangeB5(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeB5(sender As Object, e As System.EventArgs) Handles chbOpSuperAdmin.CheckedChanged
         RefreshGroups(False)
     End Sub
 
-    Private Sub ReloadOnChangeB6(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeB6(sender As Object, e As System.EventArgs) Handles chbOpTypeDefinitions.CheckedChanged
         RefreshGroups(False)
     End Sub
 
-    Private Sub ReloadOnChangeB7(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeB7(sender As Object, e As System.EventArgs) Handles chbOpOther.CheckedChanged
         RefreshGroups(False)
     End Sub
 
-    Private Sub ReloadOnChangeC1(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeC1(sender As Object, e As System.EventArgs) Handles chbWhToday.CheckedChanged
         RefreshModels(CObj(False))
     End Sub
 
-    Private Sub ReloadOnChangeC2(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeC2(sender As Object, e As System.EventArgs) Handles chbWhRight.CheckedChanged
         RefreshModels(CObj(False))
     End Sub
 
-    Private Sub ReloadOnChangeC3(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeC3(sender As Object, e As System.EventArgs) Handles chbWhSupport.CheckedChanged
         RefreshModels(CObj(False))
     End Sub
 
-    Private Sub ReloadOnChangeC4(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeC4(sender As Object, e As System.EventArgs) Handles chbWhTables.CheckedChanged
         RefreshModels(CObj(False))
     End Sub
 
-    Private Sub ReloadOnChangeC5(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeC5(sender As Object, e As System.EventArgs) Handles chbWhKelner.CheckedChanged
         RefreshModels(CObj(False))
     End Sub
 
     Private Sub UnusedEvent3(sender As Object, e As System.EventArgs)
     End Sub
 
-    Private Sub ReloadOnChangeC6(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeC6(sender As Object, e As System.EventArgs) Handles chbWhSuperAdmin.CheckedChanged
         RefreshModels(CObj(False))
     End Sub
 
-    Private Sub ReloadOnChangeC7(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeC7(sender As Object, e As System.EventArgs) Handles chbWhTypeDefinitions.CheckedChanged
         RefreshModels(CObj(False))
     End Sub
 
-    Private Sub ReloadOnChangeC8(sender As Object, e As System.EventArgs)
+    Private Sub ReloadOnChangeC8(sender As Object, e As System.EventArgs) Handles chbWhOther.CheckedChanged
         RefreshModels(CObj(False))
     End Sub
 
-    Private Sub ListGrid4_SelectionChanged(sender As Object, e As System.EventArgs)
+    Private Sub ListGrid4_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgWhTables.SelectionChanged
         If Networks.DB_Connection Then
             RefreshModels(CObj(True))
             If dgWhTables.SelectedRows.Count > 0 Then
@@ -531,7 +521,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ListGrid3_SelectionChanged(sender As Object, e As System.EventArgs)
+    Private Sub ListGrid3_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgOpTables.SelectionChanged
         If Networks.DB_Connection Then
             RefreshGroups(True)
             If dgOpTables.SelectedRows.Count > 0 Then
@@ -540,7 +530,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ListGrid2_SelectionChanged(sender As Object, e As System.EventArgs)
+    Private Sub ListGrid2_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgTableGroups.SelectionChanged
         If Networks.DB_Connection Then
             RefreshServices(True)
             If dgTableGroups.SelectedRows.Count > 0 Then
@@ -549,7 +539,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ListGrid6_SelectionChanged(sender As Object, e As System.EventArgs)
+    Private Sub ListGrid6_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgTypeDefTables.SelectionChanged
         If Networks.DB_Connection Then
             덄(True)
             If dgTypeDefTables.SelectedRows.Count > 0 Then
@@ -558,7 +548,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ListGrid5_SelectionChanged(sender As Object, e As System.EventArgs)
+    Private Sub ListGrid5_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgButtonsTables.SelectionChanged
         If Networks.DB_Connection Then
             댍(True)
             If dgButtonsTables.SelectedRows.Count > 0 Then
@@ -567,7 +557,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SaveButton_Click(sender As Object, e As System.EventArgs)
+    Private Sub SaveButton_Click(sender As Object, e As System.EventArgs) Handles btnSaveOrders.Click
         If Networks.ApiControl.IsLicensed() = False Then
             MsgBox(App.StringDecoder.뎃댑(), MsgBoxStyle.Exclamation)
             Return
@@ -620,7 +610,17 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub CheckGrid_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
+    ''' <summary>
+    ''' Setting CurrentCell to Nothing ends any pending edit in 댨 before the reload reads its
+    ''' values.
+    ''' </summary>
+    Private Sub ResetCheckGridAndReload(sender As Object, e As System.EventArgs) Handles btnSaveOrders.Click
+        dgOrdersToConfirm.ClearSelection()
+        dgOrdersToConfirm.CurrentCell = Nothing
+        ListGrid1_SelectionChanged(sender, e)
+    End Sub
+
+    Private Sub CheckGrid_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles dgOrdersToConfirm.CellValueChanged
         Try
             If Networks.DB_Connection Then
                 ' Every changed row's id is collected, even when the value is later toggled back,
@@ -635,7 +635,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub CheckGrid_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs)
+    Private Sub CheckGrid_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgOrdersToConfirm.CellMouseUp
         ' Ending the edit on mouse-up commits the checkbox click at once. CellValueChanged then
         ' fires without waiting for the cell to lose focus.
         If e.ColumnIndex = 0 And e.RowIndex > -1 Then
@@ -646,7 +646,7 @@ Partial Public Class MainForm
     Private Sub UnusedCellEvent4(sender As Object, e As DataGridViewCellEventArgs)
     End Sub
 
-    Private Sub GroupGrid_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub GroupGrid_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles dgOperators.CellValueChanged
         Try
             If Networks.DB_Connection Then
                 Dim id As Integer = CInt(dgOperators.Rows(e.RowIndex).Cells(1).Value)
@@ -659,7 +659,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub GroupGrid_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs)
+    Private Sub GroupGrid_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgOperators.CellMouseUp
         If e.ColumnIndex = 0 And e.RowIndex > -1 Then
             dgOperators.EndEdit()
         End If
@@ -668,13 +668,13 @@ Partial Public Class MainForm
     Private Sub UnusedCellEvent5(sender As Object, e As DataGridViewCellEventArgs)
     End Sub
 
-    Private Sub ModelGrid_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs)
+    Private Sub ModelGrid_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgWorkingHours.CellMouseUp
         If e.ColumnIndex = 0 And e.RowIndex > -1 Then
             dgWorkingHours.EndEdit()
         End If
     End Sub
 
-    Private Sub ItemGrid_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs)
+    Private Sub ItemGrid_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgDetailedOrders.CellMouseUp
         ' Both checkbox columns of 댙덴 commit on click, since column 1 drives the exclusive
         ' clearing below.
         If (e.ColumnIndex = 0 Or e.ColumnIndex = 1) And e.RowIndex > -1 Then
@@ -682,7 +682,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ItemGrid_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub ItemGrid_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles dgDetailedOrders.CellValueChanged
         Dim id As Integer
         Try
             If Networks.DB_Connection Then
@@ -706,7 +706,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub ModelGrid_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub ModelGrid_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles dgWorkingHours.CellValueChanged
         Try
             If Networks.DB_Connection Then
                 Dim id As Integer = CInt(dgWorkingHours.Rows(e.RowIndex).Cells(1).Value)
@@ -719,7 +719,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub LinkGrid2_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs)
+    Private Sub LinkGrid2_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgTableList.CellMouseUp
         If e.ColumnIndex = 0 And e.RowIndex > -1 Then
             dgTableList.EndEdit()
         End If

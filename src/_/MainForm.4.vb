@@ -2,7 +2,7 @@ Namespace 덫
 Partial Public Class MainForm
     Inherits Form
 
-    Private Sub FirstListGrid_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub FirstListGrid_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgListOfMsg.KeyDown
         If e.KeyCode = Keys.Space Then
             For Each row As DataGridViewRow In dgListOfMsg.SelectedRows
                 ' An empty cell converts to False, so the first press checks it. Each selected row
@@ -12,7 +12,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SecondListGrid_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub SecondListGrid_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgViewMessages.KeyDown
         If e.KeyCode = Keys.Space Then
             For Each row As DataGridViewRow In dgViewMessages.SelectedRows
                 ' Same toggle as the first grid. An empty cell converts to False and becomes
@@ -22,7 +22,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SaveConnectionButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SaveConnectionButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPrintDetails.Click
         If txtContactNr.Text.Length = 0 Or txtSaveChanges.Text.Length = 0 Or txtContact14.Text.Length = 0 Then
             MsgBox(App.StringDecoder.MissingConnectionData())
         Else
@@ -42,7 +42,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ResetButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ResetButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         ' With YesNo buttons the only other answer is Yes, so this branch runs only on Yes.
         If MessageBox.Show(App.StringDecoder.ResetQuestion(), App.StringDecoder.ResetTitle(), MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.No Then
             If Networks.ApiControl.Deactivate() Then
@@ -56,27 +56,27 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub HelpLink_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub HelpLink_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkContact2.LinkClicked
         Process.Start(App.StringDecoder.HelpUrl())
     End Sub
 
-    Private Sub WebsiteLink_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub WebsiteLink_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkContact1.LinkClicked
         Process.Start(App.StringDecoder.WebsiteUrl())
     End Sub
 
-    Private Sub Worker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub Worker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgWorker.DoWork
         ' This runs on the worker thread. It reaches no controls and passes its outcome back
         ' through e.Result.
         Networks.ApiControl.CheckLicenseStatus()
         e.Result = Networks.ApiControl.ServerFlag
     End Sub
 
-    Private Sub StartButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StartButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrRefresh.Tick
         tmrRefresh.Enabled = False
         bgWorker.RunWorkerAsync()
     End Sub
 
-    Private Sub Worker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    Private Sub Worker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgWorker.RunWorkerCompleted
         ' The completed event is raised on the thread that started the worker, so showing a form
         ' here is allowed.
         If e.Result = True Then
@@ -85,7 +85,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SelectAllUsersLink_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub SelectAllUsersLink_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkDetailedOrdersTables.LinkClicked
         Dim link As LinkLabel = lnkDetailedOrdersTables
         Dim grid As DataGridView = dgDetailedOrdersTables
         ' The link's own text records whether the next click selects or deselects.
@@ -102,7 +102,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub UsersGrid_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UsersGrid_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgDetailedOrdersTables.SelectionChanged
         If Networks.DB_Connection Then
             덢(True)
             ' RightsGrid is enabled only once at least one user row is selected.
@@ -110,7 +110,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SaveRightsButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SaveRightsButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSaveDetailedOrders.Click
         If Networks.ApiControl.IsLicensed() = False Then
             MsgBox(App.StringDecoder.DatabaseUnavailable(), MsgBoxStyle.Exclamation)
         Else
@@ -151,50 +151,56 @@ Partial Public Class MainForm
         End If
     End Sub
 
+    Private Sub btnUsunOpiekunow_Click(sender As Object, e As EventArgs) Handles btnSaveDetailedOrders.Click
+        dgDetailedOrders.ClearSelection()
+        dgDetailedOrders.CurrentCell = Nothing
+        UsersGrid_Click(Nothing, Nothing)
+    End Sub
+
     Private Sub UsersGrid_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
     End Sub
 
     Private Sub RightsGrid_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
     End Sub
 
-    Private Sub BackupButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BackupButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAddOp.Click
         Dim form As New BackupForm
         form.ShowDialog()
         ' The list is reloaded after the dialog closes, so a backup made there shows up.
         RefreshGroups(False)
     End Sub
 
-    Private Sub BackupsTab_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BackupsTab_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbType.SelectedIndexChanged
         RefreshGroups(False)
     End Sub
 
-    Private Sub RefreshBackupsButton_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RefreshBackupsButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAutoSearchOperators.TextChanged
         RefreshGroups(False)
     End Sub
 
-    Private Sub GroupsTab_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub GroupsTab_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAutoSearchWorkingHours.TextChanged
         RefreshModels(False)
     End Sub
 
-    Private Sub LogTab_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LogTab_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSearchTables.TextChanged
         RefreshServices(False)
     End Sub
 
-    Private Sub UsersGrid_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs)
+    Private Sub UsersGrid_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles dgDetailedOrdersTables.DataBindingComplete
         ' Binding selects the first row by default. Clearing it leaves no user selected until one
         ' is clicked.
         dgDetailedOrdersTables.Rows(0).Selected = False
     End Sub
 
-    Private Sub ServerComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ServerComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLogin.TextChanged
         _loginSucceeded = True
     End Sub
 
-    Private Sub DatabaseComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DatabaseComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtName.TextChanged
         _loginSucceeded = True
     End Sub
 
-    Private Sub ConnectionTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ConnectionTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPass.TextChanged
         _loginSucceeded = True
     End Sub
 

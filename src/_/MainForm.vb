@@ -34,7 +34,7 @@ Partial Public Class MainForm
     ''' The third value is passed through 댣.댺.덫 before it is written; the first two are written as
     ''' typed.
     ''' </summary>
-    Private Sub SaveSettings_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SaveSettings_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnUserUpdateData.Click
         IniController.WritePrivateProfileString(App.StringDecoder.뎃댸(), App.StringDecoder.뎃댚(), Me.txtLogin.Text, App.StringDecoder.뎃댽())
         IniController.WritePrivateProfileString(App.StringDecoder.뎃댸(), App.StringDecoder.뎃댕(), Me.txtName.Text, App.StringDecoder.뎃댽())
         IniController.WritePrivateProfileString(App.StringDecoder.뎃댸(), App.StringDecoder.뎃댩(), Networks.encryptDB.Encryption(Me.txtPass.Text), App.StringDecoder.뎃댽())
@@ -103,11 +103,11 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ClearPassword_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ClearPassword_Click(ByVal sender As Object, ByVal e As EventArgs) Handles txtRepPass.Click
         Me.txtRepPass.Text = vbNullString
     End Sub
 
-    Private Sub LoginTab_Enter(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub LoginTab_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles cmbAccess.Enter
         'moduł aktualizujący listę w logowaniu przy kliknięciu
         On Error Resume Next
         Me.Cursor = Cursors.WaitCursor
@@ -127,7 +127,7 @@ Partial Public Class MainForm
     Private Sub Filter_Enter(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub Tabs_Selecting(sender As Object, e As TabControlCancelEventArgs)
+    Private Sub Tabs_Selecting(sender As Object, e As TabControlCancelEventArgs) Handles TabControlMain.Selecting
         ' A disabled TabPage can still be selected in Windows Forms, so the selection is cancelled
         ' here; this is what actually keeps locked tabs closed.
         If Not e.TabPage.Enabled Then 'blokada zakladek
@@ -139,7 +139,7 @@ Partial Public Class MainForm
     Private Sub Tabs_DrawItem(ByVal sender As Object, ByVal e As DrawItemEventArgs)
     End Sub
 
-    Private Sub Login_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Login_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAddNewUser.Click
         'moduł do logowania i dynamicznej aktualizacji listy
         Me.lblLoginBadData.Visible = False
         Dim bel As Object
