@@ -1,7 +1,7 @@
 Public Class LoginTabTests
     <Fact>
     Public Sub LoadTabsDataWithoutLoginKeepsTabsLocked()
-        Using form As New MainForm()
+        Using form = NewForm()
             Constant.SettingsKey(StringDecoder.뎃덋()) = False
             Networks.DB_Connection = True
             form.LoadTabsData()
