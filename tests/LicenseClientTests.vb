@@ -9,13 +9,13 @@ Public Class LicenseClientTests
     End Function
 
     ''' <summary>Fixed hardware values, as LicenseClient collects them on a machine.</summary>
-    Private Shared Function OnThisMachine(client As LicenseClient) As LicenseClient
-        client.MachineName = "host"
-        client.MainboardId = "board"
-        client.CpuId = "cpu"
-        client.ProductKeyDefault = "key-default"
-        client.ProductKeyOem = "key-oem"
-        client.ProductKeyBackup = "key-backup"
+    Private Shared Function OnMachine(client As LicenseClient, machine As String) As LicenseClient
+        client.MachineName = machine
+        client.MainboardId = machine & "-board"
+        client.CpuId = machine & "-cpu"
+        client.ProductKeyDefault = machine & "-key-default"
+        client.ProductKeyOem = machine & "-key-oem"
+        client.ProductKeyBackup = machine & "-key-backup"
         Return client
     End Function
 
@@ -28,17 +28,11 @@ Public Class LicenseClientTests
 
     <Fact>
     Public Sub FileSavedForOtherHardwareIsBlocked()
-        Dim other = FreshClient()
+        Dim other = OnMachine(FreshClient(), "other")
         other.Serial = "S-1"
         other.AuthCode = ""
-        other.MachineName = "other-machine"
-        other.MainboardId = "other-board"
-        other.CpuId = "other-cpu"
-        other.ProductKeyDefault = "k1"
-        other.ProductKeyOem = "k2"
-        other.ProductKeyBackup = "k3"
         other.SaveLicenseFile()
-        Dim client = OnThisMachine(New LicenseClient())
+        Dim client = OnMachine(New LicenseClient(), "host")
         Assert.Equal(False, client.IsLicensed())
         Assert.Equal(LicenseClient.LicenseBlocked, client.LicenseState)
         Assert.Equal(StringDecoder.댙댴(), client.GetStateMessage())
@@ -46,12 +40,12 @@ Public Class LicenseClientTests
 
     <Fact>
     Public Sub ExpiredTrialIsBlocked()
-        Dim trial = OnThisMachine(FreshClient())
+        Dim trial = OnMachine(FreshClient(), "host")
         trial.Serial = ""
         trial.Status = 1
         trial.ReleaseDate = Date.Now.AddDays(-1)
         trial.SaveLicenseFile()
-        Dim client = OnThisMachine(New LicenseClient())
+        Dim client = OnMachine(New LicenseClient(), "host")
         Assert.Equal(False, client.IsLicensed())
         Assert.Equal(LicenseClient.LicenseBlocked, client.LicenseState)
         Assert.Equal(2, client.Status)
