@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Linq
 Imports System.Reflection
 
 Module FormDriver
@@ -37,6 +38,23 @@ Module FormDriver
             table.Rows.Add(id, "user" & id)
         Next
         Return table
+    End Function
+
+    ''' <summary>Runs an action and closes every message box it shows; returns how many there were.</summary>
+    Function CloseMessageBoxes(action As Action) As Integer
+        Dim shown As Integer = 0
+        Using closer As New Timer With {.Interval = 100}
+            AddHandler closer.Tick,
+                Sub()
+                    For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                        shown += 1
+                        box.Close()
+                    Next
+                End Sub
+            closer.Start()
+            action()
+        End Using
+        Return shown
     End Function
 
     ''' <summary>A MainForm whose update-check timer is stopped.</summary>

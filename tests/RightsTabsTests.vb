@@ -71,6 +71,28 @@ Public Class RightsTabsTests
         End Using
     End Sub
 
+    ''' <summary>Each user list's refresh hands the busy flag back, whichever way it ends.</summary>
+    <Fact>
+    Public Sub EveryUserListStaysResponsiveAfterARefreshThatStopsEarly()
+        Using form = NewForm()
+            For Each grid In {form.dgTables, form.dgTableGroups, form.dgWhTables, form.dgOpTables,
+                              form.dgTypeDefTables, form.dgButtonsTables, form.dgDetailedOrdersTables}
+                ' Id 0 ends the refresh early; an empty id ends it in its Catch, with a message.
+                Dim noId = Users(0)
+                noId.Rows.Add(DBNull.Value, "none")
+                Networks.DB_Connection = False
+                grid.DataSource = noId
+                grid.ClearSelection()
+                Networks.DB_Connection = True
+                grid.Rows(0).Selected = True
+                Assert.True(Networks.DB_Connection, grid.Name)
+                grid.ClearSelection()
+                Assert.Equal(1, CloseMessageBoxes(Sub() grid.Rows(1).Selected = True))
+                Assert.True(Networks.DB_Connection, grid.Name)
+            Next
+        End Using
+    End Sub
+
     <Fact>
     Public Sub PrivilegesFilterReloadsTheRightsAndEndsAtTheDatabaseStep()
         Using form = NewForm()

@@ -12,6 +12,12 @@ Public Class SettingsRulesTests
     End Sub
 
     <Fact>
+    Public Sub CryptoHelperGivesBackTextBeyondAscii()
+        Dim helper As New CryptoHelper()
+        Assert.Equal("암호 zażółć", helper.Decrypt(helper.Encrypt("암호 zażółć")))
+    End Sub
+
+    <Fact>
     Public Sub ProgramVersionIsTheFirstThreeParts()
         ' The program's version is 1.0.0.0 (src/App.vbproj).
         Assert.Equal(String.Join(StringDecoder.뎃덀(), {"1", "0", "0"}), Networks.Program_Version())

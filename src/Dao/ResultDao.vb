@@ -62,6 +62,7 @@ Public Class ResultDao
             Return tempDt
         Catch ex As Exception
             Networks.debug_log(Localization.StringDecoder.ResultListError() & ex.ToString)
+            conn?.Close()
             ' On failure the unrenamed table is returned. It may be empty or carry the source
             ' column names.
             Return returnDt
@@ -70,8 +71,8 @@ Public Class ResultDao
 
     ''' <summary>
     ''' Returns the item ids linked to the user. The Integer is appended as text, so only digits and
-    ''' a minus sign reach the query. An SQL error is logged and yields an empty list, the same as a
-    ''' user with no results. Other exceptions propagate.
+    ''' a minus sign reach the query. An SQL error is logged and then thrown on, so that a failed
+    ''' read is not taken for a user with no results. Other exceptions propagate.
     ''' </summary>
     Public Shared Function GetUserResults(rid As Integer)
         Dim commandStr As String = Localization.StringDecoder.ResultUserQuery() & rid
@@ -103,6 +104,8 @@ Public Class ResultDao
 
         Catch ex As SqlClient.SqlException
             Networks.debug_log(Localization.StringDecoder.ResultUserError() & ex.ToString)
+            conn.Close()
+            Throw
         End Try
 
         Return returnLst
@@ -131,6 +134,7 @@ Public Class ResultDao
             cmd.ExecuteNonQuery()
         Catch ex As SqlException
             Networks.debug_log(Localization.StringDecoder.SaveRightsError() & ex.ToString)
+            conn.Close()
             Return False
         End Try
 
@@ -177,6 +181,7 @@ Public Class ResultDao
 
         Catch ex As SqlException
             Networks.debug_log(Localization.StringDecoder.SaveRightsError() & ex.ToString)
+            conn.Close()
             Return False
         End Try
 

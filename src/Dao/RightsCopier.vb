@@ -1,8 +1,8 @@
 Namespace Dao
 ''' <summary>
 ''' Copies one user's rights in one category to each user in a list. Every Copy method reads the
-''' source once, logs the first exception and returns False, and otherwise returns True. An empty
-''' target list writes nothing and returns True.
+''' source once, logs the first exception and returns False, stops with False at the first write
+''' that fails, and otherwise returns True. An empty target list writes nothing and returns True.
 ''' </summary>
 Public Class RightsCopier
     ''' <summary>
@@ -36,9 +36,9 @@ Public Class RightsCopier
             For Each targetId As Integer In targetIds
                 For Each row As DataRow In modulesDt.Rows
                     If sourceModules.Contains(CInt(row(Localization.StringDecoder.IdColumn()))) Then
-                        Permissions.UpdateMemberPermission(targetId, CInt(row(Localization.StringDecoder.IdColumn())), True)
+                        If Not Permissions.UpdateMemberPermission(targetId, CInt(row(Localization.StringDecoder.IdColumn())), True) Then Return False
                     Else
-                        Permissions.UpdateMemberPermission(targetId, CInt(row(Localization.StringDecoder.IdColumn())), False)
+                        If Not Permissions.UpdateMemberPermission(targetId, CInt(row(Localization.StringDecoder.IdColumn())), False) Then Return False
                     End If
                 Next
             Next
@@ -63,10 +63,10 @@ Public Class RightsCopier
             For Each targetId As Integer In targetIds
                 ' The target's entries are cleared before the source's are written, so no level
                 ' the source lacks stays on the target.
-                Eta.Delete(targetId)
+                If Not Eta.Delete(targetId) Then Return False
 
                 For Each pair As KeyValuePair(Of Integer, List(Of Integer)) In levels
-                    Eta.SetLinks(targetId, pair.Key, If(pair.Value.Contains(1), 0, 1), If(pair.Value.Contains(2), 0, 1))
+                    If Not Eta.SetLinks(targetId, pair.Key, If(pair.Value.Contains(1), 0, 1), If(pair.Value.Contains(2), 0, 1)) Then Return False
                 Next
             Next
         Catch ex As Exception
@@ -87,10 +87,10 @@ Public Class RightsCopier
             levels = Prof.GetDepartments(sourceId)
 
             For Each targetId As Integer In targetIds
-                Prof.Delete(targetId)
+                If Not Prof.Delete(targetId) Then Return False
 
                 For Each pair As KeyValuePair(Of Integer, List(Of Integer)) In levels
-                    Prof.SetLinks(targetId, pair.Key, If(pair.Value.Contains(1), 0, 1), If(pair.Value.Contains(2), 0, 1))
+                    If Not Prof.SetLinks(targetId, pair.Key, If(pair.Value.Contains(1), 0, 1), If(pair.Value.Contains(2), 0, 1)) Then Return False
                 Next
             Next
         Catch ex As Exception
@@ -108,10 +108,10 @@ Public Class RightsCopier
 
             For Each targetId As Integer In targetIds
                 ' Each target is cleared and then gets every source group with status 0.
-                Department.Delete(targetId)
+                If Not Department.Delete(targetId) Then Return False
 
                 For Each groupId As Integer In groups
-                    Department.SetProf(targetId, groupId, 0)
+                    If Not Department.SetProf(targetId, groupId, 0) Then Return False
                 Next
             Next
         Catch ex As Exception
@@ -123,10 +123,10 @@ Public Class RightsCopier
     End Function
 
     ''' <summary>
-    ''' GetUserResults returns an empty list on an SQL error, so a failed read still clears every
-    ''' target and assigns nothing. DeleteUserResults and SetUserResult log SQL errors and return
-    ''' False instead of throwing. Those values are not checked here, so this method can still
-    ''' return True. User id 1 is left unchanged by both calls.
+    ''' GetUserResults throws on an SQL error, so a failed read clears no target and the copy returns
+    ''' False.
+    ''' DeleteUserResults and SetUserResult log SQL errors and return False instead of throwing, and
+    ''' the first False ends the copy with False. User id 1 is left unchanged by both calls.
     ''' </summary>
     Public Shared Function CopyResultRights(sourceId As Integer, targetIds As List(Of Integer))
         Try
@@ -134,11 +134,11 @@ Public Class RightsCopier
             results = ResultDao.GetUserResults(sourceId)
 
             For Each targetId As Integer In targetIds
-                ResultDao.DeleteUserResults(targetId)
+                If Not ResultDao.DeleteUserResults(targetId) Then Return False
 
                 For Each resultId As Integer In results
                     ' Status 0 selects ResultQueryForStatusZero in SetUserResult.
-                    ResultDao.SetUserResult(targetId, resultId, 0)
+                    If Not ResultDao.SetUserResult(targetId, resultId, 0) Then Return False
                 Next
             Next
         Catch ex As Exception
@@ -150,8 +150,8 @@ Public Class RightsCopier
     End Function
 
     ''' <summary>
-    ''' Same behaviour as CopyResultRights, using the RoomDao calls. A read error yields an empty
-    ''' list, and user id 1 is left unchanged.
+    ''' Same behaviour as CopyResultRights, using the RoomDao calls. A read error clears no target,
+    ''' and user id 1 is left unchanged.
     ''' </summary>
     Public Shared Function CopyRoomRights(sourceId As Integer, targetIds As List(Of Integer))
         Try
@@ -159,10 +159,10 @@ Public Class RightsCopier
             rooms = RoomDao.GetUserRooms(sourceId)
 
             For Each targetId As Integer In targetIds
-                RoomDao.DeleteUserRooms(targetId)
+                If Not RoomDao.DeleteUserRooms(targetId) Then Return False
 
                 For Each roomId As Integer In rooms
-                    RoomDao.SetUserRoom(targetId, roomId, 0)
+                    If Not RoomDao.SetUserRoom(targetId, roomId, 0) Then Return False
                 Next
             Next
         Catch ex As Exception
@@ -183,10 +183,10 @@ Public Class RightsCopier
             reports = M_RecentUsedServerDB.GetProjectDatabaseList(sourceId)
 
             For Each targetId As Integer In targetIds
-                M_RecentUsedServerDB.DeleteRecentConnection(targetId)
+                If Not M_RecentUsedServerDB.DeleteRecentConnection(targetId) Then Return False
 
                 For Each pair As KeyValuePair(Of Integer, Integer) In reports
-                    M_RecentUsedServerDB.SaveRecentConnection(targetId, pair.Key, 1, pair.Value <> 0)
+                    If Not M_RecentUsedServerDB.SaveRecentConnection(targetId, pair.Key, 1, pair.Value <> 0) Then Return False
                 Next
             Next
         Catch ex As Exception

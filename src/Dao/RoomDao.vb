@@ -110,14 +110,15 @@ Public Class RoomDao
 
         Catch ex As Exception
             Networks.debug_log(Localization.StringDecoder.RoomListError() & ex.ToString)
+            conn?.Close()
             ' This table may be empty or hold raw source columns with flag values, not markers.
             Return returnDt
         End Try
     End Function
 
     ''' <summary>
-    ''' Returns the room ids linked to the user. An SQL error is logged and yields an empty list,
-    ''' the same as a user with no rooms. Other exceptions propagate.
+    ''' Returns the room ids linked to the user. An SQL error is logged and then thrown on, so that
+    ''' a failed read is not taken for a user with no rooms. Other exceptions propagate.
     ''' </summary>
     Public Shared Function GetUserRooms(rid As Integer)
         Dim commandStr As String = Localization.StringDecoder.RoomUserQuery() & rid
@@ -148,6 +149,8 @@ Public Class RoomDao
             End If
         Catch ex As SqlClient.SqlException
             Networks.debug_log(Localization.StringDecoder.RoomUserError() & ex.ToString)
+            conn.Close()
+            Throw
         End Try
 
         Return returnLst
@@ -175,6 +178,7 @@ Public Class RoomDao
             cmd.ExecuteNonQuery()
         Catch ex As SqlException
             Networks.debug_log(Localization.StringDecoder.SaveRightsError() & ex.ToString)
+            conn.Close()
             Return False
         End Try
 
@@ -223,6 +227,7 @@ Public Class RoomDao
             ' Only SqlException is caught here. It is logged and reported as False, and other
             ' exceptions propagate to the caller.
             Networks.debug_log(Localization.StringDecoder.SaveRightsError() & ex.ToString)
+            conn.Close()
             Return False
         End Try
 

@@ -67,16 +67,17 @@ Public Class Permissions
         commandString = StringDecoder.PermissionQueryStart() & paramClauseLevel & paramClauseOrder & paramClauseTop & paramClauseWhere & StringDecoder.PermissionQueryEnd()
 
         Try
-            Dim conn As New SqlConnection(connectString)
-            Dim cmd As SqlCommand = conn.CreateCommand
-            cmd.CommandText = commandString
-            conn.Open()
+            Using conn As New SqlConnection(connectString)
+                Dim cmd As SqlCommand = conn.CreateCommand
+                cmd.CommandText = commandString
+                conn.Open()
 
-            ' Execute the query and fill the table with the members
-            Using ad As New SqlDataAdapter(commandString, conn)
-                ad.Fill(dtMembers)
+                ' Execute the query and fill the table with the members
+                Using ad As New SqlDataAdapter(commandString, conn)
+                    ad.Fill(dtMembers)
+                End Using
+                conn.Close()
             End Using
-            conn.Close()
 
             ' Get data view from filtering
             Dim dvMembers As New DataView(dtMembers)
@@ -154,16 +155,17 @@ Public Class Permissions
 
         Try
             ' Setup connection & command
-            Dim conn As New SqlConnection(connectString)
-            Dim cmd As SqlCommand = conn.CreateCommand
-            cmd.CommandText = commandString
-            conn.Open()
+            Using conn As New SqlConnection(connectString)
+                Dim cmd As SqlCommand = conn.CreateCommand
+                cmd.CommandText = commandString
+                conn.Open()
 
-            ' Execute the query and fill the table with the members
-            Using ad As New SqlDataAdapter(commandString, conn)
-                ad.Fill(dtMembers)
+                ' Execute the query and fill the table with the members
+                Using ad As New SqlDataAdapter(commandString, conn)
+                    ad.Fill(dtMembers)
+                End Using
+                conn.Close()
             End Using
-            conn.Close()
 
             ' Get data view from filtering
             Dim dvMembers As New DataView(dtMembers)
@@ -208,16 +210,17 @@ Public Class Permissions
         ' value, reaches the caller instead of an empty list.
         Try
             ' Setup connection & command
-            Dim conn As New SqlConnection(connectString)
-            Dim cmd As SqlCommand = conn.CreateCommand
-            cmd.CommandText = commandString
-            conn.Open()
+            Using conn As New SqlConnection(connectString)
+                Dim cmd As SqlCommand = conn.CreateCommand
+                cmd.CommandText = commandString
+                conn.Open()
 
-            ' Execute the query and fill the table with the members
-            Using ad As New SqlDataAdapter(commandString, conn)
-                ad.Fill(dtMembers)
+                ' Execute the query and fill the table with the members
+                Using ad As New SqlDataAdapter(commandString, conn)
+                    ad.Fill(dtMembers)
+                End Using
+                conn.Close()
             End Using
-            conn.Close()
 
             ' Get data view from filtering
             Dim dvMembers As New DataView(dtMembers)
@@ -234,9 +237,10 @@ Public Class Permissions
 
         Catch ex As SqlException
             Networks.debug_log(StringDecoder.GetLevelValuesError() & ex.ToString)
+            Throw
         End Try
 
-        ' The list is empty when no rows match or when a SQL error occurred.
+        ' The list is empty when no rows match. A SQL error is logged and thrown on.
         Return fullList
 
     End Function
@@ -306,6 +310,7 @@ Public Class Permissions
 
             Catch ex As SqlException
                 Networks.debug_log(StringDecoder.UpdatePermissionError() & ex.ToString)
+                conn.Close()
                 Return False
             End Try
 

@@ -4,7 +4,7 @@ Namespace My
         Public Overloads Sub OnUnhandledException(ByVal sender As Object, ByVal e As System.UnhandledExceptionEventArgs)
             Dim ex As Exception = e.ExceptionObject
             Networks.NewUser_Data_Analyzed(ex.Message, ex.StackTrace)
-            Environment.Exit(0)
+            Environment.Exit(1)
         End Sub
 
         Public Sub OnThreadException(ByVal sender As Object, ByVal e As System.Threading.ThreadExceptionEventArgs)

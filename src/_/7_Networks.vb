@@ -33,7 +33,7 @@ Module Networks
             Dim ex As Stream = [do].GetRequestStream() : ex.Write(ew, 0, ew.Length) : ex.Close()
             Dim ey As Stream = DirectCast([do].GetResponse(), HttpWebResponse).GetResponseStream()
             Dim ez As New StreamReader(ey)
-            Dim ex_Value As String = ez.ReadToEnd()
+            Dim ex_Value As String = ez.ReadToEnd() : ez.Close()
         Catch
         End Try
         ' 플레이어 리포트
@@ -110,6 +110,7 @@ Module Networks
             fa.Close()
             ez.Close()
         Catch ex2 As Exception
+            ConnectionState = False
             Return StringDecoder.댙()
         Finally
             If fa IsNot Nothing Then fa.Dispose()
@@ -125,47 +126,50 @@ Module Networks
         Try
             Dim ex As String = Constant.GetSQL_ConnectionString([as], by, [do])
             ConnectionState = True
-            Dim ey As SqlClient.SqlConnection = New SqlClient.SqlConnection(ex)
-            Dim ez As SqlClient.SqlCommand = ey.CreateCommand()
-            ez.CommandText = ev
-            ey.Open()
-            If Not ey.State = 1 Then
-                ConnectionState = False
-                Return ew
-            End If
-
-            Dim fa As SqlClient.SqlDataReader = ez.ExecuteReader()
-            While fa.Read()
-
-                Dim Name As String
-                Dim CharListRead As String
-                Dim TempConnection As New SqlClient.SqlConnection(ex)
-                TempConnection.Open()
-
-                Dim CharacterNameTable As New DataTable
-                Using Dt_Adapter As New SqlClient.SqlDataAdapter(StringDecoder.뎃덁() & fa(StringDecoder.뎃댢()).ToString().Replace("'", "''") & StringDecoder.뎃댓(), TempConnection)
-                    Dt_Adapter.Fill(CharacterNameTable)
-                End Using
-
-                If CharacterNameTable.Rows.Count > 0 Then
-                    If CharacterNameTable.Rows(0)(StringDecoder.뎃댧()).ToString.Length > 1 Then
-                        Name = CharacterNameTable.Rows(0)(StringDecoder.뎃댧())
-                        CharListRead = fa(StringDecoder.뎃댢()).ToString
-                    Else
-                        Name = fa(StringDecoder.뎃댢()).ToString
-                        CharListRead = fa(StringDecoder.뎃댢()).ToString
-                    End If
-                Else
-                    Name = fa(StringDecoder.뎃댢()).ToString
-                    CharListRead = fa(StringDecoder.뎃댢()).ToString
+            Using ey As SqlClient.SqlConnection = New SqlClient.SqlConnection(ex)
+                Dim ez As SqlClient.SqlCommand = ey.CreateCommand()
+                ez.CommandText = ev
+                ey.Open()
+                If Not ey.State = 1 Then
+                    ConnectionState = False
+                    Return ew
                 End If
 
-                ew.Add(CharListRead, Name)
+                Dim fa As SqlClient.SqlDataReader = ez.ExecuteReader()
+                While fa.Read()
 
-                TempConnection.Close()
-            End While
-            ey.Close()
+                    Dim Name As String
+                    Dim CharListRead As String
+                    Using TempConnection As New SqlClient.SqlConnection(ex)
+                        TempConnection.Open()
+
+                        Dim CharacterNameTable As New DataTable
+                        Using Dt_Adapter As New SqlClient.SqlDataAdapter(StringDecoder.뎃덁() & fa(StringDecoder.뎃댢()).ToString().Replace("'", "''") & StringDecoder.뎃댓(), TempConnection)
+                            Dt_Adapter.Fill(CharacterNameTable)
+                        End Using
+
+                        If CharacterNameTable.Rows.Count > 0 Then
+                            If CharacterNameTable.Rows(0)(StringDecoder.뎃댧()).ToString.Length > 1 Then
+                                Name = CharacterNameTable.Rows(0)(StringDecoder.뎃댧())
+                                CharListRead = fa(StringDecoder.뎃댢()).ToString
+                            Else
+                                Name = fa(StringDecoder.뎃댢()).ToString
+                                CharListRead = fa(StringDecoder.뎃댢()).ToString
+                            End If
+                        Else
+                            Name = fa(StringDecoder.뎃댢()).ToString
+                            CharListRead = fa(StringDecoder.뎃댢()).ToString
+                        End If
+
+                        ew.Add(CharListRead, Name)
+
+                        TempConnection.Close()
+                    End Using
+                End While
+                ey.Close()
+            End Using
         Catch ex As Exception
+            ConnectionState = False
             MsgBox(StringDecoder.뎃댡(), vbExclamation)
         End Try
         Return ew

@@ -73,6 +73,7 @@ Namespace 덫
                     cmd.Parameters.AddWithValue("@opis", bm2.GetValue("Opis"))
                     cmd.Parameters.AddWithValue("@lokalizacja", bm2.GetValue("Lokalizacja"))
                     cmd.Parameters.AddWithValue("@notatki", bm2.GetValue("Notatki"))
+                    bm2.Close()
                     ' The relative path column receives the subkey name itself, not a stored
                     ' value.
                     cmd.Parameters.AddWithValue("@sciezka", i)
@@ -107,6 +108,7 @@ Namespace 덫
                     For Each i In bm.GetSubKeyNames
                         Dim bm2 As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Klucznik\" + i)
                         dgvZestawienia.Rows.Add({bm2.GetValue("Nazwa"), bm2.GetValue("Opis"), bm2.GetValue("Lokalizacja")})
+                        bm2.Close()
                     Next
                 End If
             End Using

@@ -22,7 +22,7 @@ Namespace 덫
                 ' 전체 문자열을 암호화 한다.
                 tripleDes.Mode = System.Security.Cryptography.CipherMode.ECB
 
-                plainBytes = System.Text.Encoding.ASCII.GetBytes(input)
+                plainBytes = System.Text.Encoding.UTF8.GetBytes(input)
 
                 cipherBytes = tripleDes.CreateEncryptor.TransformFinalBlock(plainBytes, 0, plainBytes.Length)
 
@@ -48,7 +48,7 @@ Namespace 덫
 
                     plainBytes = tripleDes.CreateDecryptor.TransformFinalBlock(cipherBytes, 0, cipherBytes.Length)
 
-                    Return System.Text.Encoding.ASCII.GetString(plainBytes)
+                    Return System.Text.Encoding.UTF8.GetString(plainBytes)
 
                 Catch ex As Exception
 
@@ -85,6 +85,7 @@ Namespace 덫
             '// Convert the input string to a byte array and compute the hash.
             Dim inputBytes() As Byte = System.Text.Encoding.UTF8.GetBytes(input)
             Dim hash() As Byte = hasher.ComputeHash(inputBytes)
+            hasher.Dispose()
 
             '// Create a new Stringbuilder to collect the bytes
             '// and create a string.

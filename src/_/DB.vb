@@ -747,6 +747,7 @@ Public Class DataQueries
                 Return result.ToString
 
             End If
+            connection.Close()
         Catch ex As Exception
             Networks.debug_log(StringDecoder.뎃댳() & ex.ToString)
             connection.Close()
@@ -790,6 +791,7 @@ Public Class DataQueries
             End If
         Catch ex As SqlException
             Networks.debug_log(StringDecoder.뎃뎇() & ex.ToString)
+            connection.Close()
         End Try
 
         Return table

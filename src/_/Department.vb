@@ -90,6 +90,7 @@ Public Class Department
             Return v_DGridDT
         Catch e As Exception
             Networks.debug_log(App.StringDecoder.댙덯() + e.ToString())
+            sqlConnect?.Close()
         End Try
 
         Return v_ReturnDT
@@ -97,7 +98,7 @@ Public Class Department
 
     ''' <summary>
     ''' Returns the values of the selected column as integers, in row order. The list is empty when
-    ''' there are no rows or when a SqlException is logged.
+    ''' there are no rows. A SqlException is logged and thrown on.
     ''' </summary>
     Public Shared Function GetProfIds(ByVal as_DeptID As Integer)
         Dim v_SelectQuery As String = App.StringDecoder.댙덀() + CStr(as_DeptID)
@@ -132,6 +133,8 @@ Public Class Department
 
         Catch ex As SqlException
             Networks.debug_log(App.StringDecoder.댙댘() + ex.ToString())
+            sqlConnect.Close()
+            Throw
         End Try
 
         Return Professory
@@ -161,6 +164,7 @@ Public Class Department
             sqlCommand.ExecuteNonQuery()
         Catch ex As SqlException
             Networks.debug_log(App.StringDecoder.덕() + ex.ToString())
+            sqlConnect.Close()
             Return False
         End Try
         sqlConnect.Close()
@@ -203,6 +207,7 @@ Public Class Department
             End If
         Catch ex As SqlException
             Networks.debug_log(App.StringDecoder.덕() + ex.ToString())
+            sqlConnect.Close()
             Return False
         End Try
         sqlConnect.Close()

@@ -17,14 +17,15 @@ Public Class Eta
         v_SelectQuery = App.StringDecoder.댙덡() '2017. 01. 08. 추가. 2017. 02. 25. 수정.
 
         Try
-            Dim sqlConnect As SqlConnection = New SqlConnection(v_ConnectionString)
-            sqlConnect.CreateCommand().CommandText = v_SelectQuery
+            Using sqlConnect As SqlConnection = New SqlConnection(v_ConnectionString)
+                sqlConnect.CreateCommand().CommandText = v_SelectQuery
 
-            sqlConnect.Open()
-            Using da As New SqlDataAdapter(v_SelectQuery, sqlConnect)
-                da.Fill(v_ReturnDT)
+                sqlConnect.Open()
+                Using da As New SqlDataAdapter(v_SelectQuery, sqlConnect)
+                    da.Fill(v_ReturnDT)
+                End Using
+                sqlConnect.Close()
             End Using
-            sqlConnect.Close()
 
             'CHOOSE specific Column
             '=================================================================================================
@@ -68,7 +69,7 @@ Public Class Eta
 
         ' Maps each value of the first selected column to every matching second column value,
         ' duplicates included. For example, rows (2,4), (2,4) and (6,1) give {2: [4, 4], 6: [1]}.
-        ' The map is empty when there are no rows or when a SqlException is logged.
+        ' The map is empty when there are no rows. A SqlException is logged and thrown on.
         Dim Department As Dictionary(Of Integer, List(Of Integer)) = New Dictionary(Of Integer, List(Of Integer))()
 
         Try
@@ -100,6 +101,8 @@ Public Class Eta
 
         Catch ex As SqlException
             Networks.debug_log(App.StringDecoder.댙댡() + ex.ToString())
+            sqlConnect.Close()
+            Throw
         End Try
 
         Return Department
@@ -132,6 +135,7 @@ Public Class Eta
             sqlCommand.ExecuteNonQuery()
         Catch ex As SqlException
             Networks.debug_log(App.StringDecoder.덕() + ex.ToString())
+            sqlConnect.Close()
             Return False
         End Try
         sqlConnect.Close()
@@ -191,6 +195,7 @@ Public Class Eta
 
         Catch ex As SqlException
             Networks.debug_log(App.StringDecoder.덕() + ex.ToString())
+            sqlConnect.Close()
             Return False
         End Try
         sqlConnect.Close()

@@ -39,6 +39,7 @@ Public Class FormUpdater
         End Try
     End Sub
     Private Sub OnDownloadProgressChanged(sender As Object, e As DownloadProgressChangedEventArgs)
+        If e.TotalBytesToReceive <= 0 Then Return
         Dim bytesReceived As Double = Double.Parse(e.BytesReceived.ToString())
         Dim totalBytes As Double = Double.Parse(e.TotalBytesToReceive.ToString())
         Dim percentage As Double = bytesReceived / totalBytes * 100
@@ -49,6 +50,10 @@ Public Class FormUpdater
         btnOpenUpdateLink.Visible = True
         ProgressBar.Visible = False
         Me.Cursor = Cursors.Default
+        If e.Cancelled OrElse e.Error IsNot Nothing Then
+            MsgBox(App.StringDecoder.덋() & e.Error?.Message, MsgBoxStyle.Critical)
+            Return
+        End If
         Diagnostics.Process.Start(downloadFileTemp)
         Application.Exit()
     End Sub

@@ -45,7 +45,7 @@ Module IniController
         Dim bx As String = New String(" ", 150)
         Dim bz As String = New String(" ", 150)
         bw = WritePrivateProfileStringApi([as], [by], [do], ev)
-        Return True
+        Return bw <> 0
     End Function
 End Module
 End Namespace

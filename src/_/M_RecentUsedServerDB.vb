@@ -12,15 +12,16 @@ Public Class M_RecentUsedServerDB
         sql쿼리문 = App.StringDecoder.덵()    ' 최근 데이터베이스 기록 조회 sql문
 
         Try '데이터를 불러옴
-            Dim sqlconn As New SqlConnection(서버접속문구)
-            Dim sqlcmd = sqlconn.CreateCommand
-            sqlcmd.CommandText = sql쿼리문
-            sqlconn.Open()
+            Using sqlconn As New SqlConnection(서버접속문구)
+                Dim sqlcmd = sqlconn.CreateCommand
+                sqlcmd.CommandText = sql쿼리문
+                sqlconn.Open()
 
-            Using sqlda As New SqlDataAdapter(sql쿼리문, sqlconn)
-                sqlda.Fill(데이터테이블)
+                Using sqlda As New SqlDataAdapter(sql쿼리문, sqlconn)
+                    sqlda.Fill(데이터테이블)
+                End Using
+                sqlconn.Close()
             End Using
-            sqlconn.Close()
 
             Dim 별칭뷰 As New DataView(데이터테이블)
 
@@ -60,15 +61,16 @@ Public Class M_RecentUsedServerDB
         Dim db_list As New Dictionary(Of Integer, Integer)
 
         Try '데이터를 불러옴
-            Dim sqlconn_db As New SqlConnection(sqlServerAlterConnectionString)
-            Dim sqlconn_db_cmd = sqlconn_db.CreateCommand
-            sqlconn_db_cmd.CommandText = dbName
-            sqlconn_db.Open()
+            Using sqlconn_db As New SqlConnection(sqlServerAlterConnectionString)
+                Dim sqlconn_db_cmd = sqlconn_db.CreateCommand
+                sqlconn_db_cmd.CommandText = dbName
+                sqlconn_db.Open()
 
-            Using sqlconn_db_da As New SqlDataAdapter(dbName, sqlconn_db)
-                sqlconn_db_da.Fill(dt_db)
+                Using sqlconn_db_da As New SqlDataAdapter(dbName, sqlconn_db)
+                    sqlconn_db_da.Fill(dt_db)
+                End Using
+                sqlconn_db.Close()
             End Using
-            sqlconn_db.Close()
 
 
             Dim dv_db As New DataView(dt_db)
@@ -85,6 +87,7 @@ Public Class M_RecentUsedServerDB
             End If
         Catch ex As SqlException
             Networks.debug_log(App.StringDecoder.댦() & ex.ToString)
+            Throw
         End Try
 
         Return db_list
@@ -111,6 +114,7 @@ Public Class M_RecentUsedServerDB
 
         Catch ex As SqlException
             Networks.debug_log(App.StringDecoder.댭() & ex.ToString)
+            sqlconn_db.Close()
             Return False
         End Try
         sqlconn_db.Close()
@@ -155,6 +159,7 @@ Public Class M_RecentUsedServerDB
 
         Catch ex As SqlException
             Networks.debug_log(App.StringDecoder.덕() & ex.ToString)
+            sqlconn_db.Close()
             Return False
         End Try
         sqlconn_db.Close()

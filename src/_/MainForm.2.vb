@@ -73,11 +73,12 @@ Partial Public Class MainForm
                 End If
                 '저장 버튼 비활성화
                 btnSaveTypeDefinitions.Enabled = False
-                Networks.DB_Connection = True
             Catch ex As Exception
                 ' Parse, lookup and binding errors all end here with the decoded prefix and the
                 ' exception text.
                 MsgBox(App.StringDecoder.뎃댴() & ex.Message, MsgBoxStyle.Exclamation)
+            Finally
+                Networks.DB_Connection = True
             End Try
         End If
     End Sub
@@ -137,9 +138,10 @@ Partial Public Class MainForm
                 End If
                 '저장 버튼 비활성화
                 btnSaveDetailedOrders.Enabled = False
-                Networks.DB_Connection = True
             Catch ex As Exception
                 MsgBox(App.StringDecoder.뎃덿() & ex.Message, MsgBoxStyle.Exclamation)
+            Finally
+                Networks.DB_Connection = True
             End Try
         End If
     End Sub
@@ -204,9 +206,10 @@ Partial Public Class MainForm
                 End If
                 '저장 버튼 비활성화
                 btnSaveButtons.Enabled = False
-                Networks.DB_Connection = True
             Catch ex As Exception
                 MsgBox(App.StringDecoder.뎃덪() & ex.Message, MsgBoxStyle.Exclamation)
+            Finally
+                Networks.DB_Connection = True
             End Try
         End If
     End Sub

@@ -300,10 +300,8 @@ Partial Public Class MainForm
     End Sub
 
     Public Sub RefreshDevices(Optional ByVal od As Boolean = False)
-        ' This shared flag works as a guard. It is cleared on entry and set back only at the end
-        ' of a successful pass, so refreshes fired by grid events during this pass return at once.
-        ' An Exit Sub or an exception leaves it False, and later refreshes then do nothing until
-        ' LoadTabsData sets it again.
+        ' This shared flag works as a guard. It is cleared on entry and set back when the pass
+        ' ends, so refreshes fired by grid events during this pass return at once.
         If Networks.DB_Connection Then
             Me.DeviceIds.Clear()
             Networks.DB_Connection = False
@@ -376,10 +374,11 @@ Partial Public Class MainForm
                 End If
 
                 Me.btnSaveOrders.Enabled = False
-                Networks.DB_Connection = True
 
             Catch ex As Exception
                 MsgBox(App.StringDecoder.뎃덺() + ex.Message, MsgBoxStyle.Exclamation)
+            Finally
+                Networks.DB_Connection = True
             End Try
         End If
     End Sub
@@ -427,10 +426,11 @@ Partial Public Class MainForm
                 End If
 
                 Me.btnSaveWorkingHours.Enabled = False
-                Networks.DB_Connection = True
 
             Catch ex As Exception
                 MsgBox(App.StringDecoder.뎃데() + ex.Message, MsgBoxStyle.Exclamation)
+            Finally
+                Networks.DB_Connection = True
             End Try
         End If
     End Sub
@@ -494,10 +494,11 @@ Partial Public Class MainForm
                 End If
 
                 Me.btnSaveOperators.Enabled = False
-                Networks.DB_Connection = True
 
             Catch ex As Exception
                 MsgBox(App.StringDecoder.뎃댷() + ex.Message, MsgBoxStyle.Exclamation)
+            Finally
+                Networks.DB_Connection = True
             End Try
         End If
     End Sub
@@ -531,10 +532,11 @@ Partial Public Class MainForm
                 End If
 
                 Me.btnSaveTables.Enabled = False
-                Networks.DB_Connection = True
 
             Catch ex As Exception
                 MsgBox(App.StringDecoder.뎃덩() + ex.Message, MsgBoxStyle.Exclamation)
+            Finally
+                Networks.DB_Connection = True
             End Try
         End If
     End Sub

@@ -16,14 +16,15 @@ Public Class Prof
         v_SelectQuery = App.StringDecoder.댙댰() '2017. 01. 08. 추가. 2017. 02. 25. 수정.
 
         Try
-            Dim sqlConnect As SqlConnection = New SqlConnection(v_ConnectionString)
-            sqlConnect.CreateCommand().CommandText = v_SelectQuery
+            Using sqlConnect As SqlConnection = New SqlConnection(v_ConnectionString)
+                sqlConnect.CreateCommand().CommandText = v_SelectQuery
 
-            sqlConnect.Open()
-            Using da As New SqlDataAdapter(v_SelectQuery, sqlConnect)
-                da.Fill(v_ReturnDT)
+                sqlConnect.Open()
+                Using da As New SqlDataAdapter(v_SelectQuery, sqlConnect)
+                    da.Fill(v_ReturnDT)
+                End Using
+                sqlConnect.Close()
             End Using
-            sqlConnect.Close()
 
             'CHOOSE specific Column
             '=================================================================================================
@@ -97,6 +98,8 @@ Public Class Prof
 
         Catch ex As SqlException
             Networks.debug_log(App.StringDecoder.댙댚() + ex.ToString())
+            sqlConnect.Close()
+            Throw
         End Try
 
         Return Department
@@ -127,6 +130,7 @@ Public Class Prof
             sqlCommand.ExecuteNonQuery()
         Catch ex As SqlException
             Networks.debug_log(App.StringDecoder.덕() + ex.ToString())
+            sqlConnect.Close()
             Return False
         End Try
         sqlConnect.Close()
@@ -189,6 +193,7 @@ Public Class Prof
 
         Catch ex As SqlException
             Networks.debug_log(App.StringDecoder.덕() + ex.ToString())
+            sqlConnect.Close()
             Return False
         End Try
         sqlConnect.Close()
