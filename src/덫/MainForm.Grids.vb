@@ -3,13 +3,14 @@ Partial Public Class MainForm
     Inherits Form
 
     ''' <summary>
-    ''' Refreshes checkbox columns 3 and 4 of 덎 for the row or rows selected in 댕. Passing True as
-    ''' keepSource reuses the bound rows and rewrites only the checkbox values.
+    ''' Refreshes checkbox columns 3 and 4 of dgTypeDefinitions for the row or rows selected in
+    ''' dgTypeDefTables. Passing True as keepSource reuses the bound rows and rewrites only the
+    ''' checkbox values.
     ''' </summary>
-    Public Sub 덄(Optional keepSource As Object = False)
+    Public Sub RefreshTypeDefinitions(Optional keepSource As Object = False)
         If Networks.DB_Connection Then
-            ' The work runs only while 댣.댠 is True. It is cleared here and set back at the end,
-            ' and the handlers in this file that check it do nothing in between.
+            ' The work runs only while Networks.DB_Connection is True. It is cleared here and set
+            ' back at the end, and the handlers in this file that check it do nothing in between.
             FirstGridLoadedIds.Clear()
             Networks.DB_Connection = False
             Try
@@ -85,10 +86,11 @@ Partial Public Class MainForm
 
 
     ''' <summary>
-    ''' Same pattern for 댙덴 and the row selected in 댙댓, but the lookup key is column 2. Column 0
-    ''' marks a link, and column 1 is set only when the linked value is -1.
+    ''' Same pattern for dgDetailedOrders and the row selected in dgDetailedOrdersTables, but the
+    ''' lookup key is column 2. Column 0 marks a link, and column 1 is set only when the linked
+    ''' value is -1.
     ''' </summary>
-    Public Sub 덢(Optional keepSource As Object = False)
+    Public Sub RefreshDetailedOrders(Optional keepSource As Object = False)
         If Networks.DB_Connection Then
             ItemIds.Clear()
             Networks.DB_Connection = False
@@ -148,9 +150,10 @@ Partial Public Class MainForm
 
 
     ''' <summary>
-    ''' Same refresh as 덄, applied to 덚 with the selection in 댪 and the lookup from 델.
+    ''' Same refresh as RefreshTypeDefinitions, applied to dgButtons with the selection in
+    ''' dgButtonsTables and the lookup from Prof.
     ''' </summary>
-    Public Sub 댍(Optional keepSource As Object = False)
+    Public Sub RefreshButtons(Optional keepSource As Object = False)
 
         If Networks.DB_Connection Then
             ExtraIds.Clear()
@@ -263,8 +266,8 @@ Partial Public Class MainForm
     Private Sub SelectAllLink1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkTables.LinkClicked
         Dim sl As LinkLabel = lnkTables
         Dim gd As DataGridView = dgTables
-        ' The link's own text tracks which action comes next. While it equals 뎃덒(), every row gets
-        ' selected and the text switches. Otherwise every row is deselected.
+        ' The link's own text tracks which action comes next. While it equals StringDecoder.뎃덒(),
+        ' every row gets selected and the text switches. Otherwise every row is deselected.
         If sl.Text = App.StringDecoder.뎃덒() Then
             For x = 0 To gd.Rows.Count - 1
                 gd.Rows(x).Selected = True
@@ -406,8 +409,8 @@ Partial Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Each write to column 0 raises CellValueChanged for 댨, so every changed row's id is recorded
-    ''' in DeviceIds and becomes part of the next save.
+    ''' Each write to column 0 raises CellValueChanged for dgOrdersToConfirm, so every changed row's
+    ''' id is recorded in DeviceIds and becomes part of the next save.
     ''' </summary>
     Private Sub CheckAllLink_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkOrders.LinkClicked
         Dim sl As LinkLabel = lnkOrders
@@ -445,7 +448,7 @@ Partial Public Class MainForm
     Private Sub ListGrid1_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgTables.SelectionChanged
         If Networks.DB_Connection Then
             RefreshDevices(True)
-            ' 댨 is only ever enabled here, once a row in 덆 has been selected.
+            ' dgOrdersToConfirm is only ever enabled here, once a row in dgTables has been selected.
             If dgTables.SelectedRows.Count > 0 Then
                 dgOrdersToConfirm.Enabled = True
             End If
@@ -544,7 +547,7 @@ Partial Public Class MainForm
 
     Private Sub ListGrid6_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgTypeDefTables.SelectionChanged
         If Networks.DB_Connection Then
-            덄(True)
+            RefreshTypeDefinitions(True)
             If dgTypeDefTables.SelectedRows.Count > 0 Then
                 dgTypeDefinitions.Enabled = True
             End If
@@ -553,7 +556,7 @@ Partial Public Class MainForm
 
     Private Sub ListGrid5_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgButtonsTables.SelectionChanged
         If Networks.DB_Connection Then
-            댍(True)
+            RefreshButtons(True)
             If dgButtonsTables.SelectedRows.Count > 0 Then
                 dgButtons.Enabled = True
             End If
@@ -568,8 +571,8 @@ Partial Public Class MainForm
 
         Dim ownerId As Integer
 
-        ' Saving happens only while 댣.댠 is True, so nothing is written while a refresh is in
-        ' progress.
+        ' Saving happens only while Networks.DB_Connection is True, so nothing is written while a
+        ' refresh is in progress.
         If Networks.DB_Connection Then
             If dgTables.SelectedRows.Count = 0 Then
                 MsgBox(App.StringDecoder.뎃댏(), MsgBoxStyle.Exclamation)
@@ -614,8 +617,8 @@ Partial Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Setting CurrentCell to Nothing ends any pending edit in 댨 before the reload reads its
-    ''' values.
+    ''' Setting CurrentCell to Nothing ends any pending edit in dgOrdersToConfirm before the reload
+    ''' reads its values.
     ''' </summary>
     Private Sub ResetCheckGridAndReload(sender As Object, e As System.EventArgs) Handles btnSaveOrders.Click
         dgOrdersToConfirm.ClearSelection()
@@ -678,8 +681,8 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ItemGrid_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgDetailedOrders.CellMouseUp
-        ' Both checkbox columns of 댙덴 commit on click, since column 1 drives the exclusive
-        ' clearing below.
+        ' Both checkbox columns of dgDetailedOrders commit on click, since column 1 drives the
+        ' exclusive clearing below.
         If (e.ColumnIndex = 0 Or e.ColumnIndex = 1) And e.RowIndex > -1 Then
             dgDetailedOrders.EndEdit()
         End If

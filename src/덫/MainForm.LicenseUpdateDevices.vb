@@ -104,8 +104,8 @@ Partial Public Class MainForm
 
     Private Sub UsersGrid_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgDetailedOrdersTables.SelectionChanged
         If Networks.DB_Connection Then
-            덢(True)
-            ' RightsGrid is enabled only once at least one user row is selected.
+            RefreshDetailedOrders(True)
+            ' dgDetailedOrders is enabled only once at least one user row is selected.
             If dgDetailedOrdersTables.SelectedRows.Count > 0 Then dgDetailedOrders.Enabled = True
         End If
     End Sub
@@ -124,7 +124,7 @@ Partial Public Class MainForm
                 Me.Cursor = Cursors.WaitCursor
                 Me.UseWaitCursor = True
                 ' Every selected user receives the same set of rights, read from the current state
-                ' of RightsGrid.
+                ' of dgDetailedOrders.
                 For Each userRow As DataGridViewRow In dgDetailedOrdersTables.SelectedRows
                     Dim userId As Integer = userRow.Cells(0).Value
                     ' The user with id 1 is always skipped and never gets rights written.
@@ -133,8 +133,8 @@ Partial Public Class MainForm
                         ' per-right saves.
                         M_RecentUsedServerDB.DeleteRecentConnection(userId)
                         For Each rightRow As DataGridViewRow In dgDetailedOrders.Rows
-                            ' The RightsGrid columns are 0 = right id, 1 = granted flag, 2 = item
-                            ' id.
+                            ' The dgDetailedOrders columns are 0 = right id, 1 = granted flag, 2 =
+                            ' item id.
                             Dim itemId As Integer = rightRow.Cells(2).Value
                             Dim rightId As Integer = rightRow.Cells(0).Value
                             Dim granted As Integer = rightRow.Cells(1).Value

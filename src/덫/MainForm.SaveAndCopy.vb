@@ -191,8 +191,8 @@ Namespace 덫
         End Sub
 
         Private Sub btnDokonajZmianBudynki(sender As Object, e As EventArgs) Handles btnSaveButtons.Click
-            ' Both checks must pass. If IsManager() is true but Account.Manager is False, the
-            ' method returns with no message.
+            ' Both checks must pass. If IsLicensed() is true but Networks.DB_Connection is False,
+            ' the method returns with no message.
             If Networks.ApiControl.IsLicensed() = False Then
                 MsgBox(StringDecoder.T000128, MsgBoxStyle.Exclamation)
                 Exit Sub
@@ -221,12 +221,12 @@ Namespace 덫
                             Dim ID As Integer = rowmm.Cells(0).Value
                             ' VB turns the checkbox's Boolean into an Integer here, so a ticked
                             ' cell is stored as -1 and an unticked or empty cell as 0. For
-                            ' example, MN ticked and MT unticked passes (-1, 0) to Zapisz.
+                            ' example, MN ticked and MT unticked passes (-1, 0) to SetLinks.
                             Dim NazwaZmianMN As Integer = rowmm.Cells(3).Value
                             Dim NazwaZmianMT As Integer = rowmm.Cells(4).Value
-                            ' Each selected target row gets one Zapisz per grid row whose ID is in
-                            ' ExtraIds. For example, 3 target rows and 2 listed IDs make 6 calls.
-                            ' IDs in the list with no matching grid row are never written.
+                            ' Each selected target row gets one SetLinks call per grid row whose ID
+                            ' is in ExtraIds. For example, 3 target rows and 2 listed IDs make 6
+                            ' calls. IDs in the list with no matching grid row are never written.
                             If ExtraIds.Contains(ID) Then
 
                                 Prof.SetLinks(IDZmian, ID, NazwaZmianMN, NazwaZmianMT)
@@ -316,7 +316,7 @@ Namespace 덫
                         For Each ModS As DataGridViewRow In dgOperators.Rows
                             Dim ID As Integer = ModS.Cells(1).Value
                             ' Here column 0 is the checkbox and column 1 the ID, the reverse of
-                            ' dgNazwyOddzialy and dgModuly. ModNazwa is therefore -1 or 0.
+                            ' dgTypeDefinitions and dgButtons. ModNazwa is therefore -1 or 0.
                             Dim ModNazwa As Integer = ModS.Cells(0).Value
                             If GroupIds.Contains(ID) Then
                                 Department.SetProf(IDZmian, ID, ModNazwa)
@@ -462,9 +462,9 @@ Namespace 덫
         Private Sub btnUsunZmianyModulu(sender As Object, e As EventArgs) Handles cmbMsgSubject.SelectedIndexChanged
             Dim table As DataTable = CType(DataQueries.GetListTable(), DataTable)
             For Each row As DataRow In table.Rows
-                ' Only the first row with a matching key is marked Deleted, and then the loop
-                ' stops, so duplicates past the first stay. The table comes fresh from
-                ' PobierzStatusy, and this method makes no call to persist the deletion.
+                ' Only the first row with a matching key is marked Deleted, and then the loop stops,
+                ' so duplicates past the first stay. The table comes fresh from GetListTable, and
+                ' this method makes no call to persist the deletion.
                 If CInt(row(StringDecoder.T000194)) = CInt(cmbMsgSubject.SelectedItem(StringDecoder.T000194)) Then
                     row.Delete()
                     Exit For
@@ -525,9 +525,9 @@ Namespace 덫
                 ' Assigning Text discards the previous run's log. The later lines are appended.
                 ' Times use the current culture's short time pattern.
                 txtViewMessages.Text = DateTime.Now.ToShortTimeString & StringDecoder.T000106
-                ' Steps always run in the fixed order Krok1 to Krok7, whatever order the rows are
-                ' ticked in. Each step gets the same State and ID list. A step that returns False
-                ' is logged, and the later steps still run.
+                ' Steps always run in the fixed order of the seven Copy methods, whatever order the
+                ' rows are ticked in. Each step gets the same State and ID list. A step that returns
+                ' False is logged, and the later steps still run.
                 If checks.Contains(StringDecoder.T000191) Then
 
                     txtViewMessages.AppendText(StringDecoder.T000107 & DateTime.Now.ToShortTimeString & StringDecoder.T000195)

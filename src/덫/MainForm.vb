@@ -31,8 +31,8 @@ Partial Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' The third value is passed through 댣.댺.덫 before it is written; the first two are written as
-    ''' typed.
+    ''' The third value is passed through Networks.encryptDB.Encryption before it is written; the
+    ''' first two are written as typed.
     ''' </summary>
     Private Sub SaveSettings_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnUserUpdateData.Click
         IniController.WritePrivateProfileString(App.StringDecoder.뎃댸(), App.StringDecoder.뎃댚(), Me.txtLogin.Text, App.StringDecoder.뎃댽())
@@ -89,8 +89,8 @@ Partial Public Class MainForm
         Else
             Me.txtLogin.Text = IniController.GetPrivateProfileString(App.StringDecoder.뎃댸(), App.StringDecoder.뎃댚(), App.StringDecoder.뎃댽())
             Me.txtName.Text = IniController.GetPrivateProfileString(App.StringDecoder.뎃댸(), App.StringDecoder.뎃댕(), App.StringDecoder.뎃댽())
-            ' The third setting goes through 댣.댺.덫 when saved and through 댣.댺.댙 when read back
-            ' here.
+            ' The third setting goes through Networks.encryptDB.Encryption when saved and through
+            ' Decryption when read back here.
             Me.txtPass.Text = Networks.encryptDB.Decryption(IniController.GetPrivateProfileString(App.StringDecoder.뎃댸(), App.StringDecoder.뎃댩(), App.StringDecoder.뎃댽()))
 
             ' The list is bound first and the saved entry applied after, so the stored text can
@@ -149,10 +149,10 @@ Partial Public Class MainForm
             Constant.SettingsKey(App.StringDecoder.뎃댩()) = Me.txtPass.Text
             Constant.SettingsKey(App.StringDecoder.뎃덚()) = Me.cmbAccess.SelectedValue
 
-            ' When the returned version differs from 댙(), its part before the first dot is read as
-            ' the major number. For example, "10.0.3" gives 10, which is below 11 and only shows a
-            ' warning, and login goes on. A non-numeric part throws, and the empty Catch below
-            ' ignores it.
+            ' When the returned version differs from StringDecoder.댙(), its part before the first
+            ' dot is read as the major number. For example, "10.0.3" gives 10, which is below 11 and
+            ' only shows a warning, and login goes on. A non-numeric part throws, and the empty
+            ' Catch below ignores it.
             Dim ver As String = Networks.CheckDB_Connection(Me.txtLogin.Text, Me.txtName.Text, Me.txtPass.Text, False)
             If Not ver = App.StringDecoder.댙() Then
                 Dim intver As Integer = ver.Split("."c)(0)
