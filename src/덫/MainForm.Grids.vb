@@ -221,7 +221,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub SearchBox_KeyDown(sender As Object, e As KeyEventArgs) Handles txtRepPass.KeyDown
+    Private Sub txtRepPass_KeyDown(sender As Object, e As KeyEventArgs) Handles txtRepPass.KeyDown
         If e.KeyCode = Keys.Enter Then Login_Click(sender, e)
     End Sub
 
@@ -232,38 +232,38 @@ Partial Public Class MainForm
     ''' Binding selects the first row by default. Deselecting it leaves the list with no selection
     ''' until the user picks one.
     ''' </summary>
-    Private Sub ListGrid1_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgTables.DataBindingComplete
+    Private Sub dgTables_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgTables.DataBindingComplete
         dgTables.Rows(0).Selected = False
     End Sub
 
     Private Sub UnusedCellEvent2(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs)
     End Sub
-    Private Sub ListGrid2_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgTableGroups.DataBindingComplete
+    Private Sub dgTableGroups_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgTableGroups.DataBindingComplete
         dgTableGroups.Rows(0).Selected = False
     End Sub
 
 
-    Private Sub ListGrid3_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgOpTables.DataBindingComplete
+    Private Sub dgOpTables_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgOpTables.DataBindingComplete
         dgOpTables.Rows(0).Selected = False
     End Sub
 
-    Private Sub ListGrid4_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgWhTables.DataBindingComplete
+    Private Sub dgWhTables_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgWhTables.DataBindingComplete
         dgWhTables.Rows(0).Selected = False
     End Sub
 
-    Private Sub ListGrid5_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgButtonsTables.DataBindingComplete
+    Private Sub dgButtonsTables_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgButtonsTables.DataBindingComplete
         dgButtonsTables.Rows(0).Selected = False
     End Sub
 
 
-    Private Sub ListGrid6_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgTypeDefTables.DataBindingComplete
+    Private Sub dgTypeDefTables_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgTypeDefTables.DataBindingComplete
         dgTypeDefTables.Rows(0).Selected = False
     End Sub
 
 
 #Region "All click on LinkLabels"
 
-    Private Sub SelectAllLink1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkTables.LinkClicked
+    Private Sub lnkTables_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkTables.LinkClicked
         Dim sl As LinkLabel = lnkTables
         Dim gd As DataGridView = dgTables
         ' The link's own text tracks which action comes next. While it equals StringDecoder.뎃덒(),
@@ -281,7 +281,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SelectAllLink2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkTypeDefTables.LinkClicked
+    Private Sub lnkTypeDefTables_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkTypeDefTables.LinkClicked
         Dim sl As LinkLabel = lnkTypeDefTables
         Dim gd As DataGridView = dgTypeDefTables
         If sl.Text = App.StringDecoder.뎃덒() Then
@@ -297,7 +297,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SelectAllLink3_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkButtonsTables.LinkClicked
+    Private Sub lnkButtonsTables_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkButtonsTables.LinkClicked
         Dim sl As LinkLabel = lnkButtonsTables
         Dim gd As DataGridView = dgButtonsTables
         If sl.Text = App.StringDecoder.뎃덒() Then
@@ -313,7 +313,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SelectAllLink4_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkOpTables.LinkClicked
+    Private Sub lnkOpTables_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkOpTables.LinkClicked
         Dim sl As LinkLabel = lnkOpTables
         Dim gd As DataGridView = dgOpTables
         If sl.Text = App.StringDecoder.뎃덒() Then
@@ -329,7 +329,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SelectAllLink5_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkWhTables.LinkClicked
+    Private Sub lnkWhTables_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkWhTables.LinkClicked
         Dim sl As LinkLabel = lnkWhTables
         Dim gd As DataGridView = dgWhTables
         If sl.Text = App.StringDecoder.뎃덒() Then
@@ -345,7 +345,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SelectAllLink6_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkTableGroups.LinkClicked
+    Private Sub lnkTableGroups_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles lnkTableGroups.LinkClicked
         Dim sl As LinkLabel = lnkTableGroups
         Dim gd As DataGridView = dgTableGroups
         If sl.Text = App.StringDecoder.뎃덒() Then
@@ -363,39 +363,39 @@ Partial Public Class MainForm
 
 #End Region
 
-    Private Sub ReloadOnChangeA1(sender As Object, e As System.EventArgs) Handles cmbReconfirmAuto.SelectedIndexChanged
+    Private Sub cmbReconfirmAuto_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles cmbReconfirmAuto.SelectedIndexChanged
         RefreshDevices(False)
     End Sub
 
-    Private Sub ReloadOnChangeA2(sender As Object, e As System.EventArgs) Handles cmbAutoMode.SelectedIndexChanged
+    Private Sub cmbAutoMode_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles cmbAutoMode.SelectedIndexChanged
         RefreshDevices(False)
     End Sub
 
-    Private Sub ReloadOnChangeA3(sender As Object, e As System.EventArgs) Handles chbAutoQD.CheckedChanged
+    Private Sub chbAutoQD_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbAutoQD.CheckedChanged
         RefreshDevices(False)
     End Sub
 
-    Private Sub ReloadOnChangeA4(sender As Object, e As System.EventArgs) Handles chbAutoQMi.CheckedChanged
+    Private Sub chbAutoQMi_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbAutoQMi.CheckedChanged
         RefreshDevices(False)
     End Sub
 
-    Private Sub ReloadOnChangeA5(sender As Object, e As System.EventArgs) Handles chbAutoQManu.CheckedChanged
+    Private Sub chbAutoQManu_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbAutoQManu.CheckedChanged
         RefreshDevices(False)
     End Sub
 
-    Private Sub ReloadOnChangeA6(sender As Object, e As System.EventArgs) Handles chbAutoQComp.CheckedChanged
+    Private Sub chbAutoQComp_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbAutoQComp.CheckedChanged
         RefreshDevices(False)
     End Sub
 
-    Private Sub ReloadOnChangeA7(sender As Object, e As System.EventArgs) Handles chbAutoQOther.CheckedChanged
+    Private Sub chbAutoQOther_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbAutoQOther.CheckedChanged
         RefreshDevices(False)
     End Sub
 
-    Private Sub ReloadOnChangeA8(sender As Object, e As System.EventArgs) Handles chbPrintOut.CheckedChanged
+    Private Sub chbPrintOut_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbPrintOut.CheckedChanged
         RefreshDevices(False)
     End Sub
 
-    Private Sub ReloadOnChangeA9(sender As Object, e As System.EventArgs) Handles chbActive.CheckedChanged
+    Private Sub chbActive_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbActive.CheckedChanged
         RefreshDevices(False)
     End Sub
 
@@ -445,7 +445,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ListGrid1_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgTables.SelectionChanged
+    Private Sub dgTables_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgTables.SelectionChanged
         If Networks.DB_Connection Then
             RefreshDevices(True)
             ' dgOrdersToConfirm is only ever enabled here, once a row in dgTables has been selected.
@@ -455,70 +455,70 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ReloadOnChangeB1(sender As Object, e As System.EventArgs) Handles chbOpRight.CheckedChanged
+    Private Sub chbOpRight_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbOpRight.CheckedChanged
         RefreshGroups(False)
     End Sub
 
-    Private Sub ReloadOnChangeB2(sender As Object, e As System.EventArgs) Handles chbOpSupport.CheckedChanged
+    Private Sub chbOpSupport_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbOpSupport.CheckedChanged
         RefreshGroups(False)
     End Sub
 
-    Private Sub ReloadOnChangeB3(sender As Object, e As System.EventArgs) Handles chbOpTables.CheckedChanged
+    Private Sub chbOpTables_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbOpTables.CheckedChanged
         RefreshGroups(False)
     End Sub
 
-    Private Sub ReloadOnChangeB4(sender As Object, e As System.EventArgs) Handles chbOpKelner.CheckedChanged
+    Private Sub chbOpKelner_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbOpKelner.CheckedChanged
         RefreshGroups(False)
     End Sub
 
-    Private Sub ReloadOnChangeB5(sender As Object, e As System.EventArgs) Handles chbOpSuperAdmin.CheckedChanged
+    Private Sub chbOpSuperAdmin_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbOpSuperAdmin.CheckedChanged
         RefreshGroups(False)
     End Sub
 
-    Private Sub ReloadOnChangeB6(sender As Object, e As System.EventArgs) Handles chbOpTypeDefinitions.CheckedChanged
+    Private Sub chbOpTypeDefinitions_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbOpTypeDefinitions.CheckedChanged
         RefreshGroups(False)
     End Sub
 
-    Private Sub ReloadOnChangeB7(sender As Object, e As System.EventArgs) Handles chbOpOther.CheckedChanged
+    Private Sub chbOpOther_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbOpOther.CheckedChanged
         RefreshGroups(False)
     End Sub
 
-    Private Sub ReloadOnChangeC1(sender As Object, e As System.EventArgs) Handles chbWhToday.CheckedChanged
+    Private Sub chbWhToday_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbWhToday.CheckedChanged
         RefreshModels(CObj(False))
     End Sub
 
-    Private Sub ReloadOnChangeC2(sender As Object, e As System.EventArgs) Handles chbWhRight.CheckedChanged
+    Private Sub chbWhRight_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbWhRight.CheckedChanged
         RefreshModels(CObj(False))
     End Sub
 
-    Private Sub ReloadOnChangeC3(sender As Object, e As System.EventArgs) Handles chbWhSupport.CheckedChanged
+    Private Sub chbWhSupport_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbWhSupport.CheckedChanged
         RefreshModels(CObj(False))
     End Sub
 
-    Private Sub ReloadOnChangeC4(sender As Object, e As System.EventArgs) Handles chbWhTables.CheckedChanged
+    Private Sub chbWhTables_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbWhTables.CheckedChanged
         RefreshModels(CObj(False))
     End Sub
 
-    Private Sub ReloadOnChangeC5(sender As Object, e As System.EventArgs) Handles chbWhKelner.CheckedChanged
+    Private Sub chbWhKelner_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbWhKelner.CheckedChanged
         RefreshModels(CObj(False))
     End Sub
 
     Private Sub UnusedEvent3(sender As Object, e As System.EventArgs)
     End Sub
 
-    Private Sub ReloadOnChangeC6(sender As Object, e As System.EventArgs) Handles chbWhSuperAdmin.CheckedChanged
+    Private Sub chbWhSuperAdmin_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbWhSuperAdmin.CheckedChanged
         RefreshModels(CObj(False))
     End Sub
 
-    Private Sub ReloadOnChangeC7(sender As Object, e As System.EventArgs) Handles chbWhTypeDefinitions.CheckedChanged
+    Private Sub chbWhTypeDefinitions_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbWhTypeDefinitions.CheckedChanged
         RefreshModels(CObj(False))
     End Sub
 
-    Private Sub ReloadOnChangeC8(sender As Object, e As System.EventArgs) Handles chbWhOther.CheckedChanged
+    Private Sub chbWhOther_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbWhOther.CheckedChanged
         RefreshModels(CObj(False))
     End Sub
 
-    Private Sub ListGrid4_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgWhTables.SelectionChanged
+    Private Sub dgWhTables_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgWhTables.SelectionChanged
         If Networks.DB_Connection Then
             RefreshModels(CObj(True))
             If dgWhTables.SelectedRows.Count > 0 Then
@@ -527,7 +527,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ListGrid3_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgOpTables.SelectionChanged
+    Private Sub dgOpTables_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgOpTables.SelectionChanged
         If Networks.DB_Connection Then
             RefreshGroups(True)
             If dgOpTables.SelectedRows.Count > 0 Then
@@ -536,7 +536,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ListGrid2_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgTableGroups.SelectionChanged
+    Private Sub dgTableGroups_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgTableGroups.SelectionChanged
         If Networks.DB_Connection Then
             RefreshServices(True)
             If dgTableGroups.SelectedRows.Count > 0 Then
@@ -545,7 +545,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ListGrid6_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgTypeDefTables.SelectionChanged
+    Private Sub dgTypeDefTables_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgTypeDefTables.SelectionChanged
         If Networks.DB_Connection Then
             RefreshTypeDefinitions(True)
             If dgTypeDefTables.SelectedRows.Count > 0 Then
@@ -554,7 +554,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ListGrid5_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgButtonsTables.SelectionChanged
+    Private Sub dgButtonsTables_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgButtonsTables.SelectionChanged
         If Networks.DB_Connection Then
             RefreshButtons(True)
             If dgButtonsTables.SelectedRows.Count > 0 Then
@@ -623,7 +623,7 @@ Partial Public Class MainForm
     Private Sub ResetCheckGridAndReload(sender As Object, e As System.EventArgs) Handles btnSaveOrders.Click
         dgOrdersToConfirm.ClearSelection()
         dgOrdersToConfirm.CurrentCell = Nothing
-        ListGrid1_SelectionChanged(sender, e)
+        dgTables_SelectionChanged(sender, e)
     End Sub
 
     Private Sub CheckGrid_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles dgOrdersToConfirm.CellValueChanged
@@ -725,7 +725,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub LinkGrid2_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgTableList.CellMouseUp
+    Private Sub dgTableList_CellMouseUp(sender As Object, e As DataGridViewCellMouseEventArgs) Handles dgTableList.CellMouseUp
         If e.ColumnIndex = 0 And e.RowIndex > -1 Then
             dgTableList.EndEdit()
         End If

@@ -2,7 +2,7 @@ Namespace 덫
 Partial Public Class MainForm
     Inherits Form
 
-    Private Sub FirstListGrid_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgListOfMsg.KeyDown
+    Private Sub dgListOfMsg_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgListOfMsg.KeyDown
         If e.KeyCode = Keys.Space Then
             For Each row As DataGridViewRow In dgListOfMsg.SelectedRows
                 ' An empty cell converts to False, so the first press checks it. Each selected row
@@ -12,7 +12,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SecondListGrid_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgViewMessages.KeyDown
+    Private Sub dgViewMessages_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgViewMessages.KeyDown
         If e.KeyCode = Keys.Space Then
             For Each row As DataGridViewRow In dgViewMessages.SelectedRows
                 ' Same toggle as the first grid. An empty cell converts to False and becomes
@@ -22,7 +22,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub SaveConnectionButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPrintDetails.Click
+    Private Sub btnPrintDetails_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPrintDetails.Click
         If txtContactNr.Text.Length = 0 Or txtSaveChanges.Text.Length = 0 Or txtContact14.Text.Length = 0 Then
             MsgBox(App.StringDecoder.MissingConnectionData())
         Else
@@ -31,9 +31,9 @@ Partial Public Class MainForm
                 Networks.ApiControl.SaveLicenseFile()
                 Networks.ApiControl.LoadLicenseFile()
                 MsgBox(App.StringDecoder.ConnectionSaved(), MsgBoxStyle.Information)
-                ' The settings are saved only after a successful test. Application.Exit returns
-                ' after closing the forms, so a fresh instance is started next and reads the new
-                ' settings on startup.
+                ' The licence file is saved only after a successful activation. Application.Exit
+                ' returns after closing the forms, so a fresh instance is started next and reads the
+                ' new licence on startup.
                 Application.Exit()
                 Process.Start(Application.ExecutablePath)
             Else
@@ -42,12 +42,12 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ResetButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         ' With YesNo buttons the only other answer is Yes, so this branch runs only on Yes.
         If MessageBox.Show(App.StringDecoder.ResetQuestion(), App.StringDecoder.ResetTitle(), MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.No Then
             If Networks.ApiControl.Deactivate() Then
                 MsgBox(App.StringDecoder.ResetDone(), MsgBoxStyle.Information)
-                ' The same exit-then-restart order as after saving a connection.
+                ' The same exit-then-restart order as after an activation.
                 Application.Exit()
                 Process.Start(Application.ExecutablePath)
             Else
@@ -71,7 +71,7 @@ Partial Public Class MainForm
         e.Result = Networks.ApiControl.ServerFlag
     End Sub
 
-    Private Sub StartButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrRefresh.Tick
+    Private Sub tmrRefresh_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrRefresh.Tick
         tmrRefresh.Enabled = False
         bgWorker.RunWorkerAsync()
     End Sub
@@ -102,7 +102,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub UsersGrid_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgDetailedOrdersTables.SelectionChanged
+    Private Sub dgDetailedOrdersTables_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgDetailedOrdersTables.SelectionChanged
         If Networks.DB_Connection Then
             RefreshDetailedOrders(True)
             ' dgDetailedOrders is enabled only once at least one user row is selected.
@@ -129,8 +129,7 @@ Partial Public Class MainForm
                     Dim userId As Integer = userRow.Cells(0).Value
                     ' The user with id 1 is always skipped and never gets rights written.
                     If userId <> 1 Then
-                        ' The single-argument save runs once per user, before that user's
-                        ' per-right saves.
+                        ' The delete runs once per user, before that user's per-right saves.
                         M_RecentUsedServerDB.DeleteRecentConnection(userId)
                         For Each rightRow As DataGridViewRow In dgDetailedOrders.Rows
                             ' The dgDetailedOrders columns are 0 = right id, 1 = granted flag, 2 =
@@ -151,16 +150,16 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub btnUsunOpiekunow_Click(sender As Object, e As EventArgs) Handles btnSaveDetailedOrders.Click
+    Private Sub ResetDetailedOrdersAndReload(sender As Object, e As EventArgs) Handles btnSaveDetailedOrders.Click
         dgDetailedOrders.ClearSelection()
         dgDetailedOrders.CurrentCell = Nothing
-        UsersGrid_Click(Nothing, Nothing)
+        dgDetailedOrdersTables_SelectionChanged(Nothing, Nothing)
     End Sub
 
-    Private Sub UsersGrid_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgDetailedOrdersTables_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
     End Sub
 
-    Private Sub RightsGrid_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgDetailedOrders_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
     End Sub
 
     Private Sub BackupButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAddOp.Click
@@ -170,38 +169,38 @@ Partial Public Class MainForm
         RefreshGroups(False)
     End Sub
 
-    Private Sub BackupsTab_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbType.SelectedIndexChanged
+    Private Sub cmbType_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbType.SelectedIndexChanged
         RefreshGroups(False)
     End Sub
 
-    Private Sub RefreshBackupsButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAutoSearchOperators.TextChanged
+    Private Sub txtAutoSearchOperators_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAutoSearchOperators.TextChanged
         RefreshGroups(False)
     End Sub
 
-    Private Sub GroupsTab_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAutoSearchWorkingHours.TextChanged
+    Private Sub txtAutoSearchWorkingHours_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAutoSearchWorkingHours.TextChanged
         RefreshModels(False)
     End Sub
 
-    Private Sub LogTab_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSearchTables.TextChanged
+    Private Sub txtSearchTables_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSearchTables.TextChanged
         RefreshServices(False)
     End Sub
 
-    Private Sub UsersGrid_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles dgDetailedOrdersTables.DataBindingComplete
+    Private Sub dgDetailedOrdersTables_DataBindingComplete(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles dgDetailedOrdersTables.DataBindingComplete
         ' Binding selects the first row by default. Clearing it leaves no user selected until one
         ' is clicked.
         dgDetailedOrdersTables.Rows(0).Selected = False
     End Sub
 
-    Private Sub ServerComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLogin.TextChanged
-        _loginSucceeded = True
+    Private Sub txtLogin_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtLogin.TextChanged
+        _settingsChanged = True
     End Sub
 
-    Private Sub DatabaseComboBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtName.TextChanged
-        _loginSucceeded = True
+    Private Sub txtName_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtName.TextChanged
+        _settingsChanged = True
     End Sub
 
-    Private Sub ConnectionTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPass.TextChanged
-        _loginSucceeded = True
+    Private Sub txtPass_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPass.TextChanged
+        _settingsChanged = True
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>

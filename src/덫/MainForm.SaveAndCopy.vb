@@ -6,7 +6,7 @@ Namespace 덫
 
     #Region "CheckedCellchanged"
 
-        Private Sub CheckedGridBudynekZm(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgTableList.CellValueChanged
+        Private Sub dgTableList_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgTableList.CellValueChanged
             Try
                 If Networks.DB_Connection = True Then
                     ' Any failure is swallowed by the empty Catch, and nothing is added. This
@@ -33,7 +33,7 @@ Namespace 덫
 
         End Sub
 
-        Private Sub DataGridNazwaOddzialu_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgTypeDefinitions.CellMouseUp
+        Private Sub dgTypeDefinitions_CellMouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgTypeDefinitions.CellMouseUp
             ' A checkbox value is committed only when its cell leaves edit mode. Ending the edit
             ' here for columns 3 and 4 makes the new value visible to the readers of Cells(3) and
             ' Cells(4) straight away.
@@ -44,7 +44,7 @@ Namespace 덫
         End Sub
 
         '########################################################################################################################### Zmiana Nazwy Oddziału
-        Private Sub CheckedGridZmianaNazwyOddzialu(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgTypeDefinitions.CellValueChanged
+        Private Sub dgTypeDefinitions_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgTypeDefinitions.CellValueChanged
             Try
                 If Networks.DB_Connection = True Then
                     Dim IDZmiana As Integer = dgTypeDefinitions.Rows(e.RowIndex).Cells(0).Value
@@ -66,14 +66,14 @@ Namespace 덫
 
         End Sub
 
-        Private Sub DataGridModuly_CurrentCellDirtyStateChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgButtons.CellMouseUp
+        Private Sub dgButtons_CellMouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles dgButtons.CellMouseUp
             If (e.ColumnIndex = 3 Or e.ColumnIndex = 4) And e.RowIndex > -1 Then
 
                 dgButtons.EndEdit()
             End If
         End Sub
 
-        Private Sub CheckedZmianyModuly(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgButtons.CellValueChanged
+        Private Sub dgButtons_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgButtons.CellValueChanged
             Try
                 If Networks.DB_Connection = True Then
                     Dim IDZmiana As Integer = dgButtons.Rows(e.RowIndex).Cells(0).Value
@@ -91,7 +91,7 @@ Namespace 덫
 
         End Sub
 
-        Private Sub ZaznaczanieSpace(sender As Object, e As KeyEventArgs) Handles dgOperators.KeyDown
+        Private Sub dgOperators_KeyDown(sender As Object, e As KeyEventArgs) Handles dgOperators.KeyDown
             Dim row As DataGridViewRow
             If e.KeyCode = Keys.Space Then
                 For Each row In dgOperators.SelectedRows
@@ -107,7 +107,7 @@ Namespace 덫
             End If
         End Sub
 
-        Private Sub ZaznaczanieSpace2(sender As Object, e As KeyEventArgs) Handles dgWorkingHours.KeyDown
+        Private Sub dgWorkingHours_KeyDown(sender As Object, e As KeyEventArgs) Handles dgWorkingHours.KeyDown
             Dim row As DataGridViewRow
             If e.KeyCode = Keys.Space Then
                 For Each row In dgWorkingHours.SelectedRows
@@ -126,7 +126,7 @@ Namespace 덫
             End If
         End Sub
 
-        Private Sub ZaznaczanieSpace3(sender As Object, e As KeyEventArgs) Handles dgTableList.KeyDown
+        Private Sub dgTableList_KeyDown(sender As Object, e As KeyEventArgs) Handles dgTableList.KeyDown
             Dim row As DataGridViewRow
             If e.KeyCode = Keys.Space Then
                 For Each row In dgTableList.SelectedRows
@@ -146,7 +146,7 @@ Namespace 덫
             End If
         End Sub
 
-        Private Sub ZaznaczanieSpace4(sender As Object, e As KeyEventArgs) Handles dgTypeDefinitions.KeyDown
+        Private Sub dgTypeDefinitions_KeyDown(sender As Object, e As KeyEventArgs) Handles dgTypeDefinitions.KeyDown
             Dim row As DataGridViewRow
             If e.KeyCode = Keys.Space Then
 
@@ -169,7 +169,7 @@ Namespace 덫
             End If
         End Sub
 
-        Private Sub ZaznaczanieSpace5(sender As Object, e As KeyEventArgs) Handles dgButtons.KeyDown
+        Private Sub dgButtons_KeyDown(sender As Object, e As KeyEventArgs) Handles dgButtons.KeyDown
             Dim row As DataGridViewRow
             If e.KeyCode = Keys.Space Then
 
@@ -190,7 +190,7 @@ Namespace 덫
             End If
         End Sub
 
-        Private Sub btnDokonajZmianBudynki(sender As Object, e As EventArgs) Handles btnSaveButtons.Click
+        Private Sub btnSaveButtons_Click(sender As Object, e As EventArgs) Handles btnSaveButtons.Click
             ' Both checks must pass. If IsLicensed() is true but Networks.DB_Connection is False,
             ' the method returns with no message.
             If Networks.ApiControl.IsLicensed() = False Then
@@ -248,7 +248,7 @@ Namespace 덫
 
         End Sub
 
-        Private Sub btnDokonajZmianNazwyOddzialu(sender As Object, e As EventArgs) Handles btnSaveTypeDefinitions.Click
+        Private Sub btnSaveTypeDefinitions_Click(sender As Object, e As EventArgs) Handles btnSaveTypeDefinitions.Click
             If Networks.ApiControl.IsLicensed() = False Then
                 MsgBox(StringDecoder.T000128, MsgBoxStyle.Exclamation)
                 Exit Sub
@@ -292,7 +292,7 @@ Namespace 덫
 
         End Sub
 
-        Private Sub btnDokonajZmianModulu(sender As Object, e As EventArgs) Handles btnSaveOperators.Click
+        Private Sub btnSaveOperators_Click(sender As Object, e As EventArgs) Handles btnSaveOperators.Click
             If Networks.ApiControl.IsLicensed() = False Then
                 MsgBox(StringDecoder.T000128, MsgBoxStyle.Exclamation)
                 Exit Sub
@@ -337,7 +337,7 @@ Namespace 덫
 
         End Sub
 
-        Private Sub btnDokonajZmianStanowiska(sender As Object, e As EventArgs) Handles btnSaveWorkingHours.Click
+        Private Sub btnSaveWorkingHours_Click(sender As Object, e As EventArgs) Handles btnSaveWorkingHours.Click
             If Networks.ApiControl.IsLicensed() = False Then
                 MsgBox(StringDecoder.T000128, MsgBoxStyle.Exclamation)
                 Exit Sub
@@ -382,7 +382,7 @@ Namespace 덫
         End Sub
 
 
-        Private Sub btnDokonajZmianGrupyObjektow(sender As Object, e As EventArgs) Handles btnSaveTables.Click
+        Private Sub btnSaveTables_Click(sender As Object, e As EventArgs) Handles btnSaveTables.Click
             If Networks.ApiControl.IsLicensed() = False Then
                 MsgBox(StringDecoder.T000128, MsgBoxStyle.Exclamation)
                 Exit Sub
@@ -426,40 +426,40 @@ Namespace 덫
 
         End Sub
 
-        Private Sub btnUsunBudynek_Click(sender As Object, e As EventArgs) Handles btnSaveTables.Click
+        Private Sub ResetTableListAndReload(sender As Object, e As EventArgs) Handles btnSaveTables.Click
             dgTableList.ClearSelection()
             ' Clearing CurrentCell as well as the selection ends any pending cell edit before the
             ' called handler runs.
             dgTableList.CurrentCell = Nothing
             ' The handler receives Nothing for both sender and e.
-            ListGrid2_SelectionChanged(Nothing, Nothing)
+            dgTableGroups_SelectionChanged(Nothing, Nothing)
         End Sub
 
-        Private Sub btnUsunZmiane_Click(sender As Object, e As EventArgs) Handles btnSaveTypeDefinitions.Click
+        Private Sub ResetTypeDefinitionsAndReload(sender As Object, e As EventArgs) Handles btnSaveTypeDefinitions.Click
             dgTypeDefinitions.ClearSelection()
             dgTypeDefinitions.CurrentCell = Nothing
-            ListGrid6_SelectionChanged(sender, e)
+            dgTypeDefTables_SelectionChanged(sender, e)
         End Sub
 
-        Private Sub btnUsunModul_Click(sender As Object, e As EventArgs) Handles btnSaveButtons.Click
+        Private Sub ResetButtonsAndReload(sender As Object, e As EventArgs) Handles btnSaveButtons.Click
             dgButtons.ClearSelection()
             dgButtons.CurrentCell = Nothing
-            ListGrid5_SelectionChanged(sender, e)
+            dgButtonsTables_SelectionChanged(sender, e)
         End Sub
 
-        Private Sub btnUsunStanowisko_Click(sender As Object, e As EventArgs) Handles btnSaveWorkingHours.Click
+        Private Sub ResetWorkingHoursAndReload(sender As Object, e As EventArgs) Handles btnSaveWorkingHours.Click
             dgWorkingHours.ClearSelection()
             dgWorkingHours.CurrentCell = Nothing
-            ListGrid4_SelectionChanged(sender, e)
+            dgWhTables_SelectionChanged(sender, e)
         End Sub
 
-        Private Sub btnUsunGrupy_Click(sender As Object, e As EventArgs) Handles btnSaveOperators.Click
+        Private Sub ResetOperatorsAndReload(sender As Object, e As EventArgs) Handles btnSaveOperators.Click
             dgOperators.ClearSelection()
             dgOperators.CurrentCell = Nothing
-            ListGrid3_SelectionChanged(sender, e)
+            dgOpTables_SelectionChanged(sender, e)
         End Sub
 
-        Private Sub btnUsunZmianyModulu(sender As Object, e As EventArgs) Handles cmbMsgSubject.SelectedIndexChanged
+        Private Sub cmbMsgSubject_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbMsgSubject.SelectedIndexChanged
             Dim table As DataTable = CType(DataQueries.GetListTable(), DataTable)
             For Each row As DataRow In table.Rows
                 ' Only the first row with a matching key is marked Deleted, and then the loop stops,
@@ -476,7 +476,7 @@ Namespace 덫
             dgViewMessages.DataSource = New BindingSource(table, Nothing)
         End Sub
 
-        Private Sub btnLogujZmiany(sender As Object, e As EventArgs) Handles btnMessagesApply.Click
+        Private Sub btnMessagesApply_Click(sender As Object, e As EventArgs) Handles btnMessagesApply.Click
             If Networks.ApiControl.IsLicensed() = False Then
                 MsgBox(StringDecoder.T000128, MsgBoxStyle.Exclamation)
                 Exit Sub

@@ -20,7 +20,7 @@ Partial Public Class MainForm
     Public ExtraIds As New List(Of Integer)
     Public ItemIds As New List(Of Integer)
 
-    Private _loginSucceeded As Boolean = False
+    Private _settingsChanged As Boolean = False
 
     Public Sub New()
         ' T to wywołanie jest wymagane przez konstruktor
@@ -107,19 +107,19 @@ Partial Public Class MainForm
         Me.txtRepPass.Text = vbNullString
     End Sub
 
-    Private Sub LoginTab_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles cmbAccess.Enter
+    Private Sub cmbAccess_Enter(ByVal sender As Object, ByVal e As EventArgs) Handles cmbAccess.Enter
         'moduł aktualizujący listę w logowaniu przy kliknięciu
         On Error Resume Next
         Me.Cursor = Cursors.WaitCursor
         ' The list is rebuilt only when the flag is set. The previous choice is restored only if
         ' it is still in the new list.
-        If _loginSucceeded Then
+        If _settingsChanged Then
             Dim tmp As String = Me.cmbAccess.Text
             Me.cmbAccess.DataSource = New BindingSource(Networks.Address_Log(Me.txtLogin.Text, Me.txtName.Text, Me.txtPass.Text), Nothing)
             Me.cmbAccess.ValueMember = App.StringDecoder.뎃덇()
             Me.cmbAccess.DisplayMember = App.StringDecoder.뎃댖()
             If Me.cmbAccess.Items.Contains(tmp) Then Me.cmbAccess.Text = tmp
-            _loginSucceeded = False
+            _settingsChanged = False
         End If
         Me.Cursor = Cursors.Default
     End Sub
