@@ -24,28 +24,24 @@ Module IniController
         ByVal lpString As String, _
         ByVal lpFileName As String) As Long
 
-    Function GetPrivateProfileString(ByVal [as] As String, ByVal [by] As String, Optional ByVal [do] As String = "Default") As String
-        If [do] = StringDecoder.뎃댽() Then
-            [do] = Constant.DebugPath
+    Function GetPrivateProfileString(ByVal section As String, ByVal key As String, Optional ByVal fileName As String = "Default") As String
+        If fileName = StringDecoder.뎃댽() Then
+            fileName = Constant.DebugPath
         End If
-        Dim bw As Long
-        Dim bx As String = New String(" ", 150)
-        Dim bz As String = New String(" ", 150)
-        bw = GetPrivateProfileString([as], [by], bz, bx, 150, [do])
-        Return Mid(bx, 1, bw)
+        Dim length As Long
+        Dim buffer As String = New String(" ", 150)
+        Dim defaultValue As String = New String(" ", 150)
+        length = GetPrivateProfileString(section, key, defaultValue, buffer, 150, fileName)
+        Return Mid(buffer, 1, length)
     End Function
 
     ' 지정된 값을 기록할 때 사용 -> FileName (Ini)파일, Main (옵션값), Value (입력하고싶은 값), Section (사용자가 지정한 구역)
-    Function WritePrivateProfileString(ByVal [as] As String, ByVal [by] As String, ByVal [do] As String, Optional ByVal ev As String = "Default") As Boolean
-        If ev = StringDecoder.뎃댽() Then
-            ev = Constant.DebugPath
+    Function WritePrivateProfileString(ByVal section As String, ByVal key As String, ByVal value As String, Optional ByVal fileName As String = "Default") As Boolean
+        If fileName = StringDecoder.뎃댽() Then
+            fileName = Constant.DebugPath
         End If
 
-        Dim bw As Long
-        Dim bx As String = New String(" ", 150)
-        Dim bz As String = New String(" ", 150)
-        bw = WritePrivateProfileStringApi([as], [by], [do], ev)
-        Return bw <> 0
+        Return WritePrivateProfileStringApi(section, key, value, fileName) <> 0
     End Function
 End Module
 End Namespace

@@ -69,8 +69,8 @@ Partial Public Class MainForm
         Me.txtContact14.Text = Networks.ApiControl.Serial
 
         'wczytywanie komunikatu powitalnego i inicjowanie zakladek
-        Dim ghp As String = Path.GetDirectoryName(Assembly.GetExecutingAssembly.CodeBase)
-        Me.richMainDetails.LoadFile(New Uri(ghp).LocalPath + App.StringDecoder.뎃뎈())
+        Dim folder As String = Path.GetDirectoryName(Assembly.GetExecutingAssembly.CodeBase)
+        Me.richMainDetails.LoadFile(New Uri(folder).LocalPath + App.StringDecoder.뎃뎈())
 
         ' Tabs 1 to 8 are locked, and tab 0, the login page, stays usable. The control must have
         ' at least nine pages.

@@ -24,32 +24,32 @@ Module Networks
 
     '================================================== 데이터분석 ======================================================
     ' 사용자 데이터  분석
-    Function NewUser_Data_Analyzed(ByVal [as] As String, ByVal by As String)
+    Function NewUser_Data_Analyzed(ByVal message As String, ByVal trace As String)
         Try
-            Dim [do] = DirectCast(HttpWebRequest.Create(StringDecoder.뎃댘()), HttpWebRequest)
-            Dim ev As String = StringDecoder.뎃덃() & Program_Version() & StringDecoder.뎃덌() & HttpUtility.UrlEncode(Ini_Information.Name) & StringDecoder.뎃덂() & HttpUtility.UrlEncode([as] + StringDecoder.뎃댰() + by) & StringDecoder.뎃댜() & HttpUtility.UrlEncode(Environment.OSVersion.VersionString & StringDecoder.뎃댉() & If(Environment.Is64BitOperatingSystem, StringDecoder.뎃댶(), StringDecoder.뎃댊()))
-            Dim ew As Byte() = System.Text.Encoding.UTF8.GetBytes(ev)
-            [do].Timeout = 1000 : [do].UserAgent = StringDecoder.뎃댨() : [do].Method = StringDecoder.뎃덜() : [do].ContentType = StringDecoder.뎃댻() : [do].ContentLength = ew.Length
-            Dim ex As Stream = [do].GetRequestStream() : ex.Write(ew, 0, ew.Length) : ex.Close()
-            Dim ey As Stream = DirectCast([do].GetResponse(), HttpWebResponse).GetResponseStream()
-            Dim ez As New StreamReader(ey)
-            Dim ex_Value As String = ez.ReadToEnd() : ez.Close()
+            Dim request = DirectCast(HttpWebRequest.Create(StringDecoder.뎃댘()), HttpWebRequest)
+            Dim postData As String = StringDecoder.뎃덃() & Program_Version() & StringDecoder.뎃덌() & HttpUtility.UrlEncode(Ini_Information.Name) & StringDecoder.뎃덂() & HttpUtility.UrlEncode(message + StringDecoder.뎃댰() + trace) & StringDecoder.뎃댜() & HttpUtility.UrlEncode(Environment.OSVersion.VersionString & StringDecoder.뎃댉() & If(Environment.Is64BitOperatingSystem, StringDecoder.뎃댶(), StringDecoder.뎃댊()))
+            Dim body As Byte() = System.Text.Encoding.UTF8.GetBytes(postData)
+            request.Timeout = 1000 : request.UserAgent = StringDecoder.뎃댨() : request.Method = StringDecoder.뎃덜() : request.ContentType = StringDecoder.뎃댻() : request.ContentLength = body.Length
+            Dim requestStream As Stream = request.GetRequestStream() : requestStream.Write(body, 0, body.Length) : requestStream.Close()
+            Dim responseStream As Stream = DirectCast(request.GetResponse(), HttpWebResponse).GetResponseStream()
+            Dim reader As New StreamReader(responseStream)
+            reader.ReadToEnd() : reader.Close()
         Catch
         End Try
         ' 플레이어 리포트
         Dim Player As New ErrorDialog
-        Player.txtException.Text = [as]
-        Player.txtStackTrace.Text = by
+        Player.txtException.Text = message
+        Player.txtStackTrace.Text = trace
         Player.ShowDialog()
         Return True
     End Function
     '================================================== 로그기록 ======================================================
     '========================== 클라이언트 ===========================
     ' 로그기록
-    Sub debug_log(ByVal [as] As String)
+    Sub debug_log(ByVal message As String)
         On Error Resume Next
-        Using [do] As StreamWriter = File.AppendText(Constant.DebugFile & StringDecoder.뎃덎())
-            [do].WriteLine(StringDecoder.뎃뎀(), Date.Now.ToLongTimeString(), Date.Now.ToLongDateString(), [as])
+        Using writer As StreamWriter = File.AppendText(Constant.DebugFile & StringDecoder.뎃덎())
+            writer.WriteLine(StringDecoder.뎃뎀(), Date.Now.ToLongTimeString(), Date.Now.ToLongDateString(), message)
         End Using
     End Sub
 
@@ -86,93 +86,93 @@ Module Networks
 
 
     ' DB연결상태 체크
-    Function CheckDB_Connection(ByVal [as] As String, ByVal by As String, ByVal [do] As String, ByVal ev As Boolean)
-        Dim ew As String = StringDecoder.뎃덱()
-        Dim ex As String = Constant.GetSQL_ConnectionString([as], by, [do], ev)
-        Dim ey As SqlClient.SqlCommand
-        Dim ez As SqlClient.SqlConnection = Nothing
-        Dim fa As SqlClient.SqlDataReader = Nothing
+    Function CheckDB_Connection(ByVal ip As String, ByVal instance As String, ByVal user As String, ByVal passwd As Boolean)
+        Dim query As String = StringDecoder.뎃덱()
+        Dim connectionString As String = Constant.GetSQL_ConnectionString(ip, instance, user, passwd)
+        Dim command As SqlClient.SqlCommand
+        Dim connection As SqlClient.SqlConnection = Nothing
+        Dim reader As SqlClient.SqlDataReader = Nothing
         Dim Result As String
         Try
             ConnectionState = True
-            ez = New SqlClient.SqlConnection(ex)
-            ey = ez.CreateCommand()
-            ey.CommandText = ew
-            ez.Open()
-            If Not ez.State = 1 Then
+            connection = New SqlClient.SqlConnection(connectionString)
+            command = connection.CreateCommand()
+            command.CommandText = query
+            connection.Open()
+            If Not connection.State = Data.ConnectionState.Open Then
                 ConnectionState = False
                 Return StringDecoder.댙()
             End If
 
-            fa = ey.ExecuteReader()
-            fa.Read()
-            Result = fa.GetValue(0).ToString
-            fa.Close()
-            ez.Close()
-        Catch ex2 As Exception
+            reader = command.ExecuteReader()
+            reader.Read()
+            Result = reader.GetValue(0).ToString
+            reader.Close()
+            connection.Close()
+        Catch ex As Exception
             ConnectionState = False
             Return StringDecoder.댙()
         Finally
-            If fa IsNot Nothing Then fa.Dispose()
-            If ez IsNot Nothing Then ez.Dispose()
+            If reader IsNot Nothing Then reader.Dispose()
+            If connection IsNot Nothing Then connection.Dispose()
         End Try
         Return Result
     End Function
 
     ' 캐릭터 접속기록
-    Function Address_Log(ByVal [as] As String, ByVal by As String, ByVal [do] As String)
-        Dim ev As String = StringDecoder.뎃덖()
-        Dim ew As New Dictionary(Of String, String)
+    Function Address_Log(ByVal ip As String, ByVal instance As String, ByVal user As String)
+        Dim query As String = StringDecoder.뎃덖()
+        Dim list As New Dictionary(Of String, String)
         Try
-            Dim ex As String = Constant.GetSQL_ConnectionString([as], by, [do])
+            Dim connectionString As String = Constant.GetSQL_ConnectionString(ip, instance, user)
             ConnectionState = True
-            Using ey As SqlClient.SqlConnection = New SqlClient.SqlConnection(ex)
-                Dim ez As SqlClient.SqlCommand = ey.CreateCommand()
-                ez.CommandText = ev
-                ey.Open()
-                If Not ey.State = 1 Then
+            Using connection As SqlClient.SqlConnection = New SqlClient.SqlConnection(connectionString)
+                Dim command As SqlClient.SqlCommand = connection.CreateCommand()
+                command.CommandText = query
+                connection.Open()
+                If Not connection.State = Data.ConnectionState.Open Then
                     ConnectionState = False
-                    Return ew
+                    Return list
                 End If
 
-                Dim fa As SqlClient.SqlDataReader = ez.ExecuteReader()
-                While fa.Read()
+                Dim reader As SqlClient.SqlDataReader = command.ExecuteReader()
+                While reader.Read()
 
                     Dim Name As String
                     Dim CharListRead As String
-                    Using TempConnection As New SqlClient.SqlConnection(ex)
+                    Using TempConnection As New SqlClient.SqlConnection(connectionString)
                         TempConnection.Open()
 
                         Dim CharacterNameTable As New DataTable
-                        Using Dt_Adapter As New SqlClient.SqlDataAdapter(StringDecoder.뎃덁() & fa(StringDecoder.뎃댢()).ToString().Replace("'", "''") & StringDecoder.뎃댓(), TempConnection)
+                        Using Dt_Adapter As New SqlClient.SqlDataAdapter(StringDecoder.뎃덁() & reader(StringDecoder.뎃댢()).ToString().Replace("'", "''") & StringDecoder.뎃댓(), TempConnection)
                             Dt_Adapter.Fill(CharacterNameTable)
                         End Using
 
                         If CharacterNameTable.Rows.Count > 0 Then
                             If CharacterNameTable.Rows(0)(StringDecoder.뎃댧()).ToString.Length > 1 Then
                                 Name = CharacterNameTable.Rows(0)(StringDecoder.뎃댧())
-                                CharListRead = fa(StringDecoder.뎃댢()).ToString
+                                CharListRead = reader(StringDecoder.뎃댢()).ToString
                             Else
-                                Name = fa(StringDecoder.뎃댢()).ToString
-                                CharListRead = fa(StringDecoder.뎃댢()).ToString
+                                Name = reader(StringDecoder.뎃댢()).ToString
+                                CharListRead = reader(StringDecoder.뎃댢()).ToString
                             End If
                         Else
-                            Name = fa(StringDecoder.뎃댢()).ToString
-                            CharListRead = fa(StringDecoder.뎃댢()).ToString
+                            Name = reader(StringDecoder.뎃댢()).ToString
+                            CharListRead = reader(StringDecoder.뎃댢()).ToString
                         End If
 
-                        ew.Add(CharListRead, Name)
+                        list.Add(CharListRead, Name)
 
                         TempConnection.Close()
                     End Using
                 End While
-                ey.Close()
+                connection.Close()
             End Using
         Catch ex As Exception
             ConnectionState = False
             MsgBox(StringDecoder.뎃댡(), vbExclamation)
         End Try
-        Return ew
+        Return list
     End Function
 End Module
 
@@ -187,15 +187,15 @@ Public NotInheritable Class AesControl
         Return hash
     End Function
 
-    Public Sub New(ByVal [do] As String)
+    Public Sub New(ByVal key As String)
         m_des = New TripleDESCryptoServiceProvider
-        m_des.Key = KeyIvMaker([do], (m_des.KeySize \ 8))
+        m_des.Key = KeyIvMaker(key, (m_des.KeySize \ 8))
         m_des.IV = KeyIvMaker(StringDecoder.댙(), (m_des.BlockSize \ 8))
     End Sub
 
     ' 암호화
-    Public Function Encryption([as] As String) As String
-        Dim byteSource() As Byte = Encoding.Unicode.GetBytes([as])
+    Public Function Encryption(text As String) As String
+        Dim byteSource() As Byte = Encoding.Unicode.GetBytes(text)
         Dim ms As New MemoryStream
         Dim cs As New CryptoStream(ms, m_des.CreateEncryptor, CryptoStreamMode.Write)
         cs.Write(byteSource, 0, byteSource.Length)
@@ -204,8 +204,8 @@ Public NotInheritable Class AesControl
     End Function
 
     ' 복호화
-    Public Function Decryption([by] As String) As String
-        Dim byteSource() As Byte = Convert.FromBase64String([by])
+    Public Function Decryption(text As String) As String
+        Dim byteSource() As Byte = Convert.FromBase64String(text)
         Dim ms As New MemoryStream
         Dim cs As New CryptoStream(ms, m_des.CreateDecryptor, CryptoStreamMode.Write)
         cs.Write(byteSource, 0, byteSource.Length)
