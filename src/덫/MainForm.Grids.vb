@@ -28,9 +28,8 @@ Partial Public Class MainForm
 
                     ' A null, empty or non-numeric id throws here, and the Catch below reports it.
                     Dim context1 As Integer = Integer.Parse(CStr(dgTypeDefTables.SelectedRows(0).Cells(0).Value))
-                    ' For an Integer, both Nothing and False compare as 0, so this stops on an id
-                    ' of 0.
-                    If context1 = Nothing OrElse context1 = False Then Return
+                    ' An id of 0 stops here.
+                    If context1 = 0 Then Return
 
                     Dim sdic As Dictionary(Of Integer, List(Of Integer)) = Eta.GetDepartments(context1)
 
@@ -106,7 +105,7 @@ Partial Public Class MainForm
                     CType(dgDetailedOrders.Columns(0), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = False
 
                     Dim context1 As Integer = Integer.Parse(CStr(dgDetailedOrdersTables.SelectedRows(0).Cells(0).Value))
-                    If context1 = Nothing OrElse context1 = False Then Return
+                    If context1 = 0 Then Return
 
                     ' For example, an entry 5 → -1 sets columns 0 and 1 to 1. An entry 5 → 3 sets
                     ' column 0 to 1 and column 1 to 0.
@@ -171,7 +170,7 @@ Partial Public Class MainForm
                     CType(dgButtons.Columns(4), System.Windows.Forms.DataGridViewCheckBoxColumn).ThreeState = False
 
                     Dim context1 As Integer = Integer.Parse(CStr(dgButtonsTables.SelectedRows(0).Cells(0).Value))
-                    If context1 = Nothing OrElse context1 = False Then Return
+                    If context1 = 0 Then Return
 
                     Dim sdic As Dictionary(Of Integer, List(Of Integer)) = Prof.GetDepartments(context1)
 
@@ -484,43 +483,43 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub chbWhToday_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbWhToday.CheckedChanged
-        RefreshModels(CObj(False))
+        RefreshModels(False)
     End Sub
 
     Private Sub chbWhRight_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbWhRight.CheckedChanged
-        RefreshModels(CObj(False))
+        RefreshModels(False)
     End Sub
 
     Private Sub chbWhSupport_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbWhSupport.CheckedChanged
-        RefreshModels(CObj(False))
+        RefreshModels(False)
     End Sub
 
     Private Sub chbWhTables_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbWhTables.CheckedChanged
-        RefreshModels(CObj(False))
+        RefreshModels(False)
     End Sub
 
     Private Sub chbWhKelner_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbWhKelner.CheckedChanged
-        RefreshModels(CObj(False))
+        RefreshModels(False)
     End Sub
 
     Private Sub UnusedEvent3(sender As Object, e As System.EventArgs)
     End Sub
 
     Private Sub chbWhSuperAdmin_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbWhSuperAdmin.CheckedChanged
-        RefreshModels(CObj(False))
+        RefreshModels(False)
     End Sub
 
     Private Sub chbWhTypeDefinitions_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbWhTypeDefinitions.CheckedChanged
-        RefreshModels(CObj(False))
+        RefreshModels(False)
     End Sub
 
     Private Sub chbWhOther_CheckedChanged(sender As Object, e As System.EventArgs) Handles chbWhOther.CheckedChanged
-        RefreshModels(CObj(False))
+        RefreshModels(False)
     End Sub
 
     Private Sub dgWhTables_SelectionChanged(sender As Object, e As System.EventArgs) Handles dgWhTables.SelectionChanged
         If Networks.DB_Connection Then
-            RefreshModels(CObj(True))
+            RefreshModels(True)
             If dgWhTables.SelectedRows.Count > 0 Then
                 dgWorkingHours.Enabled = True
             End If
@@ -600,10 +599,11 @@ Partial Public Class MainForm
                         ' CInt(True) is -1 and CInt(False) is 0, and CBool turns any nonzero value
                         ' back into True. A value of 2 equals CheckState.Indeterminate.
                         Dim state As Integer = CInt(deviceRow.Cells(0).Value)
-                        ' Not binds looser than =, so this reads as (state <> 2) And the id being
-                        ' in DeviceIds. Undetermined rows and rows never changed leave the stored
-                        ' associations as they are.
-                        If Not state = 2 And DeviceIds.Contains(deviceId) Then
+                        ' Not binds looser than =, so this reads as
+                        ' (state <> CheckState.Indeterminate) And the id being in DeviceIds.
+                        ' Undetermined rows and rows never changed leave the stored associations
+                        ' as they are.
+                        If Not state = CheckState.Indeterminate And DeviceIds.Contains(deviceId) Then
                             Permissions.UpdateMemberPermission(ownerId, deviceId, CBool(state))
                         End If
                     Next

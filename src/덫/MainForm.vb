@@ -178,9 +178,9 @@ Partial Public Class MainForm
             If bel.SzyfrySaRowne(CryptPass, PassTest) Then
                 ' LoadTabsData reads this flag. On a wrong password it is False, so the tabs are
                 ' locked again.
-                Constant.SettingsKey(App.StringDecoder.뎃덋()) = CBool(True)
+                Constant.SettingsKey(App.StringDecoder.뎃덋()) = True
             Else
-                Constant.SettingsKey(App.StringDecoder.뎃덋()) = CBool(False)
+                Constant.SettingsKey(App.StringDecoder.뎃덋()) = False
                 MsgBox(App.StringDecoder.뎃댭(), MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
@@ -350,7 +350,7 @@ Partial Public Class MainForm
                     ' in column 1 is in the list returned for the selected item.
                     CType(Me.dgOrdersToConfirm.Columns(0), DataGridViewCheckBoxColumn).ThreeState = False
                     Dim id As Integer = Integer.Parse(Me.dgTables.SelectedRows(0).Cells(0).Value)
-                    If id = 0 Or id = 0 Then Exit Sub
+                    If id = 0 Then Exit Sub
                     Dim dane As List(Of Integer) = Permissions.GetPermissionsLevelValues(id)
                     For Each tex As DataGridViewRow In Me.dgOrdersToConfirm.Rows
                         ' The cell value is converted to Integer for the lookup, so a value that
@@ -409,7 +409,7 @@ Partial Public Class MainForm
                 If Me.dgWhTables.SelectedRows.Count = 1 Then
                     CType(Me.dgWorkingHours.Columns(0), DataGridViewCheckBoxColumn).ThreeState = False
                     Dim id As Integer = Integer.Parse(Me.dgWhTables.SelectedRows(0).Cells(0).Value)
-                    If id = 0 Or id = 0 Then Exit Sub
+                    If id = 0 Then Exit Sub
                     Dim dane As List(Of Integer) = RoomDao.GetUserRooms(id)
                     For Each tex As DataGridViewRow In Me.dgWorkingHours.Rows
                         If dane.Contains(tex.Cells(1).Value) Then
@@ -477,7 +477,7 @@ Partial Public Class MainForm
                 If Me.dgOpTables.SelectedRows.Count = 1 Then
                     CType(Me.dgOperators.Columns(0), DataGridViewCheckBoxColumn).ThreeState = False
                     Dim id As Integer = Integer.Parse(Me.dgOpTables.SelectedRows(0).Cells(0).Value)
-                    If id = 0 Or id = 0 Then Exit Sub
+                    If id = 0 Then Exit Sub
                     Dim dane As List(Of Integer) = Department.GetProfIds(id)
                     For Each tex As DataGridViewRow In Me.dgOperators.Rows
                         If dane.Contains(tex.Cells(1).Value) Then
@@ -515,7 +515,7 @@ Partial Public Class MainForm
                 If Me.dgTableGroups.SelectedRows.Count = 1 Then
                     CType(Me.dgTableList.Columns(0), DataGridViewCheckBoxColumn).ThreeState = False
                     Dim id As Integer = Integer.Parse(Me.dgTableGroups.SelectedRows(0).Cells(0).Value)
-                    If id = 0 Or id = 0 Then Exit Sub
+                    If id = 0 Then Exit Sub
                     Dim dane As List(Of Integer) = ResultDao.GetUserResults(id)
                     For Each tex As DataGridViewRow In Me.dgTableList.Rows
                         If dane.Contains(tex.Cells(1).Value) Then
