@@ -13,16 +13,16 @@ Public Class ResultDao
     ''' </summary>
     Public Shared Function GetResults(Optional ByVal tnm As String = Nothing)
         Dim connStr = Constant.GetSQL_ConnectionString()
-        Dim commandStr As String = Localization.StringDecoder.EmptyText()
+        Dim commandStr As String = App.StringDecoder.EmptyText()
         Dim returnDt As DataTable = New DataTable
         Dim conn As SqlConnection
 
-        Dim tbName As String = Localization.StringDecoder.EmptyText()
+        Dim tbName As String = App.StringDecoder.EmptyText()
         If tnm IsNot Nothing Then
-            tbName = Localization.StringDecoder.ResultNameFilterStart() & tnm.Replace("'", "''") & Localization.StringDecoder.FilterEnd()
+            tbName = App.StringDecoder.ResultNameFilterStart() & tnm.Replace("'", "''") & App.StringDecoder.FilterEnd()
         End If
 
-        commandStr = Localization.StringDecoder.ResultListQueryStart() & tbName & Localization.StringDecoder.ResultListQueryEnd()
+        commandStr = App.StringDecoder.ResultListQueryStart() & tbName & App.StringDecoder.ResultListQueryEnd()
 
         Try
             conn = New SqlConnection(connStr)
@@ -43,11 +43,11 @@ Public Class ResultDao
             If dv.Count > 0 Then
                 ' Three source columns are kept in this order and copied by position into the Id,
                 ' Name and third columns. Reordering either list shifts the data.
-                Dim dt As DataTable = dv.ToTable(False, Localization.StringDecoder.ResultQueryColumn1(), Localization.StringDecoder.ResultQueryColumn2(), Localization.StringDecoder.ResultQueryColumn3())
+                Dim dt As DataTable = dv.ToTable(False, App.StringDecoder.ResultQueryColumn1(), App.StringDecoder.ResultQueryColumn2(), App.StringDecoder.ResultQueryColumn3())
 
-                tempDt.Columns.Add(Localization.StringDecoder.IdColumn(), GetType(Integer))
-                tempDt.Columns.Add(Localization.StringDecoder.NameColumn(), GetType(String))
-                tempDt.Columns.Add(Localization.StringDecoder.ResultColumn3(), GetType(String))
+                tempDt.Columns.Add(App.StringDecoder.IdColumn(), GetType(Integer))
+                tempDt.Columns.Add(App.StringDecoder.NameColumn(), GetType(String))
+                tempDt.Columns.Add(App.StringDecoder.ResultColumn3(), GetType(String))
 
                 For Each row As DataRow In dt.Rows
                     tempDt.Rows.Add(row(0), row(1), row(2))
@@ -61,7 +61,7 @@ Public Class ResultDao
             End If
             Return tempDt
         Catch ex As Exception
-            Networks.debug_log(Localization.StringDecoder.ResultListError() & ex.ToString)
+            Networks.debug_log(App.StringDecoder.ResultListError() & ex.ToString)
             conn?.Close()
             ' On failure the unrenamed table is returned. It may be empty or carry the source
             ' column names.
@@ -75,7 +75,7 @@ Public Class ResultDao
     ''' read is not taken for a user with no results. Other exceptions propagate.
     ''' </summary>
     Public Shared Function GetUserResults(rid As Integer)
-        Dim commandStr As String = Localization.StringDecoder.ResultUserQuery() & rid
+        Dim commandStr As String = App.StringDecoder.ResultUserQuery() & rid
         Dim connStr = Constant.GetSQL_ConnectionString()
         Dim returnDt As DataTable = New DataTable
         Dim conn As SqlConnection
@@ -95,7 +95,7 @@ Public Class ResultDao
             Dim dv As DataView = New DataView(returnDt)
 
             If dv.Count > 0 Then
-                Dim dt As DataTable = dv.ToTable(False, Localization.StringDecoder.ItemIdColumn())
+                Dim dt As DataTable = dv.ToTable(False, App.StringDecoder.ItemIdColumn())
 
                 For Each row As DataRow In dt.Rows
                     returnLst.Add(row(0))
@@ -103,7 +103,7 @@ Public Class ResultDao
             End If
 
         Catch ex As SqlClient.SqlException
-            Networks.debug_log(Localization.StringDecoder.ResultUserError() & ex.ToString)
+            Networks.debug_log(App.StringDecoder.ResultUserError() & ex.ToString)
             conn.Close()
             Throw
         End Try
@@ -128,12 +128,12 @@ Public Class ResultDao
         conn.Open()
         Try
             Dim cmd As SqlCommand = conn.CreateCommand
-            cmd.CommandText = Localization.StringDecoder.ResultDeleteQuery()
+            cmd.CommandText = App.StringDecoder.ResultDeleteQuery()
 
-            cmd.Parameters.Add(Localization.StringDecoder.UserIdParameter(), SqlDbType.Int).Value = rid
+            cmd.Parameters.Add(App.StringDecoder.UserIdParameter(), SqlDbType.Int).Value = rid
             cmd.ExecuteNonQuery()
         Catch ex As SqlException
-            Networks.debug_log(Localization.StringDecoder.SaveRightsError() & ex.ToString)
+            Networks.debug_log(App.StringDecoder.SaveRightsError() & ex.ToString)
             conn.Close()
             Return False
         End Try
@@ -159,28 +159,28 @@ Public Class ResultDao
             ' nothing but still returns True.
             If status = 1 Or status = -1 Then
                 Dim cmd As SqlCommand = conn.CreateCommand
-                cmd.CommandText = Localization.StringDecoder.ResultQueryForStatusOne()
+                cmd.CommandText = App.StringDecoder.ResultQueryForStatusOne()
 
                 With cmd.Parameters
-                    .Add(Localization.StringDecoder.ItemIdParameter(), SqlDbType.Int).Value = tid
-                    .Add(Localization.StringDecoder.UserIdParameter(), SqlDbType.Int).Value = rid
+                    .Add(App.StringDecoder.ItemIdParameter(), SqlDbType.Int).Value = tid
+                    .Add(App.StringDecoder.UserIdParameter(), SqlDbType.Int).Value = rid
                 End With
 
                 cmd.ExecuteNonQuery()
             ElseIf status = 0 Then
                 Dim cmd As SqlCommand = conn.CreateCommand
-                cmd.CommandText = Localization.StringDecoder.ResultQueryForStatusZero()
+                cmd.CommandText = App.StringDecoder.ResultQueryForStatusZero()
 
                 With cmd.Parameters
-                    .Add(Localization.StringDecoder.ItemIdParameter(), SqlDbType.Int).Value = tid
-                    .Add(Localization.StringDecoder.UserIdParameter(), SqlDbType.Int).Value = rid
+                    .Add(App.StringDecoder.ItemIdParameter(), SqlDbType.Int).Value = tid
+                    .Add(App.StringDecoder.UserIdParameter(), SqlDbType.Int).Value = rid
                 End With
 
                 cmd.ExecuteNonQuery()
             End If
 
         Catch ex As SqlException
-            Networks.debug_log(Localization.StringDecoder.SaveRightsError() & ex.ToString)
+            Networks.debug_log(App.StringDecoder.SaveRightsError() & ex.ToString)
             conn.Close()
             Return False
         End Try

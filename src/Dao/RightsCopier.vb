@@ -10,15 +10,15 @@ Public Class RightsCopier
     ''' </summary>
     Public Shared Function GetCopyOptions()
         Dim optionsDt As DataTable = New DataTable()
-        optionsDt.Columns.Add(Localization.StringDecoder.CopyOptionsColumn1(), GetType(String))
-        optionsDt.Columns.Add(Localization.StringDecoder.CopyOptionsColumn2(), GetType(String))
-        optionsDt.Rows.Add(Localization.StringDecoder.CopyOption1Value(), Localization.StringDecoder.CopyOption1Text())
-        optionsDt.Rows.Add(Localization.StringDecoder.CopyOption2Value(), Localization.StringDecoder.CopyOption2Text())
-        optionsDt.Rows.Add(Localization.StringDecoder.RoomQueryColumn10(), Localization.StringDecoder.CopyOption3Text())
-        optionsDt.Rows.Add(Localization.StringDecoder.CopyOption4Value(), Localization.StringDecoder.CopyOption4Text())
-        optionsDt.Rows.Add(Localization.StringDecoder.CopyOption5Value(), Localization.StringDecoder.CopyOption5Text())
-        optionsDt.Rows.Add(Localization.StringDecoder.CopyOption6Value(), Localization.StringDecoder.CopyOption6Text())
-        optionsDt.Rows.Add(Localization.StringDecoder.CopyOption7Value(), Localization.StringDecoder.CopyOption7Text())
+        optionsDt.Columns.Add(App.StringDecoder.CopyOptionsColumn1(), GetType(String))
+        optionsDt.Columns.Add(App.StringDecoder.CopyOptionsColumn2(), GetType(String))
+        optionsDt.Rows.Add(App.StringDecoder.CopyOption1Value(), App.StringDecoder.CopyOption1Text())
+        optionsDt.Rows.Add(App.StringDecoder.CopyOption2Value(), App.StringDecoder.CopyOption2Text())
+        optionsDt.Rows.Add(App.StringDecoder.RoomQueryColumn10(), App.StringDecoder.CopyOption3Text())
+        optionsDt.Rows.Add(App.StringDecoder.CopyOption4Value(), App.StringDecoder.CopyOption4Text())
+        optionsDt.Rows.Add(App.StringDecoder.CopyOption5Value(), App.StringDecoder.CopyOption5Text())
+        optionsDt.Rows.Add(App.StringDecoder.CopyOption6Value(), App.StringDecoder.CopyOption6Text())
+        optionsDt.Rows.Add(App.StringDecoder.CopyOption7Value(), App.StringDecoder.CopyOption7Text())
         Return optionsDt
     End Function
 
@@ -29,21 +29,21 @@ Public Class RightsCopier
     ''' </summary>
     Public Shared Function CopyModuleRights(sourceId As Integer, targetIds As List(Of Integer))
         Try
-            Dim modulesDt As DataTable = Permissions.GetPermissions(Localization.StringDecoder.EmptyText(), -1, Localization.StringDecoder.EmptyText(), -1, 0)
+            Dim modulesDt As DataTable = Permissions.GetPermissions(App.StringDecoder.EmptyText(), -1, App.StringDecoder.EmptyText(), -1, 0)
             Dim sourceModules As List(Of Integer) = Permissions.GetPermissionsLevelValues(sourceId)
 
             ' Targets before the one that raises have already been written when the Catch runs.
             For Each targetId As Integer In targetIds
                 For Each row As DataRow In modulesDt.Rows
-                    If sourceModules.Contains(CInt(row(Localization.StringDecoder.IdColumn()))) Then
-                        If Not Permissions.UpdateMemberPermission(targetId, CInt(row(Localization.StringDecoder.IdColumn())), True) Then Return False
+                    If sourceModules.Contains(CInt(row(App.StringDecoder.IdColumn()))) Then
+                        If Not Permissions.UpdateMemberPermission(targetId, CInt(row(App.StringDecoder.IdColumn())), True) Then Return False
                     Else
-                        If Not Permissions.UpdateMemberPermission(targetId, CInt(row(Localization.StringDecoder.IdColumn())), False) Then Return False
+                        If Not Permissions.UpdateMemberPermission(targetId, CInt(row(App.StringDecoder.IdColumn())), False) Then Return False
                     End If
                 Next
             Next
         Catch ex As Exception
-            Networks.debug_log(Localization.StringDecoder.CopyRightsError() & ex.Message)
+            Networks.debug_log(App.StringDecoder.CopyRightsError() & ex.Message)
             Return False
         End Try
 
@@ -70,7 +70,7 @@ Public Class RightsCopier
                 Next
             Next
         Catch ex As Exception
-            Networks.debug_log(Localization.StringDecoder.CopyRightsError() & ex.Message)
+            Networks.debug_log(App.StringDecoder.CopyRightsError() & ex.Message)
             Return False
         End Try
 
@@ -94,7 +94,7 @@ Public Class RightsCopier
                 Next
             Next
         Catch ex As Exception
-            Networks.debug_log(Localization.StringDecoder.CopyRightsError() & ex.Message)
+            Networks.debug_log(App.StringDecoder.CopyRightsError() & ex.Message)
             Return False
         End Try
 
@@ -115,7 +115,7 @@ Public Class RightsCopier
                 Next
             Next
         Catch ex As Exception
-            Networks.debug_log(Localization.StringDecoder.CopyRightsError() & ex.Message)
+            Networks.debug_log(App.StringDecoder.CopyRightsError() & ex.Message)
             Return False
         End Try
 
@@ -142,7 +142,7 @@ Public Class RightsCopier
                 Next
             Next
         Catch ex As Exception
-            Networks.debug_log(Localization.StringDecoder.CopyRightsError() & ex.Message)
+            Networks.debug_log(App.StringDecoder.CopyRightsError() & ex.Message)
             Return False
         End Try
 
@@ -166,7 +166,7 @@ Public Class RightsCopier
                 Next
             Next
         Catch ex As Exception
-            Networks.debug_log(Localization.StringDecoder.CopyRightsError() & ex.Message)
+            Networks.debug_log(App.StringDecoder.CopyRightsError() & ex.Message)
             Return False
         End Try
 
@@ -190,7 +190,7 @@ Public Class RightsCopier
                 Next
             Next
         Catch ex As Exception
-            Networks.debug_log(Localization.StringDecoder.CopyRightsError() & ex.Message)
+            Networks.debug_log(App.StringDecoder.CopyRightsError() & ex.Message)
             Return False
         End Try
 

@@ -12,24 +12,24 @@ Public Class RoomDao
     ''' </summary>
     Public Shared Function GetRooms(Optional ByVal tid As Integer = -1, Optional ByVal cname As String = Nothing)
         Dim connStr = Constant.GetSQL_ConnectionString()
-        Dim commandStr As String = Localization.StringDecoder.EmptyText()
+        Dim commandStr As String = App.StringDecoder.EmptyText()
         Dim returnDt As DataTable = New DataTable
         Dim conn As SqlConnection
 
-        Dim tIdCond As String = Localization.StringDecoder.EmptyText()
-        Dim cNameCond As String = Localization.StringDecoder.EmptyText()
+        Dim tIdCond As String = App.StringDecoder.EmptyText()
+        Dim cNameCond As String = App.StringDecoder.EmptyText()
 
         If tid <> -1 Then
-            tIdCond = Localization.StringDecoder.RoomIdFilterStart() & tid.ToString & Localization.StringDecoder.RoomIdFilterEnd()
+            tIdCond = App.StringDecoder.RoomIdFilterStart() & tid.ToString & App.StringDecoder.RoomIdFilterEnd()
         End If
 
         If cname IsNot Nothing Then
             ' Single quotes are doubled so the name stays inside the quoted literal, e.g. A'B
             ' becomes A''B.
-            cNameCond = Localization.StringDecoder.RoomNameFilterStart() & cname.Replace("'", "''") & Localization.StringDecoder.FilterEnd()
+            cNameCond = App.StringDecoder.RoomNameFilterStart() & cname.Replace("'", "''") & App.StringDecoder.FilterEnd()
         End If
 
-        commandStr = Localization.StringDecoder.RoomListQueryStart() & tIdCond & cNameCond & Localization.StringDecoder.RoomListQueryEnd()
+        commandStr = App.StringDecoder.RoomListQueryStart() & tIdCond & cNameCond & App.StringDecoder.RoomListQueryEnd()
 
         Try
             conn = New SqlConnection(connStr)
@@ -51,27 +51,27 @@ Public Class RoomDao
                 ' The ten source columns are taken in this order and copied by position. Columns
                 ' three to ten must hold values CBool can convert.
                 Dim dt As DataTable = dv.ToTable(False,
-                    Localization.StringDecoder.RoomQueryColumn1(),
-                    Localization.StringDecoder.RoomQueryColumn2(),
-                    Localization.StringDecoder.RoomQueryColumn3(),
-                    Localization.StringDecoder.RoomQueryColumn4(),
-                    Localization.StringDecoder.RoomQueryColumn5(),
-                    Localization.StringDecoder.RoomQueryColumn6(),
-                    Localization.StringDecoder.RoomQueryColumn7(),
-                    Localization.StringDecoder.RoomQueryColumn8(),
-                    Localization.StringDecoder.RoomQueryColumn9(),
-                    Localization.StringDecoder.RoomQueryColumn10())
+                    App.StringDecoder.RoomQueryColumn1(),
+                    App.StringDecoder.RoomQueryColumn2(),
+                    App.StringDecoder.RoomQueryColumn3(),
+                    App.StringDecoder.RoomQueryColumn4(),
+                    App.StringDecoder.RoomQueryColumn5(),
+                    App.StringDecoder.RoomQueryColumn6(),
+                    App.StringDecoder.RoomQueryColumn7(),
+                    App.StringDecoder.RoomQueryColumn8(),
+                    App.StringDecoder.RoomQueryColumn9(),
+                    App.StringDecoder.RoomQueryColumn10())
 
-                tempDt.Columns.Add(Localization.StringDecoder.IdColumn(), GetType(Integer))
-                tempDt.Columns.Add(Localization.StringDecoder.NameColumn(), GetType(String))
-                tempDt.Columns.Add(Localization.StringDecoder.RoomColumn3(), GetType(String))
-                tempDt.Columns.Add(Localization.StringDecoder.RoomColumn4(), GetType(String))
-                tempDt.Columns.Add(Localization.StringDecoder.RoomColumn5(), GetType(String))
-                tempDt.Columns.Add(Localization.StringDecoder.RoomColumn6(), GetType(String))
-                tempDt.Columns.Add(Localization.StringDecoder.RoomColumn7(), GetType(String))
-                tempDt.Columns.Add(Localization.StringDecoder.RoomColumn8(), GetType(String))
-                tempDt.Columns.Add(Localization.StringDecoder.RoomColumn9(), GetType(String))
-                tempDt.Columns.Add(Localization.StringDecoder.RoomColumn10(), GetType(String))
+                tempDt.Columns.Add(App.StringDecoder.IdColumn(), GetType(Integer))
+                tempDt.Columns.Add(App.StringDecoder.NameColumn(), GetType(String))
+                tempDt.Columns.Add(App.StringDecoder.RoomColumn3(), GetType(String))
+                tempDt.Columns.Add(App.StringDecoder.RoomColumn4(), GetType(String))
+                tempDt.Columns.Add(App.StringDecoder.RoomColumn5(), GetType(String))
+                tempDt.Columns.Add(App.StringDecoder.RoomColumn6(), GetType(String))
+                tempDt.Columns.Add(App.StringDecoder.RoomColumn7(), GetType(String))
+                tempDt.Columns.Add(App.StringDecoder.RoomColumn8(), GetType(String))
+                tempDt.Columns.Add(App.StringDecoder.RoomColumn9(), GetType(String))
+                tempDt.Columns.Add(App.StringDecoder.RoomColumn10(), GetType(String))
 
                 For Each row As DataRow In dt.Rows
                     ' The first two values are copied as they are. Each of the other eight becomes
@@ -82,14 +82,14 @@ Public Class RoomDao
                     tempDt.Rows.Add(
                         row(0),
                         row(1),
-                        If(CBool(row(2)), CStr(Chr(149)), Localization.StringDecoder.EmptyText()),
-                        If(CBool(row(3)), CStr(Chr(149)), Localization.StringDecoder.EmptyText()),
-                        If(CBool(row(4)), CStr(Chr(149)), Localization.StringDecoder.EmptyText()),
-                        If(CBool(row(5)), CStr(Chr(149)), Localization.StringDecoder.EmptyText()),
-                        If(CBool(row(6)), CStr(Chr(149)), Localization.StringDecoder.EmptyText()),
-                        If(CBool(row(7)), CStr(Chr(149)), Localization.StringDecoder.EmptyText()),
-                        If(CBool(row(8)), CStr(Chr(149)), Localization.StringDecoder.EmptyText()),
-                        If(CBool(row(9)), CStr(Chr(149)), Localization.StringDecoder.EmptyText())
+                        If(CBool(row(2)), CStr(Chr(149)), App.StringDecoder.EmptyText()),
+                        If(CBool(row(3)), CStr(Chr(149)), App.StringDecoder.EmptyText()),
+                        If(CBool(row(4)), CStr(Chr(149)), App.StringDecoder.EmptyText()),
+                        If(CBool(row(5)), CStr(Chr(149)), App.StringDecoder.EmptyText()),
+                        If(CBool(row(6)), CStr(Chr(149)), App.StringDecoder.EmptyText()),
+                        If(CBool(row(7)), CStr(Chr(149)), App.StringDecoder.EmptyText()),
+                        If(CBool(row(8)), CStr(Chr(149)), App.StringDecoder.EmptyText()),
+                        If(CBool(row(9)), CStr(Chr(149)), App.StringDecoder.EmptyText())
                     )
                 Next
 
@@ -109,7 +109,7 @@ Public Class RoomDao
             Return tempDt
 
         Catch ex As Exception
-            Networks.debug_log(Localization.StringDecoder.RoomListError() & ex.ToString)
+            Networks.debug_log(App.StringDecoder.RoomListError() & ex.ToString)
             conn?.Close()
             ' This table may be empty or hold raw source columns with flag values, not markers.
             Return returnDt
@@ -121,7 +121,7 @@ Public Class RoomDao
     ''' a failed read is not taken for a user with no rooms. Other exceptions propagate.
     ''' </summary>
     Public Shared Function GetUserRooms(rid As Integer)
-        Dim commandStr As String = Localization.StringDecoder.RoomUserQuery() & rid
+        Dim commandStr As String = App.StringDecoder.RoomUserQuery() & rid
         Dim connStr = Constant.GetSQL_ConnectionString()
         Dim returnDt As DataTable = New DataTable
         Dim conn As SqlConnection
@@ -141,14 +141,14 @@ Public Class RoomDao
             Dim dv As DataView = New DataView(returnDt)
 
             If dv.Count > 0 Then
-                Dim dt As DataTable = dv.ToTable(False, Localization.StringDecoder.ItemIdColumn())
+                Dim dt As DataTable = dv.ToTable(False, App.StringDecoder.ItemIdColumn())
 
                 For Each row As DataRow In dt.Rows
                     returnLst.Add(row(0))
                 Next
             End If
         Catch ex As SqlClient.SqlException
-            Networks.debug_log(Localization.StringDecoder.RoomUserError() & ex.ToString)
+            Networks.debug_log(App.StringDecoder.RoomUserError() & ex.ToString)
             conn.Close()
             Throw
         End Try
@@ -172,12 +172,12 @@ Public Class RoomDao
         conn.Open()
         Try
             Dim cmd As SqlCommand = conn.CreateCommand
-            cmd.CommandText = Localization.StringDecoder.RoomDeleteQuery()
+            cmd.CommandText = App.StringDecoder.RoomDeleteQuery()
 
-            cmd.Parameters.Add(Localization.StringDecoder.UserIdParameter(), SqlDbType.Int).Value = rid
+            cmd.Parameters.Add(App.StringDecoder.UserIdParameter(), SqlDbType.Int).Value = rid
             cmd.ExecuteNonQuery()
         Catch ex As SqlException
-            Networks.debug_log(Localization.StringDecoder.SaveRightsError() & ex.ToString)
+            Networks.debug_log(App.StringDecoder.SaveRightsError() & ex.ToString)
             conn.Close()
             Return False
         End Try
@@ -203,21 +203,21 @@ Public Class RoomDao
             ' nothing yet returns True.
             If status = 1 Or status = -1 Then
                 Dim cmd As SqlCommand = conn.CreateCommand
-                cmd.CommandText = Localization.StringDecoder.RoomQueryForStatusOne()
+                cmd.CommandText = App.StringDecoder.RoomQueryForStatusOne()
 
                 With cmd.Parameters
-                    .Add(Localization.StringDecoder.ItemIdParameter(), SqlDbType.Int).Value = tid
-                    .Add(Localization.StringDecoder.UserIdParameter(), SqlDbType.Int).Value = rid
+                    .Add(App.StringDecoder.ItemIdParameter(), SqlDbType.Int).Value = tid
+                    .Add(App.StringDecoder.UserIdParameter(), SqlDbType.Int).Value = rid
                 End With
 
                 cmd.ExecuteNonQuery()
             ElseIf status = 0 Then
                 Dim cmd As SqlCommand = conn.CreateCommand
-                cmd.CommandText = Localization.StringDecoder.RoomQueryForStatusZero()
+                cmd.CommandText = App.StringDecoder.RoomQueryForStatusZero()
 
                 With cmd.Parameters
-                    .Add(Localization.StringDecoder.ItemIdParameter(), SqlDbType.Int).Value = tid
-                    .Add(Localization.StringDecoder.UserIdParameter(), SqlDbType.Int).Value = rid
+                    .Add(App.StringDecoder.ItemIdParameter(), SqlDbType.Int).Value = tid
+                    .Add(App.StringDecoder.UserIdParameter(), SqlDbType.Int).Value = rid
                 End With
 
                 cmd.ExecuteNonQuery()
@@ -226,7 +226,7 @@ Public Class RoomDao
         Catch ex As SqlException
             ' Only SqlException is caught here. It is logged and reported as False, and other
             ' exceptions propagate to the caller.
-            Networks.debug_log(Localization.StringDecoder.SaveRightsError() & ex.ToString)
+            Networks.debug_log(App.StringDecoder.SaveRightsError() & ex.ToString)
             conn.Close()
             Return False
         End Try
