@@ -118,7 +118,6 @@ Public Class ResultDao
     ''' </summary>
     Public Shared Function DeleteUserResults(rid As Object)
         Dim connStr As String = Constant.GetSQL_ConnectionString()
-        Dim returnDt As DataTable = New DataTable
 
         If rid = 1 Then
             Return True
@@ -145,7 +144,6 @@ Public Class ResultDao
 
     Public Shared Function SetUserResult(rid As Integer, tid As Integer, status As Integer)
         Dim connStr As String = Constant.GetSQL_ConnectionString()
-        Dim returnDt As DataTable = New DataTable
 
         If rid = 1 Then
             Return True

@@ -162,7 +162,6 @@ Public Class RoomDao
     ''' </summary>
     Public Shared Function DeleteUserRooms(rid As Object)
         Dim connStr As String = Constant.GetSQL_ConnectionString()
-        Dim returnDt As DataTable = New DataTable
 
         If rid = 1 Then
             Return True
@@ -189,7 +188,6 @@ Public Class RoomDao
 
     Public Shared Function SetUserRoom(rid As Integer, tid As Integer, status As Integer)
         Dim connStr As String = Constant.GetSQL_ConnectionString()
-        Dim returnDt As DataTable = New DataTable
 
         If rid = 1 Then
             Return True

@@ -63,17 +63,17 @@ Namespace 덫
 
             Dim remove_queue As New List(Of String)
 
-            Using bm As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Klucznik")
-                For Each i In bm.GetSubKeyNames
-                    Dim bm2 As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Klucznik\" + i)
+            Using rootKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Klucznik")
+                For Each i In rootKey.GetSubKeyNames
+                    Dim entryKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Klucznik\" + i)
 
                     Dim cmd As SqlClient.SqlCommand = SQLConn.CreateCommand
                     cmd.CommandText = "INSERT INTO Klucznik (Nazwa, Opis, Lokalizacja, Notatki, SciezkaWzgledna) VALUES (@nazwa, @opis, @lokalizacja, @notatki, @sciezka)"
-                    cmd.Parameters.AddWithValue("@nazwa", bm2.GetValue("Nazwa"))
-                    cmd.Parameters.AddWithValue("@opis", bm2.GetValue("Opis"))
-                    cmd.Parameters.AddWithValue("@lokalizacja", bm2.GetValue("Lokalizacja"))
-                    cmd.Parameters.AddWithValue("@notatki", bm2.GetValue("Notatki"))
-                    bm2.Close()
+                    cmd.Parameters.AddWithValue("@nazwa", entryKey.GetValue("Nazwa"))
+                    cmd.Parameters.AddWithValue("@opis", entryKey.GetValue("Opis"))
+                    cmd.Parameters.AddWithValue("@lokalizacja", entryKey.GetValue("Lokalizacja"))
+                    cmd.Parameters.AddWithValue("@notatki", entryKey.GetValue("Notatki"))
+                    entryKey.Close()
                     ' The relative path column receives the subkey name itself, not a stored
                     ' value.
                     cmd.Parameters.AddWithValue("@sciezka", i)
@@ -102,13 +102,13 @@ Namespace 덫
         Private Sub RefreshUI(sender As Object, e As EventArgs) Handles MyBase.Load
             dgvZestawienia.Rows.Clear()
 
-            Using bm As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Klucznik")
+            Using rootKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Klucznik")
                 ' The key is absent when the older version never ran. The grid then stays empty.
-                If bm IsNot Nothing Then
-                    For Each i In bm.GetSubKeyNames
-                        Dim bm2 As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Klucznik\" + i)
-                        dgvZestawienia.Rows.Add({bm2.GetValue("Nazwa"), bm2.GetValue("Opis"), bm2.GetValue("Lokalizacja")})
-                        bm2.Close()
+                If rootKey IsNot Nothing Then
+                    For Each i In rootKey.GetSubKeyNames
+                        Dim entryKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Klucznik\" + i)
+                        dgvZestawienia.Rows.Add({entryKey.GetValue("Nazwa"), entryKey.GetValue("Opis"), entryKey.GetValue("Lokalizacja")})
+                        entryKey.Close()
                     Next
                 End If
             End Using

@@ -727,7 +727,6 @@ Public Class DataQueries
 
 
         Dim connectionString As String = Constant.GetSQL_ConnectionString()
-        Dim dt As New DataTable
 
         Dim connection As New SqlConnection(connectionString)
 

@@ -147,7 +147,6 @@ Public Class Department
     ''' </summary>
     Public Shared Function Delete(ByVal as_DeptID)
         Dim v_ConnectionString As String = Constant.GetSQL_ConnectionString()
-        Dim v_ReturnDT As DataTable = New DataTable()
         Dim sqlConnect As SqlConnection
 
         ' The built-in entry is skipped but still reported as success, so callers treat it as
@@ -180,7 +179,6 @@ Public Class Department
     Public Shared Function SetProf(ByVal as_DeptID As Integer, by_ProfID As Integer, do_isInsert As Integer)
 
         Dim v_ConnectionString As String = Constant.GetSQL_ConnectionString()
-        Dim v_ReturnDT As DataTable = New DataTable()
         Dim sqlConnect As SqlConnection
 
         ' Department 1 never gains or loses a link here, whatever do_isInsert is.

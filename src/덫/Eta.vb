@@ -115,7 +115,6 @@ Public Class Eta
     ''' </summary>
     Public Shared Function Delete(ByVal as_EtaID)
         Dim v_ConnectionString As String = Constant.GetSQL_ConnectionString()
-        Dim v_ReturnDT As DataTable = New DataTable()
         Dim sqlConnect As SqlConnection
 
         If as_EtaID = 1 Then Return True 'EtaID 1은 삭제 안됨.
@@ -150,7 +149,6 @@ Public Class Eta
     Public Shared Function SetLinks(ByVal as_EtaID As Integer, by_DeptID As Integer, do_ProfID As Integer, don_isInsert As Integer)
 
         Dim v_ConnectionString As String = Constant.GetSQL_ConnectionString()
-        Dim v_ReturnDT As DataTable = New DataTable()
         Dim sqlConnect As SqlConnection
 
         If as_EtaID = 1 Then Return True 'EtaID 1은 삭제 안됨.

@@ -40,10 +40,10 @@ Public Class FormUpdater
     End Sub
     Private Sub OnDownloadProgressChanged(sender As Object, e As DownloadProgressChangedEventArgs)
         If e.TotalBytesToReceive <= 0 Then Return
-        Dim bytesReceived As Double = Double.Parse(e.BytesReceived.ToString())
-        Dim totalBytes As Double = Double.Parse(e.TotalBytesToReceive.ToString())
+        Dim bytesReceived As Double = e.BytesReceived
+        Dim totalBytes As Double = e.TotalBytesToReceive
         Dim percentage As Double = bytesReceived / totalBytes * 100
-        ProgressBar.Value = Integer.Parse(Math.Truncate(percentage).ToString())
+        ProgressBar.Value = CInt(Math.Truncate(percentage))
     End Sub
     Private Sub OnDownloadCompleted(sender As Object, e As AsyncCompletedEventArgs)
         '다운로드 완료, 프로그램 실행후 종료

@@ -96,7 +96,6 @@ Public Class M_RecentUsedServerDB
     Public Shared Function DeleteRecentConnection(삭제할번호 As Object)
 
         Dim sqlServerAlterConnectionString As String = Constant.GetSQL_ConnectionString()
-        Dim dt_db As New DataTable   ' Query select 결과에 따른 데이터를 보관하는 datatable
 
         If 삭제할번호 = 1 Then    ' 번호가 1일 경우 기본 DB이므로 삭제하지 않도록 방어코드 작성
             Return True
@@ -126,7 +125,6 @@ Public Class M_RecentUsedServerDB
 
 
         Dim sqlServerAlterConnectionString As String = Constant.GetSQL_ConnectionString()
-        Dim dt_db As New DataTable   ' Query select 결과에 따른 데이터를 보관하는 datatable
 
         If project_number = 1 Then
             Return True  ' 디비 번호가 1일 경우 기본 DB이므로 insert_update 하지않도록 방어코드 작성

@@ -111,7 +111,6 @@ Public Class Prof
     ''' </summary>
     Public Shared Function Delete(ByVal as_ProfID)
         Dim v_ConnectionString As String = Constant.GetSQL_ConnectionString()
-        Dim v_ReturnDT As DataTable = New DataTable()
         Dim sqlConnect As SqlConnection
 
         If as_ProfID = 1 Then Return True
@@ -146,7 +145,6 @@ Public Class Prof
     Public Shared Function SetLinks(ByVal as_ProfID As Integer, by_EtaID As Integer, do_DeptID As Integer, don_isInsert As Integer)
 
         Dim v_ConnectionString As String = Constant.GetSQL_ConnectionString()
-        Dim v_ReturnDT As DataTable = New DataTable()
         Dim sqlConnect As SqlConnection
 
         ' Entry 1 is never relinked, and the call still reports True.
