@@ -142,7 +142,7 @@ Partial Public Class MainForm
     Private Sub Login_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnAddNewUser.Click
         'moduł do logowania i dynamicznej aktualizacji listy
         Me.lblLoginBadData.Visible = False
-        Dim bel As Object
+        Dim passwordComponent As Object
         Try
             Constant.SettingsKey(App.StringDecoder.뎃댚()) = Me.txtLogin.Text
             Constant.SettingsKey(App.StringDecoder.뎃댕()) = Me.txtName.Text
@@ -165,17 +165,17 @@ Partial Public Class MainForm
         Try
             ' This is a late-bound COM object, so Szyfruj and SzyfrySaRowne are resolved at run
             ' time. If the object cannot be created, the message is shown and login stops.
-            bel = CreateObject(App.StringDecoder.뎃덷(), App.StringDecoder.댙())
+            passwordComponent = CreateObject(App.StringDecoder.뎃덷(), App.StringDecoder.댙())
         Catch ex As Exception
             MsgBox(App.StringDecoder.뎃뎁(), MsgBoxStyle.Exclamation)
             Exit Sub
         End Try
         Try
             Dim PassTest As Object = DataQueries.GetScalarValue()
-            Dim CryptPass As String = bel.Szyfruj(Me.txtRepPass.Text)
+            Dim CryptPass As String = passwordComponent.Szyfruj(Me.txtRepPass.Text)
             ' The encrypted password and the stored value are compared by the component itself,
             ' not by string equality in this code.
-            If bel.SzyfrySaRowne(CryptPass, PassTest) Then
+            If passwordComponent.SzyfrySaRowne(CryptPass, PassTest) Then
                 ' LoadTabsData reads this flag. On a wrong password it is False, so the tabs are
                 ' locked again.
                 Constant.SettingsKey(App.StringDecoder.뎃덋()) = True
@@ -352,13 +352,13 @@ Partial Public Class MainForm
                     Dim id As Integer = Integer.Parse(Me.dgTables.SelectedRows(0).Cells(0).Value)
                     If id = 0 Then Exit Sub
                     Dim dane As List(Of Integer) = Permissions.GetPermissionsLevelValues(id)
-                    For Each tex As DataGridViewRow In Me.dgOrdersToConfirm.Rows
+                    For Each row As DataGridViewRow In Me.dgOrdersToConfirm.Rows
                         ' The cell value is converted to Integer for the lookup, so a value that
                         ' cannot be converted raises an error and ends in the Catch.
-                        If dane.Contains(tex.Cells(1).Value) Then
-                            tex.Cells(0).Value = True
+                        If dane.Contains(row.Cells(1).Value) Then
+                            row.Cells(0).Value = True
                         Else
-                            tex.Cells(0).Value = False
+                            row.Cells(0).Value = False
                         End If
                     Next
                     Me.lblAutoMode.Enabled = True
@@ -368,8 +368,8 @@ Partial Public Class MainForm
                     ' With several rows selected the checkbox column is switched to three states,
                     ' so every row can show Indeterminate instead of a real value.
                     CType(Me.dgOrdersToConfirm.Columns(0), DataGridViewCheckBoxColumn).ThreeState = True
-                    For Each tex As DataGridViewRow In Me.dgOrdersToConfirm.Rows
-                        tex.Cells(0).Value = CheckState.Indeterminate
+                    For Each row As DataGridViewRow In Me.dgOrdersToConfirm.Rows
+                        row.Cells(0).Value = CheckState.Indeterminate
                     Next
                 End If
 
@@ -411,17 +411,17 @@ Partial Public Class MainForm
                     Dim id As Integer = Integer.Parse(Me.dgWhTables.SelectedRows(0).Cells(0).Value)
                     If id = 0 Then Exit Sub
                     Dim dane As List(Of Integer) = RoomDao.GetUserRooms(id)
-                    For Each tex As DataGridViewRow In Me.dgWorkingHours.Rows
-                        If dane.Contains(tex.Cells(1).Value) Then
-                            tex.Cells(0).Value = False
+                    For Each row As DataGridViewRow In Me.dgWorkingHours.Rows
+                        If dane.Contains(row.Cells(1).Value) Then
+                            row.Cells(0).Value = False
                         Else
-                            tex.Cells(0).Value = True
+                            row.Cells(0).Value = True
                         End If
                     Next
                 ElseIf Me.dgWhTables.SelectedRows.Count > 1 Then
                     CType(Me.dgWorkingHours.Columns(0), DataGridViewCheckBoxColumn).ThreeState = True
-                    For Each tex As DataGridViewRow In Me.dgWorkingHours.Rows
-                        tex.Cells(0).Value = CheckState.Indeterminate
+                    For Each row As DataGridViewRow In Me.dgWorkingHours.Rows
+                        row.Cells(0).Value = CheckState.Indeterminate
                     Next
                 End If
 
@@ -479,17 +479,17 @@ Partial Public Class MainForm
                     Dim id As Integer = Integer.Parse(Me.dgOpTables.SelectedRows(0).Cells(0).Value)
                     If id = 0 Then Exit Sub
                     Dim dane As List(Of Integer) = Department.GetProfIds(id)
-                    For Each tex As DataGridViewRow In Me.dgOperators.Rows
-                        If dane.Contains(tex.Cells(1).Value) Then
-                            tex.Cells(0).Value = False
+                    For Each row As DataGridViewRow In Me.dgOperators.Rows
+                        If dane.Contains(row.Cells(1).Value) Then
+                            row.Cells(0).Value = False
                         Else
-                            tex.Cells(0).Value = True
+                            row.Cells(0).Value = True
                         End If
                     Next
                 ElseIf Me.dgOpTables.SelectedRows.Count > 1 Then
                     CType(Me.dgOperators.Columns(0), DataGridViewCheckBoxColumn).ThreeState = True
-                    For Each tex As DataGridViewRow In Me.dgOperators.Rows
-                        tex.Cells(0).Value = CheckState.Indeterminate
+                    For Each row As DataGridViewRow In Me.dgOperators.Rows
+                        row.Cells(0).Value = CheckState.Indeterminate
                     Next
                 End If
 
@@ -517,17 +517,17 @@ Partial Public Class MainForm
                     Dim id As Integer = Integer.Parse(Me.dgTableGroups.SelectedRows(0).Cells(0).Value)
                     If id = 0 Then Exit Sub
                     Dim dane As List(Of Integer) = ResultDao.GetUserResults(id)
-                    For Each tex As DataGridViewRow In Me.dgTableList.Rows
-                        If dane.Contains(tex.Cells(1).Value) Then
-                            tex.Cells(0).Value = False
+                    For Each row As DataGridViewRow In Me.dgTableList.Rows
+                        If dane.Contains(row.Cells(1).Value) Then
+                            row.Cells(0).Value = False
                         Else
-                            tex.Cells(0).Value = True
+                            row.Cells(0).Value = True
                         End If
                     Next
                 ElseIf Me.dgTableGroups.SelectedRows.Count > 1 Then
                     CType(Me.dgTableList.Columns(0), DataGridViewCheckBoxColumn).ThreeState = True
-                    For Each tex As DataGridViewRow In Me.dgTableList.Rows
-                        tex.Cells(0).Value = CheckState.Indeterminate
+                    For Each row As DataGridViewRow In Me.dgTableList.Rows
+                        row.Cells(0).Value = CheckState.Indeterminate
                     Next
                 End If
 

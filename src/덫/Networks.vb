@@ -37,10 +37,10 @@ Module Networks
         Catch
         End Try
         ' 플레이어 리포트
-        Dim Player As New ErrorDialog
-        Player.txtException.Text = message
-        Player.txtStackTrace.Text = trace
-        Player.ShowDialog()
+        Dim dialog As New ErrorDialog
+        dialog.txtException.Text = message
+        dialog.txtStackTrace.Text = trace
+        dialog.ShowDialog()
         Return True
     End Function
     '================================================== 로그기록 ======================================================
